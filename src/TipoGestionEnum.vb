@@ -1,0 +1,26 @@
+''' <summary>
+''' No member is 0, so a variable of this type left at its default holds a value matching no named
+''' kind.
+''' </summary>
+Public Enum TipoGestionEnum
+    AVISO_REMESA_O_COBRO_DIRECTO = 1
+    AVISO_POLIZA_DE_BAJA = 2
+    AVISO_RECIBO_DEVUELTO_BANCO = 3
+    AVISO_IMPERATIVO_LEGAL = 4
+    SOLICITUD_DATOS_DEL_ASEGURADO_AL_AGENTE = 5
+    COMUNICACIÓN_DEVOLUCIÓN_AL_AGENTE = 6
+    COMUNICACIÓN_BAJA_AL_AGENTE = 7
+    CAMBIO_CARTERA_AGENTE = 8
+    AVISO_DEFENSA_CARTERA = 9
+
+    DESCARGA_RECIBO_DE_CIA = 10
+
+    OTROS_HP = 100
+    OTROS = 101
+
+    COMUNICACIÓN_EMISION_RECIBO_A_LA_COMPAÑÍA = 200
+    IMPRESION_RECIBO_CIA = 300
+    IMPRESION_RECIBO_GENERICO = 301
+
+    AVISO_ERRONEO = 1000
+End Enum
