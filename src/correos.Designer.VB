@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
@@ -10,7 +10,7 @@ Imports System.Xml.Serialization
 <EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="correos")>
 <DataContractAttribute(IsReference:=True)>
 Public Class correos
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     Public Class CorreoReducido
         Public Property idCorreo As Integer
         Public Property Destinatario As String

@@ -4,10 +4,10 @@ Imports System.Linq
 Imports tsl5.Extensiones
 
 <Global.System.Serializable()>
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="ejercicioscontables")>
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="ejercicioscontables")>
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>
 Public Class ejercicioscontables
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     Private _idEjercicio As Integer
     Private _FechaInicio As Date
@@ -215,7 +215,7 @@ Public Class ejercicioscontables
         Return ejercicioscontables
     End Function
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idEjercicio() As Integer
         Get
@@ -226,13 +226,13 @@ Public Class ejercicioscontables
             ' setters, which always report.
             If (_idEjercicio <> value) Then
                 ReportPropertyChanging("idEjercicio")
-                _idEjercicio = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEjercicio")
+                _idEjercicio = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEjercicio")
                 ReportPropertyChanged("idEjercicio")
             End If
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property FechaInicio() As Date
         Get
@@ -240,12 +240,12 @@ Public Class ejercicioscontables
         End Get
         Set(ByVal value As Date)
             ReportPropertyChanging("FechaInicio")
-            _FechaInicio = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaInicio")
+            _FechaInicio = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaInicio")
             ReportPropertyChanged("FechaInicio")
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property FechaFin() As Date
         Get
@@ -253,12 +253,12 @@ Public Class ejercicioscontables
         End Get
         Set(ByVal value As Date)
             ReportPropertyChanging("FechaFin")
-            _FechaFin = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaFin")
+            _FechaFin = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaFin")
             ReportPropertyChanged("FechaFin")
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property FechaApertura() As Date
         Get
@@ -266,12 +266,12 @@ Public Class ejercicioscontables
         End Get
         Set(ByVal value As Date)
             ReportPropertyChanging("FechaApertura")
-            _FechaApertura = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaApertura")
+            _FechaApertura = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaApertura")
             ReportPropertyChanged("FechaApertura")
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property FechaCierre() As Nullable(Of Date)
         Get
@@ -279,12 +279,12 @@ Public Class ejercicioscontables
         End Get
         Set(ByVal value As Nullable(Of Date))
             ReportPropertyChanging("FechaCierre")
-            _FechaCierre = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaCierre")
+            _FechaCierre = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaCierre")
             ReportPropertyChanged("FechaCierre")
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idEmpresa() As Integer
         Get
@@ -292,12 +292,12 @@ Public Class ejercicioscontables
         End Get
         Set(ByVal value As Integer)
             ReportPropertyChanging("idEmpresa")
-            _idEmpresa = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEmpresa")
+            _idEmpresa = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idEmpresa")
             ReportPropertyChanged("idEmpresa")
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property NivelesCuentas() As String
         Get
@@ -306,12 +306,12 @@ Public Class ejercicioscontables
         Set(ByVal value As String)
             ReportPropertyChanging("NivelesCuentas")
             ' True lets NivelesCuentas be Nothing.
-            _NivelesCuentas = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NivelesCuentas")
+            _NivelesCuentas = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "NivelesCuentas")
             ReportPropertyChanged("NivelesCuentas")
         End Set
     End Property
 
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Descripcion() As String
         Get
@@ -320,7 +320,7 @@ Public Class ejercicioscontables
         Set(ByVal value As String)
             ReportPropertyChanging("Descripcion")
             ' False rejects Nothing for Descripcion.
-            _Descripcion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, False, "Descripcion")
+            _Descripcion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, False, "Descripcion")
             ReportPropertyChanged("Descripcion")
         End Set
     End Property
@@ -328,15 +328,15 @@ Public Class ejercicioscontables
     <Global.System.Xml.Serialization.XmlIgnore()>
     <Global.System.Xml.Serialization.SoapIgnore()>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "asientos_ejercicioscontables", "asientos")>
-    Public Property asientos() As Global.System.Data.Objects.DataClasses.EntityCollection(Of asientos)
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "asientos_ejercicioscontables", "asientos")>
+    Public Property asientos() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of asientos)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of asientos)("gestionseltefenModel.asientos_ejercicioscontables", "asientos")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of asientos)("gestionseltefenModel.asientos_ejercicioscontables", "asientos")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityCollection(Of asientos))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of asientos))
             ' Assigning Nothing is ignored and leaves the current collection in place.
             If (value IsNot Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of asientos)("gestionseltefenModel.asientos_ejercicioscontables", "asientos", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of asientos)("gestionseltefenModel.asientos_ejercicioscontables", "asientos", value)
             End If
         End Set
     End Property
@@ -344,14 +344,14 @@ Public Class ejercicioscontables
     <Global.System.Xml.Serialization.XmlIgnore()>
     <Global.System.Xml.Serialization.SoapIgnore()>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "cuentas_ejercicioscontables", "cuentas")>
-    Public Property cuentas() As Global.System.Data.Objects.DataClasses.EntityCollection(Of cuentas)
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "cuentas_ejercicioscontables", "cuentas")>
+    Public Property cuentas() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of cuentas)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of cuentas)("gestionseltefenModel.cuentas_ejercicioscontables", "cuentas")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of cuentas)("gestionseltefenModel.cuentas_ejercicioscontables", "cuentas")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityCollection(Of cuentas))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of cuentas))
             If (value IsNot Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of cuentas)("gestionseltefenModel.cuentas_ejercicioscontables", "cuentas", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of cuentas)("gestionseltefenModel.cuentas_ejercicioscontables", "cuentas", value)
             End If
         End Set
     End Property
@@ -359,26 +359,26 @@ Public Class ejercicioscontables
     <Global.System.Xml.Serialization.XmlIgnore()>
     <Global.System.Xml.Serialization.SoapIgnore()>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
-    <Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "ejercicioscontables_empresascontables", "empresascontables")>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "ejercicioscontables_empresascontables", "empresascontables")>
     Public Property empresascontables() As empresascontables
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of empresascontables)("gestionseltefenModel.ejercicioscontables_empresascontables", "empresascontables").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of empresascontables)("gestionseltefenModel.ejercicioscontables_empresascontables", "empresascontables").Value
         End Get
         Set(ByVal value As empresascontables)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of empresascontables)("gestionseltefenModel.ejercicioscontables_empresascontables", "empresascontables").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of empresascontables)("gestionseltefenModel.ejercicioscontables_empresascontables", "empresascontables").Value = value
         End Set
     End Property
 
     <Global.System.ComponentModel.Browsable(False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property empresascontablesReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of empresascontables)
+    Public Property empresascontablesReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of empresascontables)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of empresascontables)("gestionseltefenModel.ejercicioscontables_empresascontables", "empresascontables")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of empresascontables)("gestionseltefenModel.ejercicioscontables_empresascontables", "empresascontables")
         End Get
-        Set(ByVal value As Global.System.Data.Objects.DataClasses.EntityReference(Of empresascontables))
+        Set(ByVal value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of empresascontables))
             ' Assigning Nothing is ignored and leaves the current reference in place.
             If (value IsNot Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of empresascontables)("gestionseltefenModel.ejercicioscontables_empresascontables", "empresascontables", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of empresascontables)("gestionseltefenModel.ejercicioscontables_empresascontables", "empresascontables", value)
             End If
         End Set
     End Property

@@ -1,6 +1,6 @@
 Imports System.Runtime.CompilerServices
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 Imports tsl5.Extensiones
@@ -382,7 +382,7 @@ Public Class entidades
         ' state manager. Only Modified entries are taken, so newly Added parties get neither CIF
         ' cleaning nor an audit snapshot here. The set name is compared in lower case, so the
         ' match does not depend on its casing.
-        seModifican2 = bd.ObjectStateManager.GetObjectStateEntries(Data.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "entidades")
+        seModifican2 = bd.ObjectStateManager.GetObjectStateEntries(Data.Entity.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "entidades")
 
         ' Errors while cleaning are swallowed, so a bad entry stops the cleaning of the remaining
         ' entries but never blocks the save.

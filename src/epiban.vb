@@ -1,4 +1,4 @@
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 ''' <summary>
 ''' Entity holding an IBAN for an identidad. Because identidad is the key, there is at most one row

@@ -3,10 +3,10 @@ Option Explicit On
 
 
 <Global.System.Serializable(),  _
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="extractosbancarios"),  _
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="extractosbancarios"),  _
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Public Class extractosbancarios
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -45,7 +45,7 @@ Public Class extractosbancarios
     ''' reports a change only when the value actually differs. Assigning the same key again is a
     ''' no-op and never reaches the change tracker.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idExtracto() As Global.System.Int32
         Get
@@ -54,14 +54,14 @@ Public Class extractosbancarios
         Set
             If (Me._idExtracto <> value) Then
                 Me.ReportPropertyChanging("idExtracto")
-                Me._idExtracto = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idExtracto")
+                Me._idExtracto = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idExtracto")
                 Me.ReportPropertyChanged("idExtracto")
             End If
         End Set
     End Property
     Private _idExtracto As Global.System.Int32
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idCaja() As Global.System.Int32
         Get
@@ -72,13 +72,13 @@ Public Class extractosbancarios
             ' Assigning the same number still marks idCaja as modified, so it is written on the
             ' next save. The same holds for every non-key property below.
             Me.ReportPropertyChanging("idCaja")
-            Me._idCaja = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCaja")
+            Me._idCaja = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCaja")
             Me.ReportPropertyChanged("idCaja")
         End Set
     End Property
     Private _idCaja As Global.System.Int32
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaInicial() As Global.System.DateTime
         Get
@@ -89,13 +89,13 @@ Public Class extractosbancarios
             ' still read the original value. ReportPropertyChanged must run after the assignment.
             ' The string passed to both must match the property name in the model exactly.
             Me.ReportPropertyChanging("FechaInicial")
-            Me._FechaInicial = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaInicial")
+            Me._FechaInicial = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaInicial")
             Me.ReportPropertyChanged("FechaInicial")
         End Set
     End Property
     Private _FechaInicial As Global.System.DateTime
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaFinal() As Global.System.DateTime
         Get
@@ -103,13 +103,13 @@ Public Class extractosbancarios
         End Get
         Set
             Me.ReportPropertyChanging("FechaFinal")
-            Me._FechaFinal = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaFinal")
+            Me._FechaFinal = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaFinal")
             Me.ReportPropertyChanged("FechaFinal")
         End Set
     End Property
     Private _FechaFinal As Global.System.DateTime
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property SaldoAnterior() As Global.System.Single
         Get
@@ -117,13 +117,13 @@ Public Class extractosbancarios
         End Get
         Set
             Me.ReportPropertyChanging("SaldoAnterior")
-            Me._SaldoAnterior = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "SaldoAnterior")
+            Me._SaldoAnterior = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "SaldoAnterior")
             Me.ReportPropertyChanged("SaldoAnterior")
         End Set
     End Property
     Private _SaldoAnterior As Global.System.Single
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaLectura() As Global.System.DateTime
         Get
@@ -131,13 +131,13 @@ Public Class extractosbancarios
         End Get
         Set
             Me.ReportPropertyChanging("FechaLectura")
-            Me._FechaLectura = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaLectura")
+            Me._FechaLectura = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaLectura")
             Me.ReportPropertyChanged("FechaLectura")
         End Set
     End Property
     Private _FechaLectura As Global.System.DateTime
     
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false), _
      Global.System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idUsuario() As Global.System.Int32
         Get
@@ -145,7 +145,7 @@ Public Class extractosbancarios
         End Get
         Set
             Me.ReportPropertyChanging("idUsuario")
-            Me._idUsuario = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuario")
+            Me._idUsuario = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuario")
             Me.ReportPropertyChanged("idUsuario")
         End Set
     End Property
@@ -163,16 +163,16 @@ Public Class extractosbancarios
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "extracto_cajas", "cajas")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "extracto_cajas", "cajas")>  _
     Public Property cajas() As cajas
         Get
             ' This returns Nothing whenever the reference currently holds no cajas entity. That
             ' includes the case where the related row exists but has not been loaded into this
             ' reference.
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of cajas)("gestionseltefenModel.extracto_cajas", "cajas").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of cajas)("gestionseltefenModel.extracto_cajas", "cajas").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of cajas)("gestionseltefenModel.extracto_cajas", "cajas").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of cajas)("gestionseltefenModel.extracto_cajas", "cajas").Value = value
         End Set
     End Property
     
@@ -182,16 +182,16 @@ Public Class extractosbancarios
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property cajasReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of cajas)
+    Public Property cajasReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of cajas)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of cajas)("gestionseltefenModel.extracto_cajas", "cajas")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of cajas)("gestionseltefenModel.extracto_cajas", "cajas")
         End Get
         Set
             ' Nothing is ignored, so the existing reference object stays in place. A non-null
             ' value is taken over as this entity's reference for the relationship, which is how a
             ' deserialized reference is reattached.
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of cajas)("gestionseltefenModel.extracto_cajas", "cajas", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of cajas)("gestionseltefenModel.extracto_cajas", "cajas", value)
             End If
         End Set
     End Property
@@ -199,26 +199,26 @@ Public Class extractosbancarios
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "extracto_usuarios", "usuarios")>  _
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "extracto_usuarios", "usuarios")>  _
     Public Property usuarios() As usuarios
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.extracto_usuarios", "usuarios").Value
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.extracto_usuarios", "usuarios").Value
         End Get
         Set
-            CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.extracto_usuarios", "usuarios").Value = value
+            CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.extracto_usuarios", "usuarios").Value = value
         End Set
     End Property
     
     <Global.System.ComponentModel.BrowsableAttribute(false),  _
      Global.System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property usuariosReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of usuarios)
+    Public Property usuariosReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of usuarios)
         Get
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.extracto_usuarios", "usuarios")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.extracto_usuarios", "usuarios")
         End Get
         Set
             ' Same rule as cajasReference: Nothing leaves the current reference untouched.
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestionseltefenModel.extracto_usuarios", "usuarios", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestionseltefenModel.extracto_usuarios", "usuarios", value)
             End If
         End Set
     End Property
@@ -226,18 +226,18 @@ Public Class extractosbancarios
     <Global.System.Xml.Serialization.XmlIgnoreAttribute(),  _
      Global.System.Xml.Serialization.SoapIgnoreAttribute(),  _
      Global.System.Runtime.Serialization.DataMemberAttribute(),  _
-     Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "movimientosbancarios_extractosbancarios", "movimientosbancarios")>  _
-    Public Property movimientosbancarios() As Global.System.Data.Objects.DataClasses.EntityCollection(Of movimientosbancarios)
+     Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "movimientosbancarios_extractosbancarios", "movimientosbancarios")>  _
+    Public Property movimientosbancarios() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of movimientosbancarios)
         Get
             ' The collection object comes from the relationship manager rather than from a field.
             ' It is empty until movements are added or loaded, and it is never Nothing.
-            Return CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of movimientosbancarios)("gestionseltefenModel.movimientosbancarios_extractosbancarios", "movimientosbancarios")
+            Return CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of movimientosbancarios)("gestionseltefenModel.movimientosbancarios_extractosbancarios", "movimientosbancarios")
         End Get
         Set
             ' Nothing is ignored, so the collection can be replaced but never cleared this way.
             ' Removing movements has to go through the collection itself.
             If (Not (value) Is Nothing) Then
-                CType(Me,Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of movimientosbancarios)("gestionseltefenModel.movimientosbancarios_extractosbancarios", "movimientosbancarios", value)
+                CType(Me,Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of movimientosbancarios)("gestionseltefenModel.movimientosbancarios_extractosbancarios", "movimientosbancarios", value)
             End If
         End Set
     End Property

@@ -1,7 +1,7 @@
 Option Explicit On
 Option Strict On
 
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 
 Partial Public Class gestionessiniestros

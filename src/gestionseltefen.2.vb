@@ -3,7 +3,7 @@ Option Explicit On
 
 Imports System
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
@@ -13,10 +13,10 @@ Imports System.Xml.Serialization
 ''' navigation to both sides.
 ''' </summary>
 <Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="ficherosadjuntos"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="ficherosadjuntos"),  _
  DataContract(IsReference:=true)>  _
 Public Class ficherosadjuntos
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Constructores de objetos primitivos"
     
@@ -120,7 +120,7 @@ Public Class ficherosadjuntos
     
     <BrowsableAttribute(false),  _
      DataMemberAttribute()>  _
-    Public Property correosReference() As System.Data.Objects.DataClasses.EntityReference(Of correos)
+    Public Property correosReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of correos)
         Get
             Return CType(Me,IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of correos)("gestionseltefenModel.ficherosadjuntos_correos", "correos")
         End Get
@@ -149,7 +149,7 @@ Public Class ficherosadjuntos
     
     <BrowsableAttribute(false),  _
      DataMemberAttribute()>  _
-    Public Property ficherosReference() As System.Data.Objects.DataClasses.EntityReference(Of ficheros)
+    Public Property ficherosReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of ficheros)
         Get
             Return CType(Me,IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of ficheros)("gestionseltefenModel.ficherosadjuntos_ficheros", "ficheros")
         End Get
@@ -171,10 +171,10 @@ End Class
 ''' description. It has no navigation properties.
 ''' </summary>
 <Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="ficherosconfiguracion"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="ficherosconfiguracion"),  _
  DataContract(IsReference:=true)>  _
 Public Class ficherosconfiguracion
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Constructores de objetos primitivos"
     
@@ -291,10 +291,10 @@ End Class
 ''' user, a type from enumeraciones and a gestionesvarias row.
 ''' </summary>
 <Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="gestionespolizasagrario"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="gestionespolizasagrario"),  _
  DataContract(IsReference:=true)>  _
 Public Class gestionespolizasagrario
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Constructores de objetos primitivos"
     
@@ -475,7 +475,7 @@ Public Class gestionespolizasagrario
     
     <BrowsableAttribute(false),  _
      DataMemberAttribute()>  _
-    Public Property enumeracionesReference() As System.Data.Objects.DataClasses.EntityReference(Of enumeraciones)
+    Public Property enumeracionesReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of enumeraciones)
         Get
             Return CType(Me,IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of enumeraciones)("gestionseltefenModel.gestionespolizasagrario_01_tipos", "enumeraciones")
         End Get
@@ -502,7 +502,7 @@ Public Class gestionespolizasagrario
     
     <BrowsableAttribute(false),  _
      DataMemberAttribute()>  _
-    Public Property gestionesvariasReference() As System.Data.Objects.DataClasses.EntityReference(Of gestionesvarias)
+    Public Property gestionesvariasReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of gestionesvarias)
         Get
             Return CType(Me,IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of gestionesvarias)("gestionseltefenModel.gestionespolizasagrario_gestionesvarias", "gestionesvarias")
         End Get
@@ -529,7 +529,7 @@ Public Class gestionespolizasagrario
     
     <BrowsableAttribute(false),  _
      DataMemberAttribute()>  _
-    Public Property polizasagrarioReference() As System.Data.Objects.DataClasses.EntityReference(Of polizasagrario)
+    Public Property polizasagrarioReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of polizasagrario)
         Get
             Return CType(Me,IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of polizasagrario)("gestionseltefenModel.gestionespolizasagrario_polizasagrario", "polizasagrario")
         End Get
@@ -556,7 +556,7 @@ Public Class gestionespolizasagrario
     
     <BrowsableAttribute(false),  _
      DataMemberAttribute()>  _
-    Public Property usuariosReference() As System.Data.Objects.DataClasses.EntityReference(Of usuarios)
+    Public Property usuariosReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of usuarios)
         Get
             Return CType(Me,IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.gestionespolizasagrario_usuarios", "usuarios")
         End Get

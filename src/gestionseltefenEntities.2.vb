@@ -1,15 +1,15 @@
 Imports System.ServiceModel
 Imports System.Web.HttpUtility
-Imports System.Data.Objects
-Imports System.Data.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.EntityClient
 Imports System.IO.Compression
-Imports System.Data.Objects.SqlClient
+Imports System.Data.Entity.Core.Objects.SqlClient
 Imports System.Data.Entity.Core.Objects
 Imports System.Data.Entity
 Imports tsl5.Extensiones.StringExtensions
 
 Partial Public Class gestionseltefenEntities
-    Inherits System.Data.Objects.ObjectContext
+    Inherits System.Data.Entity.Core.Objects.ObjectContext
     Implements tsWPF.ItsObjectContext
 
     Private Shared Function CrearNuevoMunicipio(ByVal CodigoPostal As String,

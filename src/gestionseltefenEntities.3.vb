@@ -1,7 +1,7 @@
 Imports ProcesosEIAC_V5.CGI_Scripts
 
 Partial Public Class gestionseltefenEntities
-    Inherits System.Data.Objects.ObjectContext
+    Inherits System.Data.Entity.Core.Objects.ObjectContext
 
     ''' <summary>
     ''' Lists historicocomisiones rows not yet settled, for agents with bank account and e-mail and

@@ -1,8 +1,8 @@
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Linq
 
 Partial Public Class gestionseltefenEntities
-    Inherits System.Data.Objects.ObjectContext
+    Inherits System.Data.Entity.Core.Objects.ObjectContext
     Implements tsWPF.ItsObjectContext
 
     ''' <summary>

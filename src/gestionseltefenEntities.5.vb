@@ -1,5 +1,5 @@
 Imports System.ComponentModel.DataAnnotations
-Imports System.Data.Objects
+Imports System.Data.Entity.Core.Objects
 Imports System.Data.Entity
 Imports Newtonsoft.Json
 Imports tsl5.Extensiones

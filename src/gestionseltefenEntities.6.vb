@@ -1,4 +1,4 @@
-Imports System.Data.Objects
+Imports System.Data.Entity.Core.Objects
 Imports tsWPF
 
 Partial Public Class gestionseltefenEntities
@@ -46,7 +46,7 @@ Partial Public Class gestionseltefenEntities
     ''' Inicializa una nueva instancia de la clase gestionseltefenEntities usando el objeto EntityConnection
     ''' especificado.
     ''' </summary>
-    Public Sub New(ByVal connection As System.Data.EntityClient.EntityConnection)
+    Public Sub New(ByVal connection As System.Data.Entity.Core.EntityClient.EntityConnection)
         ' The context uses the given EntityConnection as it is and does not take ownership of it.
         ' Disposing this context leaves the connection open or closed as it was, and the caller
         ' must close and dispose it. The connection's metadata must describe the container named

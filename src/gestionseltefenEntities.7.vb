@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 Partial Public Class gestionseltefenEntities
     Inherits ObjectContext

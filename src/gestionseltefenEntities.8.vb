@@ -1,4 +1,4 @@
-Imports System.Data.Objects
+Imports System.Data.Entity.Core.Objects
 
 Partial Public Class gestionseltefenEntities
     Inherits ObjectContext

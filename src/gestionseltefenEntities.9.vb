@@ -2,7 +2,7 @@ Option Strict Off
 Imports System.Data.SqlClient
 Imports System.Web
 Imports Newtonsoft.Json
-Imports System.Data.Objects
+Imports System.Data.Entity.Core.Objects
 
 
 Partial Public Class gestionseltefenEntities

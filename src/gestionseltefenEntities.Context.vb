@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports tsWPF
-Imports System.Data.Objects
+Imports System.Data.Entity.Core.Objects
 Imports System.Data.Entity
 
 Partial Public Class gestionseltefenEntities

@@ -4,12 +4,12 @@ Option Explicit On
 Imports System
 Imports System.ComponentModel
 Partial Public Class gestionseltefenEntities
-    Inherits System.Data.Objects.ObjectContext
+    Inherits System.Data.Entity.Core.Objects.ObjectContext
     Implements tsWPF.ItsObjectContext
 
 #Region "Conjuntos de objetos"
 
-    Public ReadOnly Property registrosactualizados() As System.Data.Objects.ObjectSet(Of registrosactualizados)
+    Public ReadOnly Property registrosactualizados() As System.Data.Entity.Core.Objects.ObjectSet(Of registrosactualizados)
         Get
             If (Me._registrosactualizados Is Nothing) Then
                 Me._registrosactualizados = MyBase.CreateObjectSet(Of registrosactualizados)("registrosactualizados")
@@ -17,9 +17,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._registrosactualizados
         End Get
     End Property
-    Private _registrosactualizados As System.Data.Objects.ObjectSet(Of registrosactualizados)
+    Private _registrosactualizados As System.Data.Entity.Core.Objects.ObjectSet(Of registrosactualizados)
 
-    Public ReadOnly Property registrosverifactu() As System.Data.Objects.ObjectSet(Of registrosverifactu)
+    Public ReadOnly Property registrosverifactu() As System.Data.Entity.Core.Objects.ObjectSet(Of registrosverifactu)
         Get
             If (Me._registrosverifactu Is Nothing) Then
                 Me._registrosverifactu = MyBase.CreateObjectSet(Of registrosverifactu)("registrosverifactu")
@@ -27,9 +27,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._registrosverifactu
         End Get
     End Property
-    Private _registrosverifactu As System.Data.Objects.ObjectSet(Of registrosverifactu)
+    Private _registrosverifactu As System.Data.Entity.Core.Objects.ObjectSet(Of registrosverifactu)
 
-    Public ReadOnly Property regularizacion() As System.Data.Objects.ObjectSet(Of regularizacion)
+    Public ReadOnly Property regularizacion() As System.Data.Entity.Core.Objects.ObjectSet(Of regularizacion)
         Get
             If (Me._regularizacion Is Nothing) Then
                 Me._regularizacion = MyBase.CreateObjectSet(Of regularizacion)("regularizacion")
@@ -37,9 +37,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._regularizacion
         End Get
     End Property
-    Private _regularizacion As System.Data.Objects.ObjectSet(Of regularizacion)
+    Private _regularizacion As System.Data.Entity.Core.Objects.ObjectSet(Of regularizacion)
 
-    Public ReadOnly Property regularizacionespagosagentes() As System.Data.Objects.ObjectSet(Of regularizacionespagosagentes)
+    Public ReadOnly Property regularizacionespagosagentes() As System.Data.Entity.Core.Objects.ObjectSet(Of regularizacionespagosagentes)
         Get
             If (Me._regularizacionespagosagentes Is Nothing) Then
                 Me._regularizacionespagosagentes = MyBase.CreateObjectSet(Of regularizacionespagosagentes)("regularizacionespagosagentes")
@@ -47,9 +47,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._regularizacionespagosagentes
         End Get
     End Property
-    Private _regularizacionespagosagentes As System.Data.Objects.ObjectSet(Of regularizacionespagosagentes)
+    Private _regularizacionespagosagentes As System.Data.Entity.Core.Objects.ObjectSet(Of regularizacionespagosagentes)
 
-    Public ReadOnly Property remesas() As System.Data.Objects.ObjectSet(Of remesas)
+    Public ReadOnly Property remesas() As System.Data.Entity.Core.Objects.ObjectSet(Of remesas)
         Get
             If (Me._remesas Is Nothing) Then
                 Me._remesas = MyBase.CreateObjectSet(Of remesas)("remesas")
@@ -57,9 +57,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._remesas
         End Get
     End Property
-    Private _remesas As System.Data.Objects.ObjectSet(Of remesas)
+    Private _remesas As System.Data.Entity.Core.Objects.ObjectSet(Of remesas)
 
-    Public ReadOnly Property seriesfacturas() As System.Data.Objects.ObjectSet(Of seriesfacturas)
+    Public ReadOnly Property seriesfacturas() As System.Data.Entity.Core.Objects.ObjectSet(Of seriesfacturas)
         Get
             If (Me._seriesfacturas Is Nothing) Then
                 Me._seriesfacturas = MyBase.CreateObjectSet(Of seriesfacturas)("seriesfacturas")
@@ -67,9 +67,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._seriesfacturas
         End Get
     End Property
-    Private _seriesfacturas As System.Data.Objects.ObjectSet(Of seriesfacturas)
+    Private _seriesfacturas As System.Data.Entity.Core.Objects.ObjectSet(Of seriesfacturas)
 
-    Public ReadOnly Property sesiones() As System.Data.Objects.ObjectSet(Of sesiones)
+    Public ReadOnly Property sesiones() As System.Data.Entity.Core.Objects.ObjectSet(Of sesiones)
         Get
             If (Me._sesiones Is Nothing) Then
                 Me._sesiones = MyBase.CreateObjectSet(Of sesiones)("sesiones")
@@ -77,9 +77,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._sesiones
         End Get
     End Property
-    Private _sesiones As System.Data.Objects.ObjectSet(Of sesiones)
+    Private _sesiones As System.Data.Entity.Core.Objects.ObjectSet(Of sesiones)
 
-    Public ReadOnly Property siniestros() As System.Data.Objects.ObjectSet(Of siniestros)
+    Public ReadOnly Property siniestros() As System.Data.Entity.Core.Objects.ObjectSet(Of siniestros)
         Get
             If (Me._siniestros Is Nothing) Then
                 Me._siniestros = MyBase.CreateObjectSet(Of siniestros)("siniestros")
@@ -87,9 +87,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._siniestros
         End Get
     End Property
-    Private _siniestros As System.Data.Objects.ObjectSet(Of siniestros)
+    Private _siniestros As System.Data.Entity.Core.Objects.ObjectSet(Of siniestros)
 
-    Public ReadOnly Property siniestros_eiac() As System.Data.Objects.ObjectSet(Of siniestros_eiac)
+    Public ReadOnly Property siniestros_eiac() As System.Data.Entity.Core.Objects.ObjectSet(Of siniestros_eiac)
         Get
             If (Me._siniestros_eiac Is Nothing) Then
                 Me._siniestros_eiac = MyBase.CreateObjectSet(Of siniestros_eiac)("siniestros_eiac")
@@ -97,9 +97,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._siniestros_eiac
         End Get
     End Property
-    Private _siniestros_eiac As System.Data.Objects.ObjectSet(Of siniestros_eiac)
+    Private _siniestros_eiac As System.Data.Entity.Core.Objects.ObjectSet(Of siniestros_eiac)
 
-    Public ReadOnly Property subagentes() As System.Data.Objects.ObjectSet(Of subagentes)
+    Public ReadOnly Property subagentes() As System.Data.Entity.Core.Objects.ObjectSet(Of subagentes)
         Get
             If (Me._subagentes Is Nothing) Then
                 Me._subagentes = MyBase.CreateObjectSet(Of subagentes)("subagentes")
@@ -107,9 +107,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._subagentes
         End Get
     End Property
-    Private _subagentes As System.Data.Objects.ObjectSet(Of subagentes)
+    Private _subagentes As System.Data.Entity.Core.Objects.ObjectSet(Of subagentes)
 
-    Public ReadOnly Property tiposgestionsiniestros() As System.Data.Objects.ObjectSet(Of tiposgestionsiniestros)
+    Public ReadOnly Property tiposgestionsiniestros() As System.Data.Entity.Core.Objects.ObjectSet(Of tiposgestionsiniestros)
         Get
             If (Me._tiposgestionsiniestros Is Nothing) Then
                 Me._tiposgestionsiniestros = MyBase.CreateObjectSet(Of tiposgestionsiniestros)("tiposgestionsiniestros")
@@ -117,9 +117,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._tiposgestionsiniestros
         End Get
     End Property
-    Private _tiposgestionsiniestros As System.Data.Objects.ObjectSet(Of tiposgestionsiniestros)
+    Private _tiposgestionsiniestros As System.Data.Entity.Core.Objects.ObjectSet(Of tiposgestionsiniestros)
 
-    Public ReadOnly Property usuarios() As System.Data.Objects.ObjectSet(Of usuarios)
+    Public ReadOnly Property usuarios() As System.Data.Entity.Core.Objects.ObjectSet(Of usuarios)
         Get
             If (Me._usuarios Is Nothing) Then
                 Me._usuarios = MyBase.CreateObjectSet(Of usuarios)("usuarios")
@@ -127,9 +127,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._usuarios
         End Get
     End Property
-    Private _usuarios As System.Data.Objects.ObjectSet(Of usuarios)
+    Private _usuarios As System.Data.Entity.Core.Objects.ObjectSet(Of usuarios)
 
-    Public ReadOnly Property axa__tractores_temp1() As System.Data.Objects.ObjectSet(Of axa__tractores_temp1)
+    Public ReadOnly Property axa__tractores_temp1() As System.Data.Entity.Core.Objects.ObjectSet(Of axa__tractores_temp1)
         Get
             If (Me._axa__tractores_temp1 Is Nothing) Then
                 Me._axa__tractores_temp1 = MyBase.CreateObjectSet(Of axa__tractores_temp1)("axa__tractores_temp1")
@@ -137,9 +137,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._axa__tractores_temp1
         End Get
     End Property
-    Private _axa__tractores_temp1 As System.Data.Objects.ObjectSet(Of axa__tractores_temp1)
+    Private _axa__tractores_temp1 As System.Data.Entity.Core.Objects.ObjectSet(Of axa__tractores_temp1)
 
-    Public ReadOnly Property axa__tractores_temp2() As System.Data.Objects.ObjectSet(Of axa__tractores_temp2)
+    Public ReadOnly Property axa__tractores_temp2() As System.Data.Entity.Core.Objects.ObjectSet(Of axa__tractores_temp2)
         Get
             If (Me._axa__tractores_temp2 Is Nothing) Then
                 Me._axa__tractores_temp2 = MyBase.CreateObjectSet(Of axa__tractores_temp2)("axa__tractores_temp2")
@@ -147,9 +147,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._axa__tractores_temp2
         End Get
     End Property
-    Private _axa__tractores_temp2 As System.Data.Objects.ObjectSet(Of axa__tractores_temp2)
+    Private _axa__tractores_temp2 As System.Data.Entity.Core.Objects.ObjectSet(Of axa__tractores_temp2)
 
-    Public ReadOnly Property axa__tractores_temp3() As System.Data.Objects.ObjectSet(Of axa__tractores_temp3)
+    Public ReadOnly Property axa__tractores_temp3() As System.Data.Entity.Core.Objects.ObjectSet(Of axa__tractores_temp3)
         Get
             If (Me._axa__tractores_temp3 Is Nothing) Then
                 Me._axa__tractores_temp3 = MyBase.CreateObjectSet(Of axa__tractores_temp3)("axa__tractores_temp3")
@@ -157,9 +157,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._axa__tractores_temp3
         End Get
     End Property
-    Private _axa__tractores_temp3 As System.Data.Objects.ObjectSet(Of axa__tractores_temp3)
+    Private _axa__tractores_temp3 As System.Data.Entity.Core.Objects.ObjectSet(Of axa__tractores_temp3)
 
-    Public ReadOnly Property axa__tractores_temp4() As System.Data.Objects.ObjectSet(Of axa__tractores_temp4)
+    Public ReadOnly Property axa__tractores_temp4() As System.Data.Entity.Core.Objects.ObjectSet(Of axa__tractores_temp4)
         Get
             If (Me._axa__tractores_temp4 Is Nothing) Then
                 Me._axa__tractores_temp4 = MyBase.CreateObjectSet(Of axa__tractores_temp4)("axa__tractores_temp4")
@@ -167,9 +167,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._axa__tractores_temp4
         End Get
     End Property
-    Private _axa__tractores_temp4 As System.Data.Objects.ObjectSet(Of axa__tractores_temp4)
+    Private _axa__tractores_temp4 As System.Data.Entity.Core.Objects.ObjectSet(Of axa__tractores_temp4)
 
-    Public ReadOnly Property caser__autologin__agentes() As System.Data.Objects.ObjectSet(Of caser__autologin__agentes)
+    Public ReadOnly Property caser__autologin__agentes() As System.Data.Entity.Core.Objects.ObjectSet(Of caser__autologin__agentes)
         Get
             If (Me._caser__autologin__agentes Is Nothing) Then
                 Me._caser__autologin__agentes = MyBase.CreateObjectSet(Of caser__autologin__agentes)("caser__autologin__agentes")
@@ -177,9 +177,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._caser__autologin__agentes
         End Get
     End Property
-    Private _caser__autologin__agentes As System.Data.Objects.ObjectSet(Of caser__autologin__agentes)
+    Private _caser__autologin__agentes As System.Data.Entity.Core.Objects.ObjectSet(Of caser__autologin__agentes)
 
-    Public ReadOnly Property epiban() As System.Data.Objects.ObjectSet(Of epiban)
+    Public ReadOnly Property epiban() As System.Data.Entity.Core.Objects.ObjectSet(Of epiban)
         Get
             If (Me._epiban Is Nothing) Then
                 Me._epiban = MyBase.CreateObjectSet(Of epiban)("epiban")
@@ -187,9 +187,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._epiban
         End Get
     End Property
-    Private _epiban As System.Data.Objects.ObjectSet(Of epiban)
+    Private _epiban As System.Data.Entity.Core.Objects.ObjectSet(Of epiban)
 
-    Public ReadOnly Property polizas_avant2() As System.Data.Objects.ObjectSet(Of polizas_avant2)
+    Public ReadOnly Property polizas_avant2() As System.Data.Entity.Core.Objects.ObjectSet(Of polizas_avant2)
         Get
             If (Me._polizas_avant2 Is Nothing) Then
                 Me._polizas_avant2 = MyBase.CreateObjectSet(Of polizas_avant2)("polizas_avant2")
@@ -197,9 +197,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._polizas_avant2
         End Get
     End Property
-    Private _polizas_avant2 As System.Data.Objects.ObjectSet(Of polizas_avant2)
+    Private _polizas_avant2 As System.Data.Entity.Core.Objects.ObjectSet(Of polizas_avant2)
 
-    Public ReadOnly Property polizas_avant2_agente3() As System.Data.Objects.ObjectSet(Of polizas_avant2_agente3)
+    Public ReadOnly Property polizas_avant2_agente3() As System.Data.Entity.Core.Objects.ObjectSet(Of polizas_avant2_agente3)
         Get
             If (Me._polizas_avant2_agente3 Is Nothing) Then
                 Me._polizas_avant2_agente3 = MyBase.CreateObjectSet(Of polizas_avant2_agente3)("polizas_avant2_agente3")
@@ -207,9 +207,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._polizas_avant2_agente3
         End Get
     End Property
-    Private _polizas_avant2_agente3 As System.Data.Objects.ObjectSet(Of polizas_avant2_agente3)
+    Private _polizas_avant2_agente3 As System.Data.Entity.Core.Objects.ObjectSet(Of polizas_avant2_agente3)
 
-    Public ReadOnly Property polizas_avant2_ramos() As System.Data.Objects.ObjectSet(Of polizas_avant2_ramos)
+    Public ReadOnly Property polizas_avant2_ramos() As System.Data.Entity.Core.Objects.ObjectSet(Of polizas_avant2_ramos)
         Get
             If (Me._polizas_avant2_ramos Is Nothing) Then
                 Me._polizas_avant2_ramos = MyBase.CreateObjectSet(Of polizas_avant2_ramos)("polizas_avant2_ramos")
@@ -217,9 +217,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._polizas_avant2_ramos
         End Get
     End Property
-    Private _polizas_avant2_ramos As System.Data.Objects.ObjectSet(Of polizas_avant2_ramos)
+    Private _polizas_avant2_ramos As System.Data.Entity.Core.Objects.ObjectSet(Of polizas_avant2_ramos)
 
-    Public ReadOnly Property v_act_apuntes() As System.Data.Objects.ObjectSet(Of v_act_apuntes)
+    Public ReadOnly Property v_act_apuntes() As System.Data.Entity.Core.Objects.ObjectSet(Of v_act_apuntes)
         Get
             If (Me._v_act_apuntes Is Nothing) Then
                 Me._v_act_apuntes = MyBase.CreateObjectSet(Of v_act_apuntes)("v_act_apuntes")
@@ -227,9 +227,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_act_apuntes
         End Get
     End Property
-    Private _v_act_apuntes As System.Data.Objects.ObjectSet(Of v_act_apuntes)
+    Private _v_act_apuntes As System.Data.Entity.Core.Objects.ObjectSet(Of v_act_apuntes)
 
-    Public ReadOnly Property v_act_entidades() As System.Data.Objects.ObjectSet(Of v_act_entidades)
+    Public ReadOnly Property v_act_entidades() As System.Data.Entity.Core.Objects.ObjectSet(Of v_act_entidades)
         Get
             If (Me._v_act_entidades Is Nothing) Then
                 Me._v_act_entidades = MyBase.CreateObjectSet(Of v_act_entidades)("v_act_entidades")
@@ -237,9 +237,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_act_entidades
         End Get
     End Property
-    Private _v_act_entidades As System.Data.Objects.ObjectSet(Of v_act_entidades)
+    Private _v_act_entidades As System.Data.Entity.Core.Objects.ObjectSet(Of v_act_entidades)
 
-    Public ReadOnly Property v_act_polizassg() As System.Data.Objects.ObjectSet(Of v_act_polizassg)
+    Public ReadOnly Property v_act_polizassg() As System.Data.Entity.Core.Objects.ObjectSet(Of v_act_polizassg)
         Get
             If (Me._v_act_polizassg Is Nothing) Then
                 Me._v_act_polizassg = MyBase.CreateObjectSet(Of v_act_polizassg)("v_act_polizassg")
@@ -247,9 +247,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_act_polizassg
         End Get
     End Property
-    Private _v_act_polizassg As System.Data.Objects.ObjectSet(Of v_act_polizassg)
+    Private _v_act_polizassg As System.Data.Entity.Core.Objects.ObjectSet(Of v_act_polizassg)
 
-    Public ReadOnly Property v_act_recibos() As System.Data.Objects.ObjectSet(Of v_act_recibos)
+    Public ReadOnly Property v_act_recibos() As System.Data.Entity.Core.Objects.ObjectSet(Of v_act_recibos)
         Get
             If (Me._v_act_recibos Is Nothing) Then
                 Me._v_act_recibos = MyBase.CreateObjectSet(Of v_act_recibos)("v_act_recibos")
@@ -257,9 +257,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_act_recibos
         End Get
     End Property
-    Private _v_act_recibos As System.Data.Objects.ObjectSet(Of v_act_recibos)
+    Private _v_act_recibos As System.Data.Entity.Core.Objects.ObjectSet(Of v_act_recibos)
 
-    Public ReadOnly Property v_apuntesagrupados() As System.Data.Objects.ObjectSet(Of v_apuntesagrupados)
+    Public ReadOnly Property v_apuntesagrupados() As System.Data.Entity.Core.Objects.ObjectSet(Of v_apuntesagrupados)
         Get
             If (Me._v_apuntesagrupados Is Nothing) Then
                 Me._v_apuntesagrupados = MyBase.CreateObjectSet(Of v_apuntesagrupados)("v_apuntesagrupados")
@@ -267,9 +267,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_apuntesagrupados
         End Get
     End Property
-    Private _v_apuntesagrupados As System.Data.Objects.ObjectSet(Of v_apuntesagrupados)
+    Private _v_apuntesagrupados As System.Data.Entity.Core.Objects.ObjectSet(Of v_apuntesagrupados)
 
-    Public ReadOnly Property v_apuntesextendidos() As System.Data.Objects.ObjectSet(Of v_apuntesextendidos)
+    Public ReadOnly Property v_apuntesextendidos() As System.Data.Entity.Core.Objects.ObjectSet(Of v_apuntesextendidos)
         Get
             If (Me._v_apuntesextendidos Is Nothing) Then
                 Me._v_apuntesextendidos = MyBase.CreateObjectSet(Of v_apuntesextendidos)("v_apuntesextendidos")
@@ -277,9 +277,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_apuntesextendidos
         End Get
     End Property
-    Private _v_apuntesextendidos As System.Data.Objects.ObjectSet(Of v_apuntesextendidos)
+    Private _v_apuntesextendidos As System.Data.Entity.Core.Objects.ObjectSet(Of v_apuntesextendidos)
 
-    Public ReadOnly Property v_codigosrecibos() As System.Data.Objects.ObjectSet(Of v_codigosrecibos)
+    Public ReadOnly Property v_codigosrecibos() As System.Data.Entity.Core.Objects.ObjectSet(Of v_codigosrecibos)
         Get
             If (Me._v_codigosrecibos Is Nothing) Then
                 Me._v_codigosrecibos = MyBase.CreateObjectSet(Of v_codigosrecibos)("v_codigosrecibos")
@@ -287,9 +287,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_codigosrecibos
         End Get
     End Property
-    Private _v_codigosrecibos As System.Data.Objects.ObjectSet(Of v_codigosrecibos)
+    Private _v_codigosrecibos As System.Data.Entity.Core.Objects.ObjectSet(Of v_codigosrecibos)
 
-    Public ReadOnly Property v_descobro_cia() As System.Data.Objects.ObjectSet(Of v_descobro_cia)
+    Public ReadOnly Property v_descobro_cia() As System.Data.Entity.Core.Objects.ObjectSet(Of v_descobro_cia)
         Get
             If (Me._v_descobro_cia Is Nothing) Then
                 Me._v_descobro_cia = MyBase.CreateObjectSet(Of v_descobro_cia)("v_descobro_cia")
@@ -297,9 +297,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_descobro_cia
         End Get
     End Property
-    Private _v_descobro_cia As System.Data.Objects.ObjectSet(Of v_descobro_cia)
+    Private _v_descobro_cia As System.Data.Entity.Core.Objects.ObjectSet(Of v_descobro_cia)
 
-    Public ReadOnly Property v_devolucion_cia() As System.Data.Objects.ObjectSet(Of v_devolucion_cia)
+    Public ReadOnly Property v_devolucion_cia() As System.Data.Entity.Core.Objects.ObjectSet(Of v_devolucion_cia)
         Get
             If (Me._v_devolucion_cia Is Nothing) Then
                 Me._v_devolucion_cia = MyBase.CreateObjectSet(Of v_devolucion_cia)("v_devolucion_cia")
@@ -307,9 +307,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_devolucion_cia
         End Get
     End Property
-    Private _v_devolucion_cia As System.Data.Objects.ObjectSet(Of v_devolucion_cia)
+    Private _v_devolucion_cia As System.Data.Entity.Core.Objects.ObjectSet(Of v_devolucion_cia)
 
-    Public ReadOnly Property v_documentos_pendientes_comprobacion() As System.Data.Objects.ObjectSet(Of v_documentos_pendientes_comprobacion)
+    Public ReadOnly Property v_documentos_pendientes_comprobacion() As System.Data.Entity.Core.Objects.ObjectSet(Of v_documentos_pendientes_comprobacion)
         Get
             If (Me._v_documentos_pendientes_comprobacion Is Nothing) Then
                 Me._v_documentos_pendientes_comprobacion = MyBase.CreateObjectSet(Of v_documentos_pendientes_comprobacion)("v_documentos_pendientes_comprobacion")
@@ -317,9 +317,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_documentos_pendientes_comprobacion
         End Get
     End Property
-    Private _v_documentos_pendientes_comprobacion As System.Data.Objects.ObjectSet(Of v_documentos_pendientes_comprobacion)
+    Private _v_documentos_pendientes_comprobacion As System.Data.Entity.Core.Objects.ObjectSet(Of v_documentos_pendientes_comprobacion)
 
-    Public ReadOnly Property v_documentos_pendientes_subir() As System.Data.Objects.ObjectSet(Of v_documentos_pendientes_subir)
+    Public ReadOnly Property v_documentos_pendientes_subir() As System.Data.Entity.Core.Objects.ObjectSet(Of v_documentos_pendientes_subir)
         Get
             If (Me._v_documentos_pendientes_subir Is Nothing) Then
                 Me._v_documentos_pendientes_subir = MyBase.CreateObjectSet(Of v_documentos_pendientes_subir)("v_documentos_pendientes_subir")
@@ -327,9 +327,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_documentos_pendientes_subir
         End Get
     End Property
-    Private _v_documentos_pendientes_subir As System.Data.Objects.ObjectSet(Of v_documentos_pendientes_subir)
+    Private _v_documentos_pendientes_subir As System.Data.Entity.Core.Objects.ObjectSet(Of v_documentos_pendientes_subir)
 
-    Public ReadOnly Property v_documentospendientes() As System.Data.Objects.ObjectSet(Of v_documentospendientes)
+    Public ReadOnly Property v_documentospendientes() As System.Data.Entity.Core.Objects.ObjectSet(Of v_documentospendientes)
         Get
             If (Me._v_documentospendientes Is Nothing) Then
                 Me._v_documentospendientes = MyBase.CreateObjectSet(Of v_documentospendientes)("v_documentospendientes")
@@ -337,9 +337,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_documentospendientes
         End Get
     End Property
-    Private _v_documentospendientes As System.Data.Objects.ObjectSet(Of v_documentospendientes)
+    Private _v_documentospendientes As System.Data.Entity.Core.Objects.ObjectSet(Of v_documentospendientes)
 
-    Public ReadOnly Property v_liquidacion_agente() As System.Data.Objects.ObjectSet(Of v_liquidacion_agente)
+    Public ReadOnly Property v_liquidacion_agente() As System.Data.Entity.Core.Objects.ObjectSet(Of v_liquidacion_agente)
         Get
             If (Me._v_liquidacion_agente Is Nothing) Then
                 Me._v_liquidacion_agente = MyBase.CreateObjectSet(Of v_liquidacion_agente)("v_liquidacion_agente")
@@ -347,9 +347,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_liquidacion_agente
         End Get
     End Property
-    Private _v_liquidacion_agente As System.Data.Objects.ObjectSet(Of v_liquidacion_agente)
+    Private _v_liquidacion_agente As System.Data.Entity.Core.Objects.ObjectSet(Of v_liquidacion_agente)
 
-    Public ReadOnly Property v_liquidacion_cia() As System.Data.Objects.ObjectSet(Of v_liquidacion_cia)
+    Public ReadOnly Property v_liquidacion_cia() As System.Data.Entity.Core.Objects.ObjectSet(Of v_liquidacion_cia)
         Get
             If (Me._v_liquidacion_cia Is Nothing) Then
                 Me._v_liquidacion_cia = MyBase.CreateObjectSet(Of v_liquidacion_cia)("v_liquidacion_cia")
@@ -357,9 +357,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_liquidacion_cia
         End Get
     End Property
-    Private _v_liquidacion_cia As System.Data.Objects.ObjectSet(Of v_liquidacion_cia)
+    Private _v_liquidacion_cia As System.Data.Entity.Core.Objects.ObjectSet(Of v_liquidacion_cia)
 
-    Public ReadOnly Property v_liquidacion_cia_devuelto() As System.Data.Objects.ObjectSet(Of v_liquidacion_cia_devuelto)
+    Public ReadOnly Property v_liquidacion_cia_devuelto() As System.Data.Entity.Core.Objects.ObjectSet(Of v_liquidacion_cia_devuelto)
         Get
             If (Me._v_liquidacion_cia_devuelto Is Nothing) Then
                 Me._v_liquidacion_cia_devuelto = MyBase.CreateObjectSet(Of v_liquidacion_cia_devuelto)("v_liquidacion_cia_devuelto")
@@ -367,9 +367,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_liquidacion_cia_devuelto
         End Get
     End Property
-    Private _v_liquidacion_cia_devuelto As System.Data.Objects.ObjectSet(Of v_liquidacion_cia_devuelto)
+    Private _v_liquidacion_cia_devuelto As System.Data.Entity.Core.Objects.ObjectSet(Of v_liquidacion_cia_devuelto)
 
-    Public ReadOnly Property v_liquidacionescompaniasrecibostipo() As System.Data.Objects.ObjectSet(Of v_liquidacionescompaniasrecibostipo)
+    Public ReadOnly Property v_liquidacionescompaniasrecibostipo() As System.Data.Entity.Core.Objects.ObjectSet(Of v_liquidacionescompaniasrecibostipo)
         Get
             If (Me._v_liquidacionescompaniasrecibostipo Is Nothing) Then
                 Me._v_liquidacionescompaniasrecibostipo = MyBase.CreateObjectSet(Of v_liquidacionescompaniasrecibostipo)("v_liquidacionescompaniasrecibostipo")
@@ -377,9 +377,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_liquidacionescompaniasrecibostipo
         End Get
     End Property
-    Private _v_liquidacionescompaniasrecibostipo As System.Data.Objects.ObjectSet(Of v_liquidacionescompaniasrecibostipo)
+    Private _v_liquidacionescompaniasrecibostipo As System.Data.Entity.Core.Objects.ObjectSet(Of v_liquidacionescompaniasrecibostipo)
 
-    Public ReadOnly Property v_numero_gestiones_siniestros() As System.Data.Objects.ObjectSet(Of v_numero_gestiones_siniestros)
+    Public ReadOnly Property v_numero_gestiones_siniestros() As System.Data.Entity.Core.Objects.ObjectSet(Of v_numero_gestiones_siniestros)
         Get
             If (Me._v_numero_gestiones_siniestros Is Nothing) Then
                 Me._v_numero_gestiones_siniestros = MyBase.CreateObjectSet(Of v_numero_gestiones_siniestros)("v_numero_gestiones_siniestros")
@@ -387,9 +387,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_numero_gestiones_siniestros
         End Get
     End Property
-    Private _v_numero_gestiones_siniestros As System.Data.Objects.ObjectSet(Of v_numero_gestiones_siniestros)
+    Private _v_numero_gestiones_siniestros As System.Data.Entity.Core.Objects.ObjectSet(Of v_numero_gestiones_siniestros)
 
-    Public ReadOnly Property v_recibospendientesdescobro_2() As System.Data.Objects.ObjectSet(Of v_recibospendientesdescobro_2)
+    Public ReadOnly Property v_recibospendientesdescobro_2() As System.Data.Entity.Core.Objects.ObjectSet(Of v_recibospendientesdescobro_2)
         Get
             If (Me._v_recibospendientesdescobro_2 Is Nothing) Then
                 Me._v_recibospendientesdescobro_2 = MyBase.CreateObjectSet(Of v_recibospendientesdescobro_2)("v_recibospendientesdescobro_2")
@@ -397,9 +397,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_recibospendientesdescobro_2
         End Get
     End Property
-    Private _v_recibospendientesdescobro_2 As System.Data.Objects.ObjectSet(Of v_recibospendientesdescobro_2)
+    Private _v_recibospendientesdescobro_2 As System.Data.Entity.Core.Objects.ObjectSet(Of v_recibospendientesdescobro_2)
 
-    Public ReadOnly Property v_tomadores() As System.Data.Objects.ObjectSet(Of v_tomadores)
+    Public ReadOnly Property v_tomadores() As System.Data.Entity.Core.Objects.ObjectSet(Of v_tomadores)
         Get
             If (Me._v_tomadores Is Nothing) Then
                 Me._v_tomadores = MyBase.CreateObjectSet(Of v_tomadores)("v_tomadores")
@@ -407,9 +407,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_tomadores
         End Get
     End Property
-    Private _v_tomadores As System.Data.Objects.ObjectSet(Of v_tomadores)
+    Private _v_tomadores As System.Data.Entity.Core.Objects.ObjectSet(Of v_tomadores)
 
-    Public ReadOnly Property v_ultima_liquidacion_agente() As System.Data.Objects.ObjectSet(Of v_ultima_liquidacion_agente)
+    Public ReadOnly Property v_ultima_liquidacion_agente() As System.Data.Entity.Core.Objects.ObjectSet(Of v_ultima_liquidacion_agente)
         Get
             If (Me._v_ultima_liquidacion_agente Is Nothing) Then
                 Me._v_ultima_liquidacion_agente = MyBase.CreateObjectSet(Of v_ultima_liquidacion_agente)("v_ultima_liquidacion_agente")
@@ -417,9 +417,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_ultima_liquidacion_agente
         End Get
     End Property
-    Private _v_ultima_liquidacion_agente As System.Data.Objects.ObjectSet(Of v_ultima_liquidacion_agente)
+    Private _v_ultima_liquidacion_agente As System.Data.Entity.Core.Objects.ObjectSet(Of v_ultima_liquidacion_agente)
 
-    Public ReadOnly Property v_ultima_liquidacion_cia() As System.Data.Objects.ObjectSet(Of v_ultima_liquidacion_cia)
+    Public ReadOnly Property v_ultima_liquidacion_cia() As System.Data.Entity.Core.Objects.ObjectSet(Of v_ultima_liquidacion_cia)
         Get
             If (Me._v_ultima_liquidacion_cia Is Nothing) Then
                 Me._v_ultima_liquidacion_cia = MyBase.CreateObjectSet(Of v_ultima_liquidacion_cia)("v_ultima_liquidacion_cia")
@@ -427,9 +427,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._v_ultima_liquidacion_cia
         End Get
     End Property
-    Private _v_ultima_liquidacion_cia As System.Data.Objects.ObjectSet(Of v_ultima_liquidacion_cia)
+    Private _v_ultima_liquidacion_cia As System.Data.Entity.Core.Objects.ObjectSet(Of v_ultima_liquidacion_cia)
 
-    Public ReadOnly Property vf_cuentas() As System.Data.Objects.ObjectSet(Of vf_cuentas)
+    Public ReadOnly Property vf_cuentas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_cuentas)
         Get
             If (Me._vf_cuentas Is Nothing) Then
                 Me._vf_cuentas = MyBase.CreateObjectSet(Of vf_cuentas)("vf_cuentas")
@@ -437,9 +437,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_cuentas
         End Get
     End Property
-    Private _vf_cuentas As System.Data.Objects.ObjectSet(Of vf_cuentas)
+    Private _vf_cuentas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_cuentas)
 
-    Public ReadOnly Property vf_documentospolizassgextendidas() As System.Data.Objects.ObjectSet(Of vf_documentospolizassgextendidas)
+    Public ReadOnly Property vf_documentospolizassgextendidas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_documentospolizassgextendidas)
         Get
             If (Me._vf_documentospolizassgextendidas Is Nothing) Then
                 Me._vf_documentospolizassgextendidas = MyBase.CreateObjectSet(Of vf_documentospolizassgextendidas)("vf_documentospolizassgextendidas")
@@ -447,9 +447,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_documentospolizassgextendidas
         End Get
     End Property
-    Private _vf_documentospolizassgextendidas As System.Data.Objects.ObjectSet(Of vf_documentospolizassgextendidas)
+    Private _vf_documentospolizassgextendidas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_documentospolizassgextendidas)
 
-    Public ReadOnly Property vf_ficherosreducidos() As System.Data.Objects.ObjectSet(Of vf_ficherosreducidos)
+    Public ReadOnly Property vf_ficherosreducidos() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_ficherosreducidos)
         Get
             If (Me._vf_ficherosreducidos Is Nothing) Then
                 Me._vf_ficherosreducidos = MyBase.CreateObjectSet(Of vf_ficherosreducidos)("vf_ficherosreducidos")
@@ -457,9 +457,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_ficherosreducidos
         End Get
     End Property
-    Private _vf_ficherosreducidos As System.Data.Objects.ObjectSet(Of vf_ficherosreducidos)
+    Private _vf_ficherosreducidos As System.Data.Entity.Core.Objects.ObjectSet(Of vf_ficherosreducidos)
 
-    Public ReadOnly Property vf_historicocomisiones() As System.Data.Objects.ObjectSet(Of vf_historicocomisiones)
+    Public ReadOnly Property vf_historicocomisiones() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_historicocomisiones)
         Get
             If (Me._vf_historicocomisiones Is Nothing) Then
                 Me._vf_historicocomisiones = MyBase.CreateObjectSet(Of vf_historicocomisiones)("vf_historicocomisiones")
@@ -467,9 +467,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_historicocomisiones
         End Get
     End Property
-    Private _vf_historicocomisiones As System.Data.Objects.ObjectSet(Of vf_historicocomisiones)
+    Private _vf_historicocomisiones As System.Data.Entity.Core.Objects.ObjectSet(Of vf_historicocomisiones)
 
-    Public ReadOnly Property vf_liquidacionesagentes_estadisticas() As System.Data.Objects.ObjectSet(Of vf_liquidacionesagentes_estadisticas)
+    Public ReadOnly Property vf_liquidacionesagentes_estadisticas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesagentes_estadisticas)
         Get
             If (Me._vf_liquidacionesagentes_estadisticas Is Nothing) Then
                 Me._vf_liquidacionesagentes_estadisticas = MyBase.CreateObjectSet(Of vf_liquidacionesagentes_estadisticas)("vf_liquidacionesagentes_estadisticas")
@@ -477,9 +477,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_liquidacionesagentes_estadisticas
         End Get
     End Property
-    Private _vf_liquidacionesagentes_estadisticas As System.Data.Objects.ObjectSet(Of vf_liquidacionesagentes_estadisticas)
+    Private _vf_liquidacionesagentes_estadisticas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesagentes_estadisticas)
 
-    Public ReadOnly Property vf_liquidacionesagentesagrarios_estadisticas() As System.Data.Objects.ObjectSet(Of vf_liquidacionesagentesagrarios_estadisticas)
+    Public ReadOnly Property vf_liquidacionesagentesagrarios_estadisticas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesagentesagrarios_estadisticas)
         Get
             If (Me._vf_liquidacionesagentesagrarios_estadisticas Is Nothing) Then
                 Me._vf_liquidacionesagentesagrarios_estadisticas = MyBase.CreateObjectSet(Of vf_liquidacionesagentesagrarios_estadisticas)("vf_liquidacionesagentesagrarios_estadisticas")
@@ -487,9 +487,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_liquidacionesagentesagrarios_estadisticas
         End Get
     End Property
-    Private _vf_liquidacionesagentesagrarios_estadisticas As System.Data.Objects.ObjectSet(Of vf_liquidacionesagentesagrarios_estadisticas)
+    Private _vf_liquidacionesagentesagrarios_estadisticas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesagentesagrarios_estadisticas)
 
-    Public ReadOnly Property vf_liquidacionesagentesverifactu() As System.Data.Objects.ObjectSet(Of vf_liquidacionesagentesverifactu)
+    Public ReadOnly Property vf_liquidacionesagentesverifactu() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesagentesverifactu)
         Get
             If (Me._vf_liquidacionesagentesverifactu Is Nothing) Then
                 Me._vf_liquidacionesagentesverifactu = MyBase.CreateObjectSet(Of vf_liquidacionesagentesverifactu)("vf_liquidacionesagentesverifactu")
@@ -497,9 +497,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_liquidacionesagentesverifactu
         End Get
     End Property
-    Private _vf_liquidacionesagentesverifactu As System.Data.Objects.ObjectSet(Of vf_liquidacionesagentesverifactu)
+    Private _vf_liquidacionesagentesverifactu As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesagentesverifactu)
 
-    Public ReadOnly Property vf_liquidacionesciasextendidas() As System.Data.Objects.ObjectSet(Of vf_liquidacionesciasextendidas)
+    Public ReadOnly Property vf_liquidacionesciasextendidas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesciasextendidas)
         Get
             If (Me._vf_liquidacionesciasextendidas Is Nothing) Then
                 Me._vf_liquidacionesciasextendidas = MyBase.CreateObjectSet(Of vf_liquidacionesciasextendidas)("vf_liquidacionesciasextendidas")
@@ -507,9 +507,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_liquidacionesciasextendidas
         End Get
     End Property
-    Private _vf_liquidacionesciasextendidas As System.Data.Objects.ObjectSet(Of vf_liquidacionesciasextendidas)
+    Private _vf_liquidacionesciasextendidas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesciasextendidas)
 
-    Public ReadOnly Property vf_liquidacionesrecibosextendidas() As System.Data.Objects.ObjectSet(Of vf_liquidacionesrecibosextendidas)
+    Public ReadOnly Property vf_liquidacionesrecibosextendidas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesrecibosextendidas)
         Get
             If (Me._vf_liquidacionesrecibosextendidas Is Nothing) Then
                 Me._vf_liquidacionesrecibosextendidas = MyBase.CreateObjectSet(Of vf_liquidacionesrecibosextendidas)("vf_liquidacionesrecibosextendidas")
@@ -517,9 +517,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_liquidacionesrecibosextendidas
         End Get
     End Property
-    Private _vf_liquidacionesrecibosextendidas As System.Data.Objects.ObjectSet(Of vf_liquidacionesrecibosextendidas)
+    Private _vf_liquidacionesrecibosextendidas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_liquidacionesrecibosextendidas)
 
-    Public ReadOnly Property vf_polagrextendidas() As System.Data.Objects.ObjectSet(Of vf_polagrextendidas)
+    Public ReadOnly Property vf_polagrextendidas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_polagrextendidas)
         Get
             If (Me._vf_polagrextendidas Is Nothing) Then
                 Me._vf_polagrextendidas = MyBase.CreateObjectSet(Of vf_polagrextendidas)("vf_polagrextendidas")
@@ -527,9 +527,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_polagrextendidas
         End Get
     End Property
-    Private _vf_polagrextendidas As System.Data.Objects.ObjectSet(Of vf_polagrextendidas)
+    Private _vf_polagrextendidas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_polagrextendidas)
 
-    Public ReadOnly Property vf_polizasextendidas() As System.Data.Objects.ObjectSet(Of vf_polizasextendidas)
+    Public ReadOnly Property vf_polizasextendidas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_polizasextendidas)
         Get
             If (Me._vf_polizasextendidas Is Nothing) Then
                 Me._vf_polizasextendidas = MyBase.CreateObjectSet(Of vf_polizasextendidas)("vf_polizasextendidas")
@@ -537,9 +537,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_polizasextendidas
         End Get
     End Property
-    Private _vf_polizasextendidas As System.Data.Objects.ObjectSet(Of vf_polizasextendidas)
+    Private _vf_polizasextendidas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_polizasextendidas)
 
-    Public ReadOnly Property vf_polizasextendidas_obsoleta() As System.Data.Objects.ObjectSet(Of vf_polizasextendidas_obsoleta)
+    Public ReadOnly Property vf_polizasextendidas_obsoleta() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_polizasextendidas_obsoleta)
         Get
             If (Me._vf_polizasextendidas_obsoleta Is Nothing) Then
                 Me._vf_polizasextendidas_obsoleta = MyBase.CreateObjectSet(Of vf_polizasextendidas_obsoleta)("vf_polizasextendidas_obsoleta")
@@ -547,9 +547,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_polizasextendidas_obsoleta
         End Get
     End Property
-    Private _vf_polizasextendidas_obsoleta As System.Data.Objects.ObjectSet(Of vf_polizasextendidas_obsoleta)
+    Private _vf_polizasextendidas_obsoleta As System.Data.Entity.Core.Objects.ObjectSet(Of vf_polizasextendidas_obsoleta)
 
-    Public ReadOnly Property vf_polizassg_estadisticas() As System.Data.Objects.ObjectSet(Of vf_polizassg_estadisticas)
+    Public ReadOnly Property vf_polizassg_estadisticas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_polizassg_estadisticas)
         Get
             If (Me._vf_polizassg_estadisticas Is Nothing) Then
                 Me._vf_polizassg_estadisticas = MyBase.CreateObjectSet(Of vf_polizassg_estadisticas)("vf_polizassg_estadisticas")
@@ -557,9 +557,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_polizassg_estadisticas
         End Get
     End Property
-    Private _vf_polizassg_estadisticas As System.Data.Objects.ObjectSet(Of vf_polizassg_estadisticas)
+    Private _vf_polizassg_estadisticas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_polizassg_estadisticas)
 
-    Public ReadOnly Property vf_recibos_estadisticas() As System.Data.Objects.ObjectSet(Of vf_recibos_estadisticas)
+    Public ReadOnly Property vf_recibos_estadisticas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibos_estadisticas)
         Get
             If (Me._vf_recibos_estadisticas Is Nothing) Then
                 Me._vf_recibos_estadisticas = MyBase.CreateObjectSet(Of vf_recibos_estadisticas)("vf_recibos_estadisticas")
@@ -567,9 +567,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_recibos_estadisticas
         End Get
     End Property
-    Private _vf_recibos_estadisticas As System.Data.Objects.ObjectSet(Of vf_recibos_estadisticas)
+    Private _vf_recibos_estadisticas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibos_estadisticas)
 
-    Public ReadOnly Property vf_recibosextendidos() As System.Data.Objects.ObjectSet(Of vf_recibosextendidos)
+    Public ReadOnly Property vf_recibosextendidos() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos)
         Get
             If (Me._vf_recibosextendidos Is Nothing) Then
                 Me._vf_recibosextendidos = MyBase.CreateObjectSet(Of vf_recibosextendidos)("vf_recibosextendidos")
@@ -577,9 +577,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_recibosextendidos
         End Get
     End Property
-    Private _vf_recibosextendidos As System.Data.Objects.ObjectSet(Of vf_recibosextendidos)
+    Private _vf_recibosextendidos As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos)
 
-    Public ReadOnly Property vf_recibosextendidos_dc() As System.Data.Objects.ObjectSet(Of vf_recibosextendidos_dc)
+    Public ReadOnly Property vf_recibosextendidos_dc() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos_dc)
         Get
             If (Me._vf_recibosextendidos_dc Is Nothing) Then
                 Me._vf_recibosextendidos_dc = MyBase.CreateObjectSet(Of vf_recibosextendidos_dc)("vf_recibosextendidos_dc")
@@ -587,9 +587,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_recibosextendidos_dc
         End Get
     End Property
-    Private _vf_recibosextendidos_dc As System.Data.Objects.ObjectSet(Of vf_recibosextendidos_dc)
+    Private _vf_recibosextendidos_dc As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos_dc)
 
-    Public ReadOnly Property vf_recibosextendidos_la() As System.Data.Objects.ObjectSet(Of vf_recibosextendidos_la)
+    Public ReadOnly Property vf_recibosextendidos_la() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos_la)
         Get
             If (Me._vf_recibosextendidos_la Is Nothing) Then
                 Me._vf_recibosextendidos_la = MyBase.CreateObjectSet(Of vf_recibosextendidos_la)("vf_recibosextendidos_la")
@@ -597,9 +597,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_recibosextendidos_la
         End Get
     End Property
-    Private _vf_recibosextendidos_la As System.Data.Objects.ObjectSet(Of vf_recibosextendidos_la)
+    Private _vf_recibosextendidos_la As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos_la)
 
-    Public ReadOnly Property vf_recibosextendidos_lc() As System.Data.Objects.ObjectSet(Of vf_recibosextendidos_lc)
+    Public ReadOnly Property vf_recibosextendidos_lc() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos_lc)
         Get
             If (Me._vf_recibosextendidos_lc Is Nothing) Then
                 Me._vf_recibosextendidos_lc = MyBase.CreateObjectSet(Of vf_recibosextendidos_lc)("vf_recibosextendidos_lc")
@@ -607,9 +607,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_recibosextendidos_lc
         End Get
     End Property
-    Private _vf_recibosextendidos_lc As System.Data.Objects.ObjectSet(Of vf_recibosextendidos_lc)
+    Private _vf_recibosextendidos_lc As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos_lc)
 
-    Public ReadOnly Property vf_recibosextendidos_ti() As System.Data.Objects.ObjectSet(Of vf_recibosextendidos_ti)
+    Public ReadOnly Property vf_recibosextendidos_ti() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos_ti)
         Get
             If (Me._vf_recibosextendidos_ti Is Nothing) Then
                 Me._vf_recibosextendidos_ti = MyBase.CreateObjectSet(Of vf_recibosextendidos_ti)("vf_recibosextendidos_ti")
@@ -617,9 +617,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_recibosextendidos_ti
         End Get
     End Property
-    Private _vf_recibosextendidos_ti As System.Data.Objects.ObjectSet(Of vf_recibosextendidos_ti)
+    Private _vf_recibosextendidos_ti As System.Data.Entity.Core.Objects.ObjectSet(Of vf_recibosextendidos_ti)
 
-    Public ReadOnly Property vf_siniestros_eiac_extendidos() As System.Data.Objects.ObjectSet(Of vf_siniestros_eiac_extendidos)
+    Public ReadOnly Property vf_siniestros_eiac_extendidos() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_siniestros_eiac_extendidos)
         Get
             If (Me._vf_siniestros_eiac_extendidos Is Nothing) Then
                 Me._vf_siniestros_eiac_extendidos = MyBase.CreateObjectSet(Of vf_siniestros_eiac_extendidos)("vf_siniestros_eiac_extendidos")
@@ -627,9 +627,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_siniestros_eiac_extendidos
         End Get
     End Property
-    Private _vf_siniestros_eiac_extendidos As System.Data.Objects.ObjectSet(Of vf_siniestros_eiac_extendidos)
+    Private _vf_siniestros_eiac_extendidos As System.Data.Entity.Core.Objects.ObjectSet(Of vf_siniestros_eiac_extendidos)
 
-    Public ReadOnly Property vf_siniestros_estadisticas() As System.Data.Objects.ObjectSet(Of vf_siniestros_estadisticas)
+    Public ReadOnly Property vf_siniestros_estadisticas() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_siniestros_estadisticas)
         Get
             If (Me._vf_siniestros_estadisticas Is Nothing) Then
                 Me._vf_siniestros_estadisticas = MyBase.CreateObjectSet(Of vf_siniestros_estadisticas)("vf_siniestros_estadisticas")
@@ -637,9 +637,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_siniestros_estadisticas
         End Get
     End Property
-    Private _vf_siniestros_estadisticas As System.Data.Objects.ObjectSet(Of vf_siniestros_estadisticas)
+    Private _vf_siniestros_estadisticas As System.Data.Entity.Core.Objects.ObjectSet(Of vf_siniestros_estadisticas)
 
-    Public ReadOnly Property vf_siniestrosextendidos() As System.Data.Objects.ObjectSet(Of vf_siniestrosextendidos)
+    Public ReadOnly Property vf_siniestrosextendidos() As System.Data.Entity.Core.Objects.ObjectSet(Of vf_siniestrosextendidos)
         Get
             If (Me._vf_siniestrosextendidos Is Nothing) Then
                 Me._vf_siniestrosextendidos = MyBase.CreateObjectSet(Of vf_siniestrosextendidos)("vf_siniestrosextendidos")
@@ -647,9 +647,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vf_siniestrosextendidos
         End Get
     End Property
-    Private _vf_siniestrosextendidos As System.Data.Objects.ObjectSet(Of vf_siniestrosextendidos)
+    Private _vf_siniestrosextendidos As System.Data.Entity.Core.Objects.ObjectSet(Of vf_siniestrosextendidos)
 
-    Public ReadOnly Property vp_liquidacionesagentesrecibos() As System.Data.Objects.ObjectSet(Of vp_liquidacionesagentesrecibos)
+    Public ReadOnly Property vp_liquidacionesagentesrecibos() As System.Data.Entity.Core.Objects.ObjectSet(Of vp_liquidacionesagentesrecibos)
         Get
             If (Me._vp_liquidacionesagentesrecibos Is Nothing) Then
                 Me._vp_liquidacionesagentesrecibos = MyBase.CreateObjectSet(Of vp_liquidacionesagentesrecibos)("vp_liquidacionesagentesrecibos")
@@ -657,9 +657,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vp_liquidacionesagentesrecibos
         End Get
     End Property
-    Private _vp_liquidacionesagentesrecibos As System.Data.Objects.ObjectSet(Of vp_liquidacionesagentesrecibos)
+    Private _vp_liquidacionesagentesrecibos As System.Data.Entity.Core.Objects.ObjectSet(Of vp_liquidacionesagentesrecibos)
 
-    Public ReadOnly Property vp_liquidacionescompaniasrecibos() As System.Data.Objects.ObjectSet(Of vp_liquidacionescompaniasrecibos)
+    Public ReadOnly Property vp_liquidacionescompaniasrecibos() As System.Data.Entity.Core.Objects.ObjectSet(Of vp_liquidacionescompaniasrecibos)
         Get
             If (Me._vp_liquidacionescompaniasrecibos Is Nothing) Then
                 Me._vp_liquidacionescompaniasrecibos = MyBase.CreateObjectSet(Of vp_liquidacionescompaniasrecibos)("vp_liquidacionescompaniasrecibos")
@@ -667,9 +667,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vp_liquidacionescompaniasrecibos
         End Get
     End Property
-    Private _vp_liquidacionescompaniasrecibos As System.Data.Objects.ObjectSet(Of vp_liquidacionescompaniasrecibos)
+    Private _vp_liquidacionescompaniasrecibos As System.Data.Entity.Core.Objects.ObjectSet(Of vp_liquidacionescompaniasrecibos)
 
-    Public ReadOnly Property vp_liquidacionescompaniasrecibos_devueltos() As System.Data.Objects.ObjectSet(Of vp_liquidacionescompaniasrecibos_devueltos)
+    Public ReadOnly Property vp_liquidacionescompaniasrecibos_devueltos() As System.Data.Entity.Core.Objects.ObjectSet(Of vp_liquidacionescompaniasrecibos_devueltos)
         Get
             If (Me._vp_liquidacionescompaniasrecibos_devueltos Is Nothing) Then
                 Me._vp_liquidacionescompaniasrecibos_devueltos = MyBase.CreateObjectSet(Of vp_liquidacionescompaniasrecibos_devueltos)("vp_liquidacionescompaniasrecibos_devueltos")
@@ -677,9 +677,9 @@ Partial Public Class gestionseltefenEntities
             Return Me._vp_liquidacionescompaniasrecibos_devueltos
         End Get
     End Property
-    Private _vp_liquidacionescompaniasrecibos_devueltos As System.Data.Objects.ObjectSet(Of vp_liquidacionescompaniasrecibos_devueltos)
+    Private _vp_liquidacionescompaniasrecibos_devueltos As System.Data.Entity.Core.Objects.ObjectSet(Of vp_liquidacionescompaniasrecibos_devueltos)
 
-    Public ReadOnly Property vp_recibosextendidos() As System.Data.Objects.ObjectSet(Of vp_recibosextendidos)
+    Public ReadOnly Property vp_recibosextendidos() As System.Data.Entity.Core.Objects.ObjectSet(Of vp_recibosextendidos)
         Get
             If (Me._vp_recibosextendidos Is Nothing) Then
                 Me._vp_recibosextendidos = MyBase.CreateObjectSet(Of vp_recibosextendidos)("vp_recibosextendidos")
@@ -687,7 +687,7 @@ Partial Public Class gestionseltefenEntities
             Return Me._vp_recibosextendidos
         End Get
     End Property
-    Private _vp_recibosextendidos As System.Data.Objects.ObjectSet(Of vp_recibosextendidos)
+    Private _vp_recibosextendidos As System.Data.Entity.Core.Objects.ObjectSet(Of vp_recibosextendidos)
 
 #End Region
 #Region "Métodos AddTo"

@@ -1,5 +1,5 @@
-Imports System.Data.EntityClient
-Imports System.Data.Objects
+Imports System.Data.Entity.Core.EntityClient
+Imports System.Data.Entity.Core.Objects
 Imports System.Windows
 Imports tsl5
 Imports tsl5.AppLocalData

@@ -1,7 +1,7 @@
 Imports System.Xml.Serialization
 Imports System.Runtime.Serialization
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports tsl5.Extensiones
 
 ''' <summary>

@@ -8,11 +8,11 @@ Imports tsl5.Extensiones
 ''' contract serializer write each object once and refer back to it. A graph reached through the
 ''' navigation properties can then lead back to an object already written without looping.
 ''' </summary>
-<Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="polizasagrario")>
+<Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="polizasagrario")>
 <Global.System.Serializable()>
 <Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)>
 Public Class polizasagrario
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
 
 #Region "Primitive Properties"
@@ -151,7 +151,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idPolizaAgrario() As Global.System.Int32
         Get
@@ -166,7 +166,7 @@ Public Class polizasagrario
                 ' record the original value. ReportPropertyChanged must run after the write. Every
                 ' setter in this class keeps that order.
                 Me.ReportPropertyChanging("idPolizaAgrario")
-                Me._idPolizaAgrario = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPolizaAgrario")
+                Me._idPolizaAgrario = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPolizaAgrario")
                 Me.ReportPropertyChanged("idPolizaAgrario")
             End If
         End Set
@@ -176,7 +176,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property referenciaHP() As Global.System.String
         Get
@@ -188,7 +188,7 @@ Public Class polizasagrario
             Me.ReportPropertyChanging("referenciaHP")
             ' The True argument declares the property nullable, so Nothing is stored. With False,
             ' SetValidValue would reject Nothing.
-            Me._referenciaHP = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "referenciaHP")
+            Me._referenciaHP = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "referenciaHP")
             Me.ReportPropertyChanged("referenciaHP")
         End Set
     End Property
@@ -197,7 +197,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property fechaPropuesta() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -205,7 +205,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.DateTime))
             Me.ReportPropertyChanging("fechaPropuesta")
-            Me._fechaPropuesta = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "fechaPropuesta")
+            Me._fechaPropuesta = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "fechaPropuesta")
             Me.ReportPropertyChanged("fechaPropuesta")
         End Set
     End Property
@@ -214,7 +214,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property poliza() As Global.System.String
         Get
@@ -222,7 +222,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("poliza")
-            Me._poliza = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "poliza")
+            Me._poliza = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "poliza")
             Me.ReportPropertyChanged("poliza")
         End Set
     End Property
@@ -231,7 +231,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property fechaPoliza() As Global.System.Nullable(Of Global.System.DateTime)
         Get
@@ -239,7 +239,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.DateTime))
             Me.ReportPropertyChanging("fechaPoliza")
-            Me._fechaPoliza = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "fechaPoliza")
+            Me._fechaPoliza = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "fechaPoliza")
             Me.ReportPropertyChanged("fechaPoliza")
         End Set
     End Property
@@ -248,7 +248,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idPlanLinea() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -256,7 +256,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("idPlanLinea")
-            Me._idPlanLinea = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPlanLinea")
+            Me._idPlanLinea = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPlanLinea")
             Me.ReportPropertyChanged("idPlanLinea")
         End Set
     End Property
@@ -265,7 +265,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idColectivo() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -273,7 +273,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("idColectivo")
-            Me._idColectivo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idColectivo")
+            Me._idColectivo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idColectivo")
             Me.ReportPropertyChanged("idColectivo")
         End Set
     End Property
@@ -282,7 +282,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idAgente() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -290,7 +290,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("idAgente")
-            Me._idAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAgente")
+            Me._idAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAgente")
             Me.ReportPropertyChanged("idAgente")
         End Set
     End Property
@@ -299,7 +299,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idCia() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -307,7 +307,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("idCia")
-            Me._idCia = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCia")
+            Me._idCia = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCia")
             Me.ReportPropertyChanged("idCia")
         End Set
     End Property
@@ -316,7 +316,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idTomador() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -324,7 +324,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("idTomador")
-            Me._idTomador = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idTomador")
+            Me._idTomador = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idTomador")
             Me.ReportPropertyChanged("idTomador")
         End Set
     End Property
@@ -333,7 +333,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idAsegurado() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -341,7 +341,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("idAsegurado")
-            Me._idAsegurado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAsegurado")
+            Me._idAsegurado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAsegurado")
             Me.ReportPropertyChanged("idAsegurado")
         End Set
     End Property
@@ -350,7 +350,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idDomicilioAsegurado() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -358,7 +358,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("idDomicilioAsegurado")
-            Me._idDomicilioAsegurado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idDomicilioAsegurado")
+            Me._idDomicilioAsegurado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idDomicilioAsegurado")
             Me.ReportPropertyChanged("idDomicilioAsegurado")
         End Set
     End Property
@@ -367,7 +367,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property hectareas() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -375,7 +375,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("hectareas")
-            Me._hectareas = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "hectareas")
+            Me._hectareas = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "hectareas")
             Me.ReportPropertyChanged("hectareas")
         End Set
     End Property
@@ -384,7 +384,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property animales() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -392,7 +392,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("animales")
-            Me._animales = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "animales")
+            Me._animales = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "animales")
             Me.ReportPropertyChanged("animales")
         End Set
     End Property
@@ -401,7 +401,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property descuentoBonificacion() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -409,7 +409,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("descuentoBonificacion")
-            Me._descuentoBonificacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "descuentoBonificacion")
+            Me._descuentoBonificacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "descuentoBonificacion")
             Me.ReportPropertyChanged("descuentoBonificacion")
         End Set
     End Property
@@ -418,7 +418,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property directorio() As Global.System.String
         Get
@@ -426,7 +426,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("directorio")
-            Me._directorio = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "directorio")
+            Me._directorio = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "directorio")
             Me.ReportPropertyChanged("directorio")
         End Set
     End Property
@@ -435,7 +435,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property fraccionada() As Global.System.Nullable(Of Global.System.Boolean)
         Get
@@ -443,7 +443,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Boolean))
             Me.ReportPropertyChanging("fraccionada")
-            Me._fraccionada = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "fraccionada")
+            Me._fraccionada = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "fraccionada")
             Me.ReportPropertyChanged("fraccionada")
         End Set
     End Property
@@ -452,7 +452,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property porcentajeAplicado() As Global.System.Nullable(Of Global.System.Single)
         Get
@@ -463,7 +463,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Single))
             Me.ReportPropertyChanging("porcentajeAplicado")
-            Me._porcentajeAplicado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "porcentajeAplicado")
+            Me._porcentajeAplicado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "porcentajeAplicado")
             Me.ReportPropertyChanged("porcentajeAplicado")
         End Set
     End Property
@@ -472,7 +472,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property primaComercial() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -480,7 +480,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("primaComercial")
-            Me._primaComercial = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "primaComercial")
+            Me._primaComercial = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "primaComercial")
             Me.ReportPropertyChanged("primaComercial")
         End Set
     End Property
@@ -489,7 +489,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property bonificacionRecargo() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -497,7 +497,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("bonificacionRecargo")
-            Me._bonificacionRecargo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "bonificacionRecargo")
+            Me._bonificacionRecargo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "bonificacionRecargo")
             Me.ReportPropertyChanged("bonificacionRecargo")
         End Set
     End Property
@@ -506,7 +506,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property primaComercialNeta() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -514,7 +514,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("primaComercialNeta")
-            Me._primaComercialNeta = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "primaComercialNeta")
+            Me._primaComercialNeta = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "primaComercialNeta")
             Me.ReportPropertyChanged("primaComercialNeta")
         End Set
     End Property
@@ -523,7 +523,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property recargoFLCCS() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -531,7 +531,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("recargoFLCCS")
-            Me._recargoFLCCS = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "recargoFLCCS")
+            Me._recargoFLCCS = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "recargoFLCCS")
             Me.ReportPropertyChanged("recargoFLCCS")
         End Set
     End Property
@@ -540,7 +540,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property recargoPrima() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -548,7 +548,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("recargoPrima")
-            Me._recargoPrima = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "recargoPrima")
+            Me._recargoPrima = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "recargoPrima")
             Me.ReportPropertyChanged("recargoPrima")
         End Set
     End Property
@@ -557,7 +557,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property subvencionENESA() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -565,7 +565,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("subvencionENESA")
-            Me._subvencionENESA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "subvencionENESA")
+            Me._subvencionENESA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "subvencionENESA")
             Me.ReportPropertyChanged("subvencionENESA")
         End Set
     End Property
@@ -574,7 +574,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property subvencionCCAA() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -582,7 +582,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("subvencionCCAA")
-            Me._subvencionCCAA = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "subvencionCCAA")
+            Me._subvencionCCAA = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "subvencionCCAA")
             Me.ReportPropertyChanged("subvencionCCAA")
         End Set
     End Property
@@ -591,7 +591,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property aCargoTomador() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -599,7 +599,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("aCargoTomador")
-            Me._aCargoTomador = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "aCargoTomador")
+            Me._aCargoTomador = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "aCargoTomador")
             Me.ReportPropertyChanged("aCargoTomador")
         End Set
     End Property
@@ -608,7 +608,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property segunAgroSeguro() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -616,7 +616,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("segunAgroSeguro")
-            Me._segunAgroSeguro = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "segunAgroSeguro")
+            Me._segunAgroSeguro = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "segunAgroSeguro")
             Me.ReportPropertyChanged("segunAgroSeguro")
         End Set
     End Property
@@ -625,7 +625,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property diferencia() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -633,7 +633,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("diferencia")
-            Me._diferencia = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "diferencia")
+            Me._diferencia = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "diferencia")
             Me.ReportPropertyChanged("diferencia")
         End Set
     End Property
@@ -642,7 +642,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property observaciones() As Global.System.String
         Get
@@ -650,7 +650,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("observaciones")
-            Me._observaciones = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "observaciones")
+            Me._observaciones = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "observaciones")
             Me.ReportPropertyChanged("observaciones")
         End Set
     End Property
@@ -659,7 +659,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property gastoGestionInterna() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -667,7 +667,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("gastoGestionInterna")
-            Me._gastoGestionInterna = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "gastoGestionInterna")
+            Me._gastoGestionInterna = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "gastoGestionInterna")
             Me.ReportPropertyChanged("gastoGestionInterna")
         End Set
     End Property
@@ -676,7 +676,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property comisionesIncentivoAgente() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -684,7 +684,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("comisionesIncentivoAgente")
-            Me._comisionesIncentivoAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesIncentivoAgente")
+            Me._comisionesIncentivoAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesIncentivoAgente")
             Me.ReportPropertyChanged("comisionesIncentivoAgente")
         End Set
     End Property
@@ -693,7 +693,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property comisionesComisionAgente() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -701,7 +701,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("comisionesComisionAgente")
-            Me._comisionesComisionAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesComisionAgente")
+            Me._comisionesComisionAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesComisionAgente")
             Me.ReportPropertyChanged("comisionesComisionAgente")
         End Set
     End Property
@@ -710,7 +710,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property comisionesIncentivoSeltefen() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -718,7 +718,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("comisionesIncentivoSeltefen")
-            Me._comisionesIncentivoSeltefen = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesIncentivoSeltefen")
+            Me._comisionesIncentivoSeltefen = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesIncentivoSeltefen")
             Me.ReportPropertyChanged("comisionesIncentivoSeltefen")
         End Set
     End Property
@@ -727,7 +727,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property comisionesComisionSeltefen() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -735,7 +735,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("comisionesComisionSeltefen")
-            Me._comisionesComisionSeltefen = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesComisionSeltefen")
+            Me._comisionesComisionSeltefen = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesComisionSeltefen")
             Me.ReportPropertyChanged("comisionesComisionSeltefen")
         End Set
     End Property
@@ -744,7 +744,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property comisionesNIFNuevo() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -752,7 +752,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("comisionesNIFNuevo")
-            Me._comisionesNIFNuevo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesNIFNuevo")
+            Me._comisionesNIFNuevo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesNIFNuevo")
             Me.ReportPropertyChanged("comisionesNIFNuevo")
         End Set
     End Property
@@ -761,7 +761,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property comisionesTomadorPropio() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -769,7 +769,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("comisionesTomadorPropio")
-            Me._comisionesTomadorPropio = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesTomadorPropio")
+            Me._comisionesTomadorPropio = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionesTomadorPropio")
             Me.ReportPropertyChanged("comisionesTomadorPropio")
         End Set
     End Property
@@ -778,7 +778,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property totalComisiones() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -786,7 +786,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("totalComisiones")
-            Me._totalComisiones = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "totalComisiones")
+            Me._totalComisiones = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "totalComisiones")
             Me.ReportPropertyChanged("totalComisiones")
         End Set
     End Property
@@ -795,7 +795,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property previstasIncentivoAgente() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -803,7 +803,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("previstasIncentivoAgente")
-            Me._previstasIncentivoAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasIncentivoAgente")
+            Me._previstasIncentivoAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasIncentivoAgente")
             Me.ReportPropertyChanged("previstasIncentivoAgente")
         End Set
     End Property
@@ -812,7 +812,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property previstasComisionAgente() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -820,7 +820,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("previstasComisionAgente")
-            Me._previstasComisionAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasComisionAgente")
+            Me._previstasComisionAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasComisionAgente")
             Me.ReportPropertyChanged("previstasComisionAgente")
         End Set
     End Property
@@ -829,7 +829,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property previstasIncentivoSeltefen() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -837,7 +837,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("previstasIncentivoSeltefen")
-            Me._previstasIncentivoSeltefen = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasIncentivoSeltefen")
+            Me._previstasIncentivoSeltefen = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasIncentivoSeltefen")
             Me.ReportPropertyChanged("previstasIncentivoSeltefen")
         End Set
     End Property
@@ -846,7 +846,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property previstasComisionSeltefen() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -854,7 +854,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("previstasComisionSeltefen")
-            Me._previstasComisionSeltefen = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasComisionSeltefen")
+            Me._previstasComisionSeltefen = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasComisionSeltefen")
             Me.ReportPropertyChanged("previstasComisionSeltefen")
         End Set
     End Property
@@ -863,7 +863,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property previstasNIFNuevo() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -871,7 +871,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("previstasNIFNuevo")
-            Me._previstasNIFNuevo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasNIFNuevo")
+            Me._previstasNIFNuevo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasNIFNuevo")
             Me.ReportPropertyChanged("previstasNIFNuevo")
         End Set
     End Property
@@ -880,7 +880,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property previstasTomadorPropio() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -888,7 +888,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("previstasTomadorPropio")
-            Me._previstasTomadorPropio = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasTomadorPropio")
+            Me._previstasTomadorPropio = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "previstasTomadorPropio")
             Me.ReportPropertyChanged("previstasTomadorPropio")
         End Set
     End Property
@@ -897,7 +897,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property totalPrevistas() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -905,7 +905,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("totalPrevistas")
-            Me._totalPrevistas = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "totalPrevistas")
+            Me._totalPrevistas = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "totalPrevistas")
             Me.ReportPropertyChanged("totalPrevistas")
         End Set
     End Property
@@ -914,7 +914,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idSubagente() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -922,7 +922,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("idSubagente")
-            Me._idSubagente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idSubagente")
+            Me._idSubagente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idSubagente")
             Me.ReportPropertyChanged("idSubagente")
         End Set
     End Property
@@ -931,7 +931,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property emailAsegurado() As Global.System.String
         Get
@@ -939,7 +939,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("emailAsegurado")
-            Me._emailAsegurado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "emailAsegurado")
+            Me._emailAsegurado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "emailAsegurado")
             Me.ReportPropertyChanged("emailAsegurado")
         End Set
     End Property
@@ -948,7 +948,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property telefono1Asegurado() As Global.System.String
         Get
@@ -956,7 +956,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("telefono1Asegurado")
-            Me._telefono1Asegurado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "telefono1Asegurado")
+            Me._telefono1Asegurado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "telefono1Asegurado")
             Me.ReportPropertyChanged("telefono1Asegurado")
         End Set
     End Property
@@ -965,7 +965,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property telefono2Asegurado() As Global.System.String
         Get
@@ -973,7 +973,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("telefono2Asegurado")
-            Me._telefono2Asegurado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "telefono2Asegurado")
+            Me._telefono2Asegurado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "telefono2Asegurado")
             Me.ReportPropertyChanged("telefono2Asegurado")
         End Set
     End Property
@@ -982,7 +982,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property anoContable() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -990,7 +990,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("anoContable")
-            Me._anoContable = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "anoContable")
+            Me._anoContable = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "anoContable")
             Me.ReportPropertyChanged("anoContable")
         End Set
     End Property
@@ -999,7 +999,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property trimestreContable() As Global.System.Nullable(Of Global.System.Int32)
         Get
@@ -1007,7 +1007,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Int32))
             Me.ReportPropertyChanging("trimestreContable")
-            Me._trimestreContable = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "trimestreContable")
+            Me._trimestreContable = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "trimestreContable")
             Me.ReportPropertyChanged("trimestreContable")
         End Set
     End Property
@@ -1016,7 +1016,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property agenciaCompania() As Global.System.String
         Get
@@ -1024,7 +1024,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("agenciaCompania")
-            Me._agenciaCompania = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "agenciaCompania")
+            Me._agenciaCompania = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "agenciaCompania")
             Me.ReportPropertyChanged("agenciaCompania")
         End Set
     End Property
@@ -1033,7 +1033,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property valorProduccion() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -1041,7 +1041,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("valorProduccion")
-            Me._valorProduccion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "valorProduccion")
+            Me._valorProduccion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "valorProduccion")
             Me.ReportPropertyChanged("valorProduccion")
         End Set
     End Property
@@ -1050,7 +1050,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property superficie() As Global.System.Nullable(Of Global.System.Double)
         Get
@@ -1058,7 +1058,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.Nullable(Of Global.System.Double))
             Me.ReportPropertyChanging("superficie")
-            Me._superficie = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "superficie")
+            Me._superficie = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "superficie")
             Me.ReportPropertyChanged("superficie")
         End Set
     End Property
@@ -1067,7 +1067,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IBAN() As Global.System.String
         Get
@@ -1075,7 +1075,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("IBAN")
-            Me._IBAN = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "IBAN")
+            Me._IBAN = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "IBAN")
             Me.ReportPropertyChanged("IBAN")
         End Set
     End Property
@@ -1084,7 +1084,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IBAN2() As Global.System.String
         Get
@@ -1092,7 +1092,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("IBAN2")
-            Me._IBAN2 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "IBAN2")
+            Me._IBAN2 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "IBAN2")
             Me.ReportPropertyChanged("IBAN2")
         End Set
     End Property
@@ -1101,7 +1101,7 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property IBAN3() As Global.System.String
         Get
@@ -1109,7 +1109,7 @@ Public Class polizasagrario
         End Get
         Set(value As Global.System.String)
             Me.ReportPropertyChanging("IBAN3")
-            Me._IBAN3 = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "IBAN3")
+            Me._IBAN3 = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "IBAN3")
             Me.ReportPropertyChanged("IBAN3")
         End Set
     End Property
@@ -1123,20 +1123,20 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "actassiniestrosagrario_polizasagrario", "actassiniestrosagrario")>
-    Public Property actassiniestrosagrario() As Global.System.Data.Objects.DataClasses.EntityCollection(Of actassiniestrosagrario)
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "actassiniestrosagrario_polizasagrario", "actassiniestrosagrario")>
+    Public Property actassiniestrosagrario() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of actassiniestrosagrario)
         Get
             ' Association and role names are strings resolved against the model at run time, so a
             ' mismatch shows only when the property is first used. XmlIgnore and SoapIgnore keep
             ' the collection out of XML and SOAP output, while DataMember keeps it in data
             ' contract serialization.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of actassiniestrosagrario)("gestionseltefenModel.actassiniestrosagrario_polizasagrario", "actassiniestrosagrario")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of actassiniestrosagrario)("gestionseltefenModel.actassiniestrosagrario_polizasagrario", "actassiniestrosagrario")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of actassiniestrosagrario))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of actassiniestrosagrario))
             ' Assigning Nothing leaves the collection as it is. Only a non-null collection is
             ' passed to InitializeRelatedCollection.
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of actassiniestrosagrario)("gestionseltefenModel.actassiniestrosagrario_polizasagrario", "actassiniestrosagrario", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of actassiniestrosagrario)("gestionseltefenModel.actassiniestrosagrario_polizasagrario", "actassiniestrosagrario", value)
             End If
         End Set
     End Property
@@ -1144,16 +1144,16 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_Agente", "agentes")>
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_Agente", "agentes")>
     Public Property agentes() As agentes
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of agentes)("gestionseltefenModel.polizasagrario_Agente", "agentes").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of agentes)("gestionseltefenModel.polizasagrario_Agente", "agentes").Value
         End Get
         Set(value As agentes)
             ' Setting Value replaces the related agent, and assigning Nothing removes the
             ' relationship. idSubAgente_Especial reads agentes.Codigo but filters on the scalar
             ' idAgente, so it relies on both naming the same agent.
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of agentes)("gestionseltefenModel.polizasagrario_Agente", "agentes").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of agentes)("gestionseltefenModel.polizasagrario_Agente", "agentes").Value = value
         End Set
     End Property
 
@@ -1161,16 +1161,16 @@ Public Class polizasagrario
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(False), Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property agentesReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of agentes)
+    Public Property agentesReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of agentes)
         Get
             ' The Reference properties expose the EntityReference itself, for Load and IsLoaded.
             ' Browsable(False) hides them from designers and property grids.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of agentes)("gestionseltefenModel.polizasagrario_Agente", "agentes")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of agentes)("gestionseltefenModel.polizasagrario_Agente", "agentes")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of agentes))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of agentes))
             ' Nothing is ignored, so the existing reference stays in place.
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of agentes)("gestionseltefenModel.polizasagrario_Agente", "agentes", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of agentes)("gestionseltefenModel.polizasagrario_Agente", "agentes", value)
             End If
         End Set
     End Property
@@ -1178,13 +1178,13 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_colectivos", "colectivos")>
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_colectivos", "colectivos")>
     Public Property colectivos() As colectivos
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of colectivos)("gestionseltefenModel.polizasagrario_colectivos", "colectivos").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of colectivos)("gestionseltefenModel.polizasagrario_colectivos", "colectivos").Value
         End Get
         Set(value As colectivos)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of colectivos)("gestionseltefenModel.polizasagrario_colectivos", "colectivos").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of colectivos)("gestionseltefenModel.polizasagrario_colectivos", "colectivos").Value = value
         End Set
     End Property
 
@@ -1192,13 +1192,13 @@ Public Class polizasagrario
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(False), Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property colectivosReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of colectivos)
+    Public Property colectivosReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of colectivos)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of colectivos)("gestionseltefenModel.polizasagrario_colectivos", "colectivos")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of colectivos)("gestionseltefenModel.polizasagrario_colectivos", "colectivos")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of colectivos))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of colectivos))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of colectivos)("gestionseltefenModel.polizasagrario_colectivos", "colectivos", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of colectivos)("gestionseltefenModel.polizasagrario_colectivos", "colectivos", value)
             End If
         End Set
     End Property
@@ -1206,13 +1206,13 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_cia", "companias")>
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_cia", "companias")>
     Public Property companias() As companias
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of companias)("gestionseltefenModel.polizasagrario_cia", "companias").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of companias)("gestionseltefenModel.polizasagrario_cia", "companias").Value
         End Get
         Set(value As companias)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of companias)("gestionseltefenModel.polizasagrario_cia", "companias").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of companias)("gestionseltefenModel.polizasagrario_cia", "companias").Value = value
         End Set
     End Property
 
@@ -1220,13 +1220,13 @@ Public Class polizasagrario
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(False), Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property companiasReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of companias)
+    Public Property companiasReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of companias)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of companias)("gestionseltefenModel.polizasagrario_cia", "companias")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of companias)("gestionseltefenModel.polizasagrario_cia", "companias")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of companias))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of companias))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of companias)("gestionseltefenModel.polizasagrario_cia", "companias", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of companias)("gestionseltefenModel.polizasagrario_cia", "companias", value)
             End If
         End Set
     End Property
@@ -1234,13 +1234,13 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_direcciones_01_Asegurado", "direcciones")>
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_direcciones_01_Asegurado", "direcciones")>
     Public Property direcciones() As direcciones
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of direcciones)("gestionseltefenModel.polizasagrario_direcciones_01_Asegurado", "direcciones").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of direcciones)("gestionseltefenModel.polizasagrario_direcciones_01_Asegurado", "direcciones").Value
         End Get
         Set(value As direcciones)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of direcciones)("gestionseltefenModel.polizasagrario_direcciones_01_Asegurado", "direcciones").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of direcciones)("gestionseltefenModel.polizasagrario_direcciones_01_Asegurado", "direcciones").Value = value
         End Set
     End Property
 
@@ -1248,13 +1248,13 @@ Public Class polizasagrario
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(False), Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property direccionesReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of direcciones)
+    Public Property direccionesReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of direcciones)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of direcciones)("gestionseltefenModel.polizasagrario_direcciones_01_Asegurado", "direcciones")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of direcciones)("gestionseltefenModel.polizasagrario_direcciones_01_Asegurado", "direcciones")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of direcciones))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of direcciones))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of direcciones)("gestionseltefenModel.polizasagrario_direcciones_01_Asegurado", "direcciones", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of direcciones)("gestionseltefenModel.polizasagrario_direcciones_01_Asegurado", "direcciones", value)
             End If
         End Set
     End Property
@@ -1262,16 +1262,16 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "documentospolizasagrario1", "documentospolizasagrario")>
-    Public Property documentospolizasagrario() As Global.System.Data.Objects.DataClasses.EntityCollection(Of documentospolizasagrario)
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "documentospolizasagrario1", "documentospolizasagrario")>
+    Public Property documentospolizasagrario() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of documentospolizasagrario)
         Get
             ' The association here is documentospolizasagrario1, not named after the property. It
             ' has to match the model exactly.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of documentospolizasagrario)("gestionseltefenModel.documentospolizasagrario1", "documentospolizasagrario")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of documentospolizasagrario)("gestionseltefenModel.documentospolizasagrario1", "documentospolizasagrario")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of documentospolizasagrario))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of documentospolizasagrario))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of documentospolizasagrario)("gestionseltefenModel.documentospolizasagrario1", "documentospolizasagrario", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of documentospolizasagrario)("gestionseltefenModel.documentospolizasagrario1", "documentospolizasagrario", value)
             End If
         End Set
     End Property
@@ -1279,13 +1279,13 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_entidades_01_Tomador", "entidades")>
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_entidades_01_Tomador", "entidades")>
     Public Property entidades() As entidades
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_01_Tomador", "entidades").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_01_Tomador", "entidades").Value
         End Get
         Set(value As entidades)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_01_Tomador", "entidades").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_01_Tomador", "entidades").Value = value
         End Set
     End Property
 
@@ -1293,13 +1293,13 @@ Public Class polizasagrario
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(False), Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property entidadesReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of entidades)
+    Public Property entidadesReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of entidades)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_01_Tomador", "entidades")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_01_Tomador", "entidades")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of entidades))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of entidades))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_01_Tomador", "entidades", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_01_Tomador", "entidades", value)
             End If
         End Set
     End Property
@@ -1307,14 +1307,14 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_entidades_02_asegurado", "entidades")>
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_entidades_02_asegurado", "entidades")>
     Public Property entidades1() As entidades
         Get
             ' entidades1 is the insured party, read by Asegurado and by ProvinciaAsegurado.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_02_asegurado", "entidades").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_02_asegurado", "entidades").Value
         End Get
         Set(value As entidades)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_02_asegurado", "entidades").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_02_asegurado", "entidades").Value = value
         End Set
     End Property
 
@@ -1322,13 +1322,13 @@ Public Class polizasagrario
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(False), Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property entidades1Reference() As Global.System.Data.Objects.DataClasses.EntityReference(Of entidades)
+    Public Property entidades1Reference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of entidades)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_02_asegurado", "entidades")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_02_asegurado", "entidades")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of entidades))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of entidades))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_02_asegurado", "entidades", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of entidades)("gestionseltefenModel.polizasagrario_entidades_02_asegurado", "entidades", value)
             End If
         End Set
     End Property
@@ -1336,14 +1336,14 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "gestionespolizasagrario_polizasagrario", "gestionespolizasagrario")>
-    Public Property gestionespolizasagrario() As Global.System.Data.Objects.DataClasses.EntityCollection(Of gestionespolizasagrario)
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "gestionespolizasagrario_polizasagrario", "gestionespolizasagrario")>
+    Public Property gestionespolizasagrario() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of gestionespolizasagrario)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of gestionespolizasagrario)("gestionseltefenModel.gestionespolizasagrario_polizasagrario", "gestionespolizasagrario")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of gestionespolizasagrario)("gestionseltefenModel.gestionespolizasagrario_polizasagrario", "gestionespolizasagrario")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of gestionespolizasagrario))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of gestionespolizasagrario))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of gestionespolizasagrario)("gestionseltefenModel.gestionespolizasagrario_polizasagrario", "gestionespolizasagrario", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of gestionespolizasagrario)("gestionseltefenModel.gestionespolizasagrario_polizasagrario", "gestionespolizasagrario", value)
             End If
         End Set
     End Property
@@ -1351,16 +1351,16 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "historicomisiones_polizasagrario", "historicocomisiones")>
-    Public Property historicocomisiones() As Global.System.Data.Objects.DataClasses.EntityCollection(Of historicocomisiones)
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "historicomisiones_polizasagrario", "historicocomisiones")>
+    Public Property historicocomisiones() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of historicocomisiones)
         Get
             ' The association name is spelled historicomisiones_polizasagrario, not after the
             ' property. It has to stay exactly as the model declares it.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of historicocomisiones)("gestionseltefenModel.historicomisiones_polizasagrario", "historicocomisiones")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of historicocomisiones)("gestionseltefenModel.historicomisiones_polizasagrario", "historicocomisiones")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of historicocomisiones))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of historicocomisiones))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of historicocomisiones)("gestionseltefenModel.historicomisiones_polizasagrario", "historicocomisiones", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of historicocomisiones)("gestionseltefenModel.historicomisiones_polizasagrario", "historicocomisiones", value)
             End If
         End Set
     End Property
@@ -1368,14 +1368,14 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "modificacionespolizasagrario_polizasagrario", "modificacionespolizasagrario")>
-    Public Property modificacionespolizasagrario() As Global.System.Data.Objects.DataClasses.EntityCollection(Of modificacionespolizasagrario)
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "modificacionespolizasagrario_polizasagrario", "modificacionespolizasagrario")>
+    Public Property modificacionespolizasagrario() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of modificacionespolizasagrario)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of modificacionespolizasagrario)("gestionseltefenModel.modificacionespolizasagrario_polizasagrario", "modificacionespolizasagrario")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of modificacionespolizasagrario)("gestionseltefenModel.modificacionespolizasagrario_polizasagrario", "modificacionespolizasagrario")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of modificacionespolizasagrario))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of modificacionespolizasagrario))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of modificacionespolizasagrario)("gestionseltefenModel.modificacionespolizasagrario_polizasagrario", "modificacionespolizasagrario", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of modificacionespolizasagrario)("gestionseltefenModel.modificacionespolizasagrario_polizasagrario", "modificacionespolizasagrario", value)
             End If
         End Set
     End Property
@@ -1383,13 +1383,13 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_planeslineas", "planeslineas")>
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_planeslineas", "planeslineas")>
     Public Property planeslineas() As planeslineas
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of planeslineas)("gestionseltefenModel.polizasagrario_planeslineas", "planeslineas").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of planeslineas)("gestionseltefenModel.polizasagrario_planeslineas", "planeslineas").Value
         End Get
         Set(value As planeslineas)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of planeslineas)("gestionseltefenModel.polizasagrario_planeslineas", "planeslineas").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of planeslineas)("gestionseltefenModel.polizasagrario_planeslineas", "planeslineas").Value = value
         End Set
     End Property
 
@@ -1397,13 +1397,13 @@ Public Class polizasagrario
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(False), Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property planeslineasReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of planeslineas)
+    Public Property planeslineasReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of planeslineas)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of planeslineas)("gestionseltefenModel.polizasagrario_planeslineas", "planeslineas")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of planeslineas)("gestionseltefenModel.polizasagrario_planeslineas", "planeslineas")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of planeslineas))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of planeslineas))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of planeslineas)("gestionseltefenModel.polizasagrario_planeslineas", "planeslineas", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of planeslineas)("gestionseltefenModel.polizasagrario_planeslineas", "planeslineas", value)
             End If
         End Set
     End Property
@@ -1411,15 +1411,15 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_subagente", "subagentes")>
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "polizasagrario_subagente", "subagentes")>
     Public Property subagentes() As subagentes
         Get
             ' idSubAgente_Especial reads Codigo through this reference. The getter returns Nothing
             ' when the reference holds no entity.
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of subagentes)("gestionseltefenModel.polizasagrario_subagente", "subagentes").Value
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of subagentes)("gestionseltefenModel.polizasagrario_subagente", "subagentes").Value
         End Get
         Set(value As subagentes)
-            CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of subagentes)("gestionseltefenModel.polizasagrario_subagente", "subagentes").Value = value
+            CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of subagentes)("gestionseltefenModel.polizasagrario_subagente", "subagentes").Value = value
         End Set
     End Property
 
@@ -1427,13 +1427,13 @@ Public Class polizasagrario
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
     <Global.System.ComponentModel.BrowsableAttribute(False), Global.System.Runtime.Serialization.DataMemberAttribute()>
-    Public Property subagentesReference() As Global.System.Data.Objects.DataClasses.EntityReference(Of subagentes)
+    Public Property subagentesReference() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of subagentes)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of subagentes)("gestionseltefenModel.polizasagrario_subagente", "subagentes")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of subagentes)("gestionseltefenModel.polizasagrario_subagente", "subagentes")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityReference(Of subagentes))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of subagentes))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of subagentes)("gestionseltefenModel.polizasagrario_subagente", "subagentes", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of subagentes)("gestionseltefenModel.polizasagrario_subagente", "subagentes", value)
             End If
         End Set
     End Property
@@ -1441,14 +1441,14 @@ Public Class polizasagrario
     ''' <summary>
     ''' No hay documentación disponible en el metamodelo.
     ''' </summary>
-    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "regularizacion_polizasagrario", "regularizacion")>
-    Public Property regularizacion() As Global.System.Data.Objects.DataClasses.EntityCollection(Of regularizacion)
+    <Global.System.Xml.Serialization.XmlIgnoreAttribute(), Global.System.Xml.Serialization.SoapIgnoreAttribute(), Global.System.Runtime.Serialization.DataMemberAttribute(), Global.System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "regularizacion_polizasagrario", "regularizacion")>
+    Public Property regularizacion() As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of regularizacion)
         Get
-            Return CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of regularizacion)("gestionseltefenModel.regularizacion_polizasagrario", "regularizacion")
+            Return CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of regularizacion)("gestionseltefenModel.regularizacion_polizasagrario", "regularizacion")
         End Get
-        Set(value As Global.System.Data.Objects.DataClasses.EntityCollection(Of regularizacion))
+        Set(value As Global.System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of regularizacion))
             If (Not value Is Nothing) Then
-                CType(Me, Global.System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of regularizacion)("gestionseltefenModel.regularizacion_polizasagrario", "regularizacion", value)
+                CType(Me, Global.System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of regularizacion)("gestionseltefenModel.regularizacion_polizasagrario", "regularizacion", value)
             End If
         End Set
     End Property

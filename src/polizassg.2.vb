@@ -1,7 +1,7 @@
 Imports tsl5.Extensiones
 
 Partial Public Class polizassg
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 
     ''' <summary>
     ''' Quote calculator kinds use 1 to 17 and import file kinds start at 100, so the two groups

@@ -2,16 +2,16 @@ Option Strict Off
 Option Explicit On
 
 Imports System
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml
 Imports System.Xml.Serialization
 
 <System.Serializable(),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="productos"),  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="productos"),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)>  _
 Partial Public Class productos
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     #Region "Factory Method"
     
@@ -41,7 +41,7 @@ Partial Public Class productos
     ''' <summary>
     ''' This is the entity key. Two product objects in the same context cannot share this value.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idProducto() As Integer
         Get
@@ -64,7 +64,7 @@ Partial Public Class productos
     ''' The database column is non-nullable, and the setter enforces it on assignment rather than at
     ''' save time.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Descripcion() As String
         Get
@@ -85,7 +85,7 @@ Partial Public Class productos
     ''' <summary>
     ''' Nothing means no withdrawal date is recorded.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FechaBaja() As System.Nullable(Of Date)
         Get
@@ -99,7 +99,7 @@ Partial Public Class productos
     End Property
     Private _FechaBaja As System.Nullable(Of Date)
     
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property PrecioVenta() As Double
         Get
@@ -113,7 +113,7 @@ Partial Public Class productos
     End Property
     Private _PrecioVenta As Double
     
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property PrecioCosto() As Double
         Get
@@ -130,7 +130,7 @@ Partial Public Class productos
     ''' <summary>
     ''' Nothing is allowed, so a product can exist without a recorded creator.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idUsuarioCreador() As System.Nullable(Of Integer)
         Get
@@ -144,7 +144,7 @@ Partial Public Class productos
     End Property
     Private _idUsuarioCreador As System.Nullable(Of Integer)
     
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property idUsuarioModificador() As System.Nullable(Of Integer)
         Get
@@ -158,7 +158,7 @@ Partial Public Class productos
     End Property
     Private _idUsuarioModificador As System.Nullable(Of Integer)
     
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Observaciones() As String
         Get
@@ -177,7 +177,7 @@ Partial Public Class productos
     ''' There are three states: Nothing is distinct from False, so callers must decide how to treat
     ''' an unset value.
     ''' </summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property FacturarComoVentaPorDefecto() As System.Nullable(Of Boolean)
         Get
@@ -191,7 +191,7 @@ Partial Public Class productos
     End Property
     Private _FacturarComoVentaPorDefecto As System.Nullable(Of Boolean)
     
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Codigo() As String
         Get
@@ -206,7 +206,7 @@ Partial Public Class productos
     End Property
     Private _Codigo As String
     
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
     Public Property Tipo() As Integer
         Get
@@ -232,18 +232,18 @@ Partial Public Class productos
     <System.Xml.Serialization.XmlIgnoreAttribute(),  _
      System.Xml.Serialization.SoapIgnoreAttribute(),  _
      System.Runtime.Serialization.DataMemberAttribute(),  _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "detallesfacturas_productos", "detallesfacturas")>  _
-    Public Property detallesfacturas() As System.Data.Objects.DataClasses.EntityCollection(Of detallesfacturas)
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "detallesfacturas_productos", "detallesfacturas")>  _
+    Public Property detallesfacturas() As System.Data.Entity.Core.Objects.DataClasses.EntityCollection(Of detallesfacturas)
         Get
             ' The association name is namespace-qualified here, while the attribute above uses
             ' namespace and name separately; both must stay in step with the model.
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of detallesfacturas)("gestionseltefenModel.detallesfacturas_productos", "detallesfacturas")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedCollection(Of detallesfacturas)("gestionseltefenModel.detallesfacturas_productos", "detallesfacturas")
         End Get
         Set
             ' Assigning Nothing is ignored and leaves the current collection in place. To detach
             ' invoice lines, remove them from the collection.
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of detallesfacturas)("gestionseltefenModel.detallesfacturas_productos", "detallesfacturas", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedCollection(Of detallesfacturas)("gestionseltefenModel.detallesfacturas_productos", "detallesfacturas", value)
             End If
         End Set
     End Property
@@ -256,15 +256,15 @@ Partial Public Class productos
     <System.Xml.Serialization.XmlIgnoreAttribute(),  _
      System.Xml.Serialization.SoapIgnoreAttribute(),  _
      System.Runtime.Serialization.DataMemberAttribute(),  _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "productos_01_usuarios", "usuarios")>  _
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "productos_01_usuarios", "usuarios")>  _
     Public Property usuarios() As usuarios
         Get
             ' This returns the Value of the reference, which is Nothing when no user is related or
             ' none has been loaded into the context.
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_01_usuarios", "usuarios").Value
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_01_usuarios", "usuarios").Value
         End Get
         Set
-            CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_01_usuarios", "usuarios").Value = value
+            CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_01_usuarios", "usuarios").Value = value
         End Set
     End Property
     
@@ -274,15 +274,15 @@ Partial Public Class productos
     ''' </summary>
     <System.ComponentModel.BrowsableAttribute(false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property usuariosReference() As System.Data.Objects.DataClasses.EntityReference(Of usuarios)
+    Public Property usuariosReference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of usuarios)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_01_usuarios", "usuarios")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_01_usuarios", "usuarios")
         End Get
         Set
             ' Assigning Nothing is ignored. To clear the related user, set usuarios to Nothing
             ' instead.
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestionseltefenModel.productos_01_usuarios", "usuarios", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestionseltefenModel.productos_01_usuarios", "usuarios", value)
             End If
         End Set
     End Property
@@ -294,27 +294,27 @@ Partial Public Class productos
     <System.Xml.Serialization.XmlIgnoreAttribute(),  _
      System.Xml.Serialization.SoapIgnoreAttribute(),  _
      System.Runtime.Serialization.DataMemberAttribute(),  _
-     System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "productos_02_usuarios", "usuarios")>  _
+     System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("gestionseltefenModel", "productos_02_usuarios", "usuarios")>  _
     Public Property usuarios1() As usuarios
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_02_usuarios", "usuarios").Value
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_02_usuarios", "usuarios").Value
         End Get
         Set
-            CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_02_usuarios", "usuarios").Value = value
+            CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_02_usuarios", "usuarios").Value = value
         End Set
     End Property
     
     <System.ComponentModel.BrowsableAttribute(false),  _
      System.Runtime.Serialization.DataMemberAttribute()>  _
-    Public Property usuarios1Reference() As System.Data.Objects.DataClasses.EntityReference(Of usuarios)
+    Public Property usuarios1Reference() As System.Data.Entity.Core.Objects.DataClasses.EntityReference(Of usuarios)
         Get
-            Return CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_02_usuarios", "usuarios")
+            Return CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.GetRelatedReference(Of usuarios)("gestionseltefenModel.productos_02_usuarios", "usuarios")
         End Get
         Set
             ' Assigning Nothing is ignored. To clear the related user, set usuarios1 to Nothing
             ' instead.
             If (Not (value) Is Nothing) Then
-                CType(Me,System.Data.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestionseltefenModel.productos_02_usuarios", "usuarios", value)
+                CType(Me,System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships).RelationshipManager.InitializeRelatedReference(Of usuarios)("gestionseltefenModel.productos_02_usuarios", "usuarios", value)
             End If
         End Set
     End Property

@@ -4,8 +4,8 @@ Option Explicit On
 Imports System
 Imports System.Collections.Generic
 Imports System.ComponentModel
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Xml.Serialization
 Imports tsl5.Extensiones
 

@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 Imports tsl5
@@ -580,14 +580,14 @@ Public Class siniestros
         _EmailTallerTmpEsNulo = True
     End Sub
     Friend Shared Sub GuardandoCambios(bd As gestionseltefenEntities)
-        Dim vecms = bd.ObjectStateManager.GetObjectStateEntries(System.Data.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "gestionessiniestros")
+        Dim vecms = bd.ObjectStateManager.GetObjectStateEntries(System.Data.Entity.EntityState.Added).Where(Function(x) x.EntitySet.Name.ToLower = "gestionessiniestros")
         AsignaidUsuarioCreadorGestionesSiniestros(bd, vecms)
-        vecms = bd.ObjectStateManager.GetObjectStateEntries(System.Data.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "gestionessiniestros")
+        vecms = bd.ObjectStateManager.GetObjectStateEntries(System.Data.Entity.EntityState.Modified).Where(Function(x) x.EntitySet.Name.ToLower = "gestionessiniestros")
         AsignaidUsuarioModificadorGestionesSiniestros(bd, vecms)
 
     End Sub
 
-    Private Shared Sub AsignaidUsuarioCreadorGestionesSiniestros(bd As gestionseltefenEntities, ms As IEnumerable(Of System.Data.Objects.ObjectStateEntry))
+    Private Shared Sub AsignaidUsuarioCreadorGestionesSiniestros(bd As gestionseltefenEntities, ms As IEnumerable(Of System.Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 And Utilidades.dsc.idUsuario > 0 Then
                 Dim vAhora = bbdd.AhoraMysql(bd)
@@ -602,7 +602,7 @@ Public Class siniestros
             Throw
         End Try
     End Sub
-    Private Shared Sub AsignaidUsuarioModificadorGestionesSiniestros(bd As gestionseltefenEntities, ms As IEnumerable(Of System.Data.Objects.ObjectStateEntry))
+    Private Shared Sub AsignaidUsuarioModificadorGestionesSiniestros(bd As gestionseltefenEntities, ms As IEnumerable(Of System.Data.Entity.Core.Objects.ObjectStateEntry))
         Try
             If ms.Count > 0 And Utilidades.dsc.idUsuario > 0 Then
                 Dim vAhora = bbdd.AhoraMysql(bd)

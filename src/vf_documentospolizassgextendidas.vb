@@ -11,10 +11,10 @@ Imports ProcesosEIAC_V5.documentos
 ''' reference is written once and then referred to, not duplicated.
 ''' </summary>
 <Serializable(), _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="vf_documentospolizassgextendidas"), _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="vf_documentospolizassgextendidas"), _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true)> _
 Public Class vf_documentospolizassgextendidas
-    Inherits System.Data.Objects.DataClasses.EntityObject
+    Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
     
     ''' <summary>
     ''' A plain auto-property with neither EdmScalarProperty nor DataMember. Entity Framework
@@ -110,7 +110,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property NumeroPoliza() As String
         Get
@@ -123,7 +123,7 @@ Public Class vf_documentospolizassgextendidas
             Me.ReportPropertyChanging("NumeroPoliza")
             ' The True argument declares the string nullable, so Nothing is accepted. With False,
             ' SetValidValue would throw on Nothing.
-            Me._NumeroPoliza = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "NumeroPoliza")
+            Me._NumeroPoliza = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "NumeroPoliza")
             Me.ReportPropertyChanged("NumeroPoliza")
         End Set
     End Property
@@ -132,7 +132,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property NumeroSuplemento() As Integer
         Get
@@ -147,7 +147,7 @@ Public Class vf_documentospolizassgextendidas
                 Me.ReportPropertyChanging("NumeroSuplemento")
                 ' For a non-nullable Integer, SetValidValue only passes the value through and adds
                 ' no check.
-                Me._NumeroSuplemento = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "NumeroSuplemento")
+                Me._NumeroSuplemento = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "NumeroSuplemento")
                 Me.ReportPropertyChanged("NumeroSuplemento")
             End If
         End Set
@@ -157,7 +157,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaAlta() As System.Nullable(Of Date)
         Get
@@ -167,7 +167,7 @@ Public Class vf_documentospolizassgextendidas
             Me.ReportPropertyChanging("FechaAlta")
             ' A nullable date passes through SetValidValue unchanged. Nothing clears it and maps
             ' to a null column.
-            Me._FechaAlta = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaAlta")
+            Me._FechaAlta = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaAlta")
             Me.ReportPropertyChanged("FechaAlta")
         End Set
     End Property
@@ -176,7 +176,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaBaja() As System.Nullable(Of Date)
         Get
@@ -184,7 +184,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("FechaBaja")
-            Me._FechaBaja = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaBaja")
+            Me._FechaBaja = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaBaja")
             Me.ReportPropertyChanged("FechaBaja")
         End Set
     End Property
@@ -193,7 +193,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idCausaBaja() As System.Nullable(Of Integer)
         Get
@@ -201,7 +201,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("idCausaBaja")
-            Me._idCausaBaja = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCausaBaja")
+            Me._idCausaBaja = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCausaBaja")
             Me.ReportPropertyChanged("idCausaBaja")
         End Set
     End Property
@@ -210,7 +210,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Tomador() As String
         Get
@@ -218,7 +218,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("Tomador")
-            Me._Tomador = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Tomador")
+            Me._Tomador = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Tomador")
             Me.ReportPropertyChanged("Tomador")
         End Set
     End Property
@@ -227,7 +227,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CIFTomador() As String
         Get
@@ -235,7 +235,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("CIFTomador")
-            Me._CIFTomador = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CIFTomador")
+            Me._CIFTomador = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CIFTomador")
             Me.ReportPropertyChanged("CIFTomador")
         End Set
     End Property
@@ -244,7 +244,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Matricula() As String
         Get
@@ -252,7 +252,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("Matricula")
-            Me._Matricula = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Matricula")
+            Me._Matricula = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Matricula")
             Me.ReportPropertyChanged("Matricula")
         End Set
     End Property
@@ -261,7 +261,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Compania() As String
         Get
@@ -269,7 +269,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("Compania")
-            Me._Compania = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Compania")
+            Me._Compania = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Compania")
             Me.ReportPropertyChanged("Compania")
         End Set
     End Property
@@ -278,7 +278,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CodigoCia() As String
         Get
@@ -286,7 +286,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("CodigoCia")
-            Me._CodigoCia = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CodigoCia")
+            Me._CodigoCia = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CodigoCia")
             Me.ReportPropertyChanged("CodigoCia")
         End Set
     End Property
@@ -295,7 +295,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Agente() As String
         Get
@@ -303,7 +303,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("Agente")
-            Me._Agente = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Agente")
+            Me._Agente = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Agente")
             Me.ReportPropertyChanged("Agente")
         End Set
     End Property
@@ -312,7 +312,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property CodigoAgente() As String
         Get
@@ -320,7 +320,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("CodigoAgente")
-            Me._CodigoAgente = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CodigoAgente")
+            Me._CodigoAgente = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "CodigoAgente")
             Me.ReportPropertyChanged("CodigoAgente")
         End Set
     End Property
@@ -329,7 +329,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaDocumentosSuplementoRevisado() As System.Nullable(Of Date)
         Get
@@ -337,7 +337,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("FechaDocumentosSuplementoRevisado")
-            Me._FechaDocumentosSuplementoRevisado = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaDocumentosSuplementoRevisado")
+            Me._FechaDocumentosSuplementoRevisado = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaDocumentosSuplementoRevisado")
             Me.ReportPropertyChanged("FechaDocumentosSuplementoRevisado")
         End Set
     End Property
@@ -346,7 +346,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaAceptacionPresupuesto() As System.Nullable(Of Date)
         Get
@@ -354,7 +354,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("FechaAceptacionPresupuesto")
-            Me._FechaAceptacionPresupuesto = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaAceptacionPresupuesto")
+            Me._FechaAceptacionPresupuesto = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaAceptacionPresupuesto")
             Me.ReportPropertyChanged("FechaAceptacionPresupuesto")
         End Set
     End Property
@@ -363,7 +363,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property IBAN() As String
         Get
@@ -371,7 +371,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("IBAN")
-            Me._IBAN = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "IBAN")
+            Me._IBAN = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "IBAN")
             Me.ReportPropertyChanged("IBAN")
         End Set
     End Property
@@ -380,7 +380,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idDocumento() As Integer
         Get
@@ -389,7 +389,7 @@ Public Class vf_documentospolizassgextendidas
         Set
             If (Me._idDocumento <> value) Then
                 Me.ReportPropertyChanging("idDocumento")
-                Me._idDocumento = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idDocumento")
+                Me._idDocumento = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idDocumento")
                 Me.ReportPropertyChanged("idDocumento")
             End If
         End Set
@@ -399,7 +399,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Tipo() As Integer
         Get
@@ -410,7 +410,7 @@ Public Class vf_documentospolizassgextendidas
             ' event of its own when Tipo changes.
             If (Me._Tipo <> value) Then
                 Me.ReportPropertyChanging("Tipo")
-                Me._Tipo = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Tipo")
+                Me._Tipo = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Tipo")
                 Me.ReportPropertyChanged("Tipo")
             End If
         End Set
@@ -420,7 +420,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Descripcion() As String
         Get
@@ -428,7 +428,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("Descripcion")
-            Me._Descripcion = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Descripcion")
+            Me._Descripcion = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "Descripcion")
             Me.ReportPropertyChanged("Descripcion")
         End Set
     End Property
@@ -437,7 +437,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idPoliza() As Integer
         Get
@@ -446,7 +446,7 @@ Public Class vf_documentospolizassgextendidas
         Set
             If (Me._idPoliza <> value) Then
                 Me.ReportPropertyChanging("idPoliza")
-                Me._idPoliza = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPoliza")
+                Me._idPoliza = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPoliza")
                 Me.ReportPropertyChanged("idPoliza")
             End If
         End Set
@@ -456,7 +456,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idDocumentoASolicitar() As System.Nullable(Of Integer)
         Get
@@ -464,7 +464,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("idDocumentoASolicitar")
-            Me._idDocumentoASolicitar = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idDocumentoASolicitar")
+            Me._idDocumentoASolicitar = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idDocumentoASolicitar")
             Me.ReportPropertyChanged("idDocumentoASolicitar")
         End Set
     End Property
@@ -473,7 +473,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idFichero() As System.Nullable(Of Integer)
         Get
@@ -481,7 +481,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("idFichero")
-            Me._idFichero = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idFichero")
+            Me._idFichero = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idFichero")
             Me.ReportPropertyChanged("idFichero")
         End Set
     End Property
@@ -490,7 +490,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaComprobacion() As System.Nullable(Of Date)
         Get
@@ -501,7 +501,7 @@ Public Class vf_documentospolizassgextendidas
             ' Setting this directly also flips DocumentoComprobado, because that property reads
             ' only HasValue here. The user fields are left untouched unless they are changed
             ' alongside it.
-            Me._FechaComprobacion = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaComprobacion")
+            Me._FechaComprobacion = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaComprobacion")
             Me.ReportPropertyChanged("FechaComprobacion")
         End Set
     End Property
@@ -510,7 +510,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idUsuarioComprueba() As System.Nullable(Of Integer)
         Get
@@ -518,7 +518,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("idUsuarioComprueba")
-            Me._idUsuarioComprueba = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuarioComprueba")
+            Me._idUsuarioComprueba = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuarioComprueba")
             Me.ReportPropertyChanged("idUsuarioComprueba")
         End Set
     End Property
@@ -527,7 +527,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idCorreoSeltefen() As System.Nullable(Of Integer)
         Get
@@ -535,7 +535,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("idCorreoSeltefen")
-            Me._idCorreoSeltefen = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCorreoSeltefen")
+            Me._idCorreoSeltefen = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCorreoSeltefen")
             Me.ReportPropertyChanged("idCorreoSeltefen")
         End Set
     End Property
@@ -544,7 +544,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Obligatorio() As Boolean
         Get
@@ -555,7 +555,7 @@ Public Class vf_documentospolizassgextendidas
             ' only in this flag are therefore distinct entities.
             If (Me._Obligatorio <> value) Then
                 Me.ReportPropertyChanging("Obligatorio")
-                Me._Obligatorio = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Obligatorio")
+                Me._Obligatorio = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Obligatorio")
                 Me.ReportPropertyChanged("Obligatorio")
             End If
         End Set
@@ -565,7 +565,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property Fecha() As System.Nullable(Of Date)
         Get
@@ -573,7 +573,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("Fecha")
-            Me._Fecha = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha")
+            Me._Fecha = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "Fecha")
             Me.ReportPropertyChanged("Fecha")
         End Set
     End Property
@@ -582,7 +582,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property idUsuarioAdjuntaFichero() As System.Nullable(Of Integer)
         Get
@@ -590,7 +590,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("idUsuarioAdjuntaFichero")
-            Me._idUsuarioAdjuntaFichero = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuarioAdjuntaFichero")
+            Me._idUsuarioAdjuntaFichero = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idUsuarioAdjuntaFichero")
             Me.ReportPropertyChanged("idUsuarioAdjuntaFichero")
         End Set
     End Property
@@ -599,7 +599,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property NombreFichero() As String
         Get
@@ -607,7 +607,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("NombreFichero")
-            Me._NombreFichero = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "NombreFichero")
+            Me._NombreFichero = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "NombreFichero")
             Me.ReportPropertyChanged("NombreFichero")
         End Set
     End Property
@@ -616,7 +616,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property UsuarioComprueba() As String
         Get
@@ -626,7 +626,7 @@ Public Class vf_documentospolizassgextendidas
             Me.ReportPropertyChanging("UsuarioComprueba")
             ' This property accepts Nothing, but unchecking through DocumentoComprobado stores ""
             ' instead. Both forms can appear, depending on which path cleared it.
-            Me._UsuarioComprueba = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "UsuarioComprueba")
+            Me._UsuarioComprueba = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "UsuarioComprueba")
             Me.ReportPropertyChanged("UsuarioComprueba")
         End Set
     End Property
@@ -635,7 +635,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property UsuarioAdjunta() As String
         Get
@@ -643,7 +643,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("UsuarioAdjunta")
-            Me._UsuarioAdjunta = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "UsuarioAdjunta")
+            Me._UsuarioAdjunta = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "UsuarioAdjunta")
             Me.ReportPropertyChanged("UsuarioAdjunta")
         End Set
     End Property
@@ -652,7 +652,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property FechaEnvioCorreo() As System.Nullable(Of Date)
         Get
@@ -660,7 +660,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("FechaEnvioCorreo")
-            Me._FechaEnvioCorreo = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaEnvioCorreo")
+            Me._FechaEnvioCorreo = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "FechaEnvioCorreo")
             Me.ReportPropertyChanged("FechaEnvioCorreo")
         End Set
     End Property
@@ -669,7 +669,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property DestinatarioCorreo() As String
         Get
@@ -677,7 +677,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("DestinatarioCorreo")
-            Me._DestinatarioCorreo = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DestinatarioCorreo")
+            Me._DestinatarioCorreo = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "DestinatarioCorreo")
             Me.ReportPropertyChanged("DestinatarioCorreo")
         End Set
     End Property
@@ -686,7 +686,7 @@ Public Class vf_documentospolizassgextendidas
     '''<summary>
     ''' No Metadata Documentation available.
     '''</summary>
-    <System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
+    <System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true), _
      System.Runtime.Serialization.DataMemberAttribute()> _
     Public Property TipoDocumento() As String
         Get
@@ -694,7 +694,7 @@ Public Class vf_documentospolizassgextendidas
         End Get
         Set
             Me.ReportPropertyChanging("TipoDocumento")
-            Me._TipoDocumento = System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "TipoDocumento")
+            Me._TipoDocumento = System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, true, "TipoDocumento")
             Me.ReportPropertyChanged("TipoDocumento")
         End Set
     End Property

@@ -1,8 +1,8 @@
 <Global.System.Serializable(),
- Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName := "gestionseltefenModel", Name := "vf_liquidacionesagentesagrarios_estadisticas"),
+ Global.System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName := "gestionseltefenModel", Name := "vf_liquidacionesagentesagrarios_estadisticas"),
  Global.System.Runtime.Serialization.DataContractAttribute(IsReference := True)>
 Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
-    Inherits Global.System.Data.Objects.DataClasses.EntityObject
+    Inherits Global.System.Data.Entity.Core.Objects.DataClasses.EntityObject
     #Region "Propiedades del objeto Entidad vf_liquidacionesagentesagrarios_estadisticas"
     #Region "Factoría de objetos Entidad vf_liquidacionesagentesagrarios_estadisticas"
     ''' <summary>
@@ -25,7 +25,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := True, IsNullable := False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := True, IsNullable := False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idCodigoAgente() As Integer
         Get
@@ -48,7 +48,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
                 ReportPropertyChanging("idCodigoAgente")
                 ' For a non-nullable Integer, SetValidValue returns the value unchanged. It keeps
                 ' every setter on the same validation path.
-                _idCodigoAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCodigoAgente")
+                _idCodigoAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idCodigoAgente")
                 ReportPropertyChanged("idCodigoAgente")
                 ' This hook runs only after ReportPropertyChanged, so the new value is already
                 ' stored and reported when it executes.
@@ -69,7 +69,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := True, IsNullable := False),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := True, IsNullable := False),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idPolizaAgrario() As Integer
         Get
@@ -82,7 +82,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
             If _idPolizaAgrario <> value Then
                 OnidPolizaAgrarioChanging(value)
                 ReportPropertyChanging("idPolizaAgrario")
-                _idPolizaAgrario = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPolizaAgrario")
+                _idPolizaAgrario = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idPolizaAgrario")
                 ReportPropertyChanged("idPolizaAgrario")
                 OnidPolizaAgrarioChanged()
             End If
@@ -97,7 +97,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property poliza() As String
         Get
@@ -111,7 +111,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
             ReportPropertyChanging("poliza")
             ' The True argument declares the column nullable, so Nothing is stored as is. Passing
             ' False would make SetValidValue throw ConstraintException on Nothing.
-            _poliza = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "poliza")
+            _poliza = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "poliza")
             ReportPropertyChanged("poliza")
             OnpolizaChanged()
         End Set
@@ -125,7 +125,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property fechapoliza() As Global.System.Nullable(Of Date)
         Get
@@ -136,7 +136,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
             ReportPropertyChanging("fechapoliza")
             ' For a nullable Date, Nothing means no policy date and passes through unchanged.
             ' There is no range check on the value.
-            _fechapoliza = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "fechapoliza")
+            _fechapoliza = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "fechapoliza")
             ReportPropertyChanged("fechapoliza")
             OnfechapolizaChanged()
         End Set
@@ -150,7 +150,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idAsegurado() As Global.System.Nullable(Of Integer)
         Get
@@ -161,7 +161,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
             ReportPropertyChanging("idAsegurado")
             ' Nothing means no insured party id is recorded. The id and the Asegurado and
             ' CIFAsegurado texts are set independently, and nothing here keeps them consistent.
-            _idAsegurado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAsegurado")
+            _idAsegurado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAsegurado")
             ReportPropertyChanged("idAsegurado")
             OnidAseguradoChanged()
         End Set
@@ -175,7 +175,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Asegurado() As String
         Get
@@ -184,7 +184,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
         Set
             OnAseguradoChanging(value)
             ReportPropertyChanging("Asegurado")
-            _Asegurado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Asegurado")
+            _Asegurado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Asegurado")
             ReportPropertyChanged("Asegurado")
             OnAseguradoChanged()
         End Set
@@ -198,7 +198,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property CIFAsegurado() As String
         Get
@@ -207,7 +207,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
         Set
             OnCIFAseguradoChanging(value)
             ReportPropertyChanging("CIFAsegurado")
-            _CIFAsegurado = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CIFAsegurado")
+            _CIFAsegurado = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "CIFAsegurado")
             ReportPropertyChanged("CIFAsegurado")
             OnCIFAseguradoChanged()
         End Set
@@ -221,7 +221,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idAgente() As Global.System.Nullable(Of Integer)
         Get
@@ -232,7 +232,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
             ReportPropertyChanging("idAgente")
             ' idAgente is independent of the key member idCodigoAgente. Changing it never touches
             ' the entity key and is allowed on a tracked object.
-            _idAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAgente")
+            _idAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idAgente")
             ReportPropertyChanged("idAgente")
             OnidAgenteChanged()
         End Set
@@ -246,7 +246,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property Agente() As String
         Get
@@ -255,7 +255,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
         Set
             OnAgenteChanging(value)
             ReportPropertyChanging("Agente")
-            _Agente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Agente")
+            _Agente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "Agente")
             ReportPropertyChanged("Agente")
             OnAgenteChanged()
         End Set
@@ -269,7 +269,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property idSubAgente() As Global.System.Nullable(Of Integer)
         Get
@@ -280,7 +280,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
             ReportPropertyChanging("idSubAgente")
             ' Nothing means the policy has no sub-agent. SubAgente is a separate nullable string,
             ' so the id and the name can disagree if only one is set.
-            _idSubAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "idSubAgente")
+            _idSubAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "idSubAgente")
             ReportPropertyChanged("idSubAgente")
             OnidSubAgenteChanged()
         End Set
@@ -294,7 +294,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property SubAgente() As String
         Get
@@ -303,7 +303,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
         Set
             OnSubAgenteChanging(value)
             ReportPropertyChanging("SubAgente")
-            _SubAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "SubAgente")
+            _SubAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "SubAgente")
             ReportPropertyChanged("SubAgente")
             OnSubAgenteChanged()
         End Set
@@ -317,7 +317,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property PlanLineaDescripcion() As String
         Get
@@ -326,7 +326,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
         Set
             OnPlanLineaDescripcionChanging(value)
             ReportPropertyChanging("PlanLineaDescripcion")
-            _PlanLineaDescripcion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "PlanLineaDescripcion")
+            _PlanLineaDescripcion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "PlanLineaDescripcion")
             ReportPropertyChanged("PlanLineaDescripcion")
             OnPlanLineaDescripcionChanged()
         End Set
@@ -340,7 +340,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property PlanLinea() As String
         Get
@@ -349,7 +349,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
         Set
             OnPlanLineaChanging(value)
             ReportPropertyChanging("PlanLinea")
-            _PlanLinea = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "PlanLinea")
+            _PlanLinea = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "PlanLinea")
             ReportPropertyChanged("PlanLinea")
             OnPlanLineaChanged()
         End Set
@@ -363,7 +363,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property PrimaBaseDeCalculo() As Global.System.Nullable(Of Double)
         Get
@@ -373,7 +373,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
             OnPrimaBaseDeCalculoChanging(value)
             ReportPropertyChanging("PrimaBaseDeCalculo")
             ' Nothing here means no premium base was recorded, which is distinct from 0.
-            _PrimaBaseDeCalculo = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "PrimaBaseDeCalculo")
+            _PrimaBaseDeCalculo = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "PrimaBaseDeCalculo")
             ReportPropertyChanged("PrimaBaseDeCalculo")
             OnPrimaBaseDeCalculoChanged()
         End Set
@@ -387,7 +387,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property incentivoAgente() As Global.System.Nullable(Of Double)
         Get
@@ -396,7 +396,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
         Set
             OnincentivoAgenteChanging(value)
             ReportPropertyChanging("incentivoAgente")
-            _incentivoAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "incentivoAgente")
+            _incentivoAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "incentivoAgente")
             ReportPropertyChanged("incentivoAgente")
             OnincentivoAgenteChanged()
         End Set
@@ -410,7 +410,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property comisionAgente() As Global.System.Nullable(Of Double)
         Get
@@ -419,7 +419,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
         Set
             OncomisionAgenteChanging(value)
             ReportPropertyChanging("comisionAgente")
-            _comisionAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionAgente")
+            _comisionAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "comisionAgente")
             ReportPropertyChanged("comisionAgente")
             OncomisionAgenteChanged()
         End Set
@@ -433,7 +433,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property TotalComisionAgente() As Global.System.Nullable(Of Double)
         Get
@@ -442,7 +442,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
         Set
             OnTotalComisionAgenteChanging(value)
             ReportPropertyChanging("TotalComisionAgente")
-            _TotalComisionAgente = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "TotalComisionAgente")
+            _TotalComisionAgente = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "TotalComisionAgente")
             ' Stored as given. Nothing in this class ties TotalComisionAgente to comisionAgente or
             ' incentivoAgente, so any relation between them must be kept where the values are
             ' produced.
@@ -459,7 +459,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property fechaLiquidacion() As Global.System.Nullable(Of Date)
         Get
@@ -470,7 +470,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
             ReportPropertyChanging("fechaLiquidacion")
             ' Nothing means the record has not been settled. The date carries no time-zone
             ' information, so it is stored and compared exactly as supplied.
-            _fechaLiquidacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, "fechaLiquidacion")
+            _fechaLiquidacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, "fechaLiquidacion")
             ReportPropertyChanged("fechaLiquidacion")
             OnfechaLiquidacionChanged()
         End Set
@@ -484,7 +484,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
     ''' <summary>
     ''' No hay documentación disponible de Propiedad EDM.
     ''' </summary>
-    <Global.System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
+    <Global.System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty := False, IsNullable := True),
      Global.System.Runtime.Serialization.DataMemberAttribute()>
     Public Property numeroLiquidacion() As String
         Get
@@ -495,7 +495,7 @@ Partial Public Class vf_liquidacionesagentesagrarios_estadisticas
             ReportPropertyChanging("numeroLiquidacion")
             ' numeroLiquidacion is a nullable string outside the key, so the model does not
             ' enforce uniqueness for it across rows.
-            _numeroLiquidacion = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "numeroLiquidacion")
+            _numeroLiquidacion = Global.System.Data.Entity.Core.Objects.DataClasses.StructuralObject.SetValidValue(value, True, "numeroLiquidacion")
             ReportPropertyChanged("numeroLiquidacion")
             OnnumeroLiquidacionChanged()
         End Set

@@ -1,4 +1,4 @@
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 	
 ''' <summary>
@@ -9,9 +9,9 @@ Imports System.Data.Objects.DataClasses
 ''' </summary>
 <System.Serializable(),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="vf_siniestros_eiac_extendidos")>  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="vf_siniestros_eiac_extendidos")>  _
 Public Class vf_siniestros_eiac_extendidos
-	Inherits System.Data.Objects.DataClasses.EntityObject
+	Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 	
 	#Region "Factory Method"
 	
@@ -56,7 +56,7 @@ Public Class vf_siniestros_eiac_extendidos
 	''' to the same object. Under the default merge option, the second row's nullable columns are
 	''' then not seen.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idSiniestroEIAC() As Integer
 		Get
@@ -83,7 +83,7 @@ Public Class vf_siniestros_eiac_extendidos
 	''' Here idSiniestro is nullable and not part of the key, unlike idSiniestro in
 	''' vf_siniestros_estadisticas, which is a non-nullable key part.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idSiniestro() As System.Nullable(Of Integer)
 		Get
@@ -99,7 +99,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _idSiniestro As System.Nullable(Of Integer)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idPoliza() As System.Nullable(Of Integer)
 		Get
@@ -113,7 +113,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _idPoliza As System.Nullable(Of Integer)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property NumeroPoliza() As String
 		Get
@@ -133,7 +133,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _NumeroPoliza As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property NumeroSuplemento() As String
 		Get
@@ -148,7 +148,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _NumeroSuplemento As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idFicheroCompania() As System.Nullable(Of Integer)
 		Get
@@ -162,7 +162,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _idFicheroCompania As System.Nullable(Of Integer)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idSiniestroEntidad() As String
 		Get
@@ -180,7 +180,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _idSiniestroEntidad As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property FechaDeclaracion() As Date
 		Get
@@ -198,7 +198,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _FechaDeclaracion As Date
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property FechaOcurrencia() As Date
 		Get
@@ -214,7 +214,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _FechaOcurrencia As Date
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property PosicionSiniestro() As Integer
 		Get
@@ -230,7 +230,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _PosicionSiniestro As Integer
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property DescripcionSiniestro() As String
 		Get
@@ -249,7 +249,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _DescripcionSiniestro As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property TipologiaSiniestro() As Integer
 		Get
@@ -265,7 +265,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _TipologiaSiniestro As Integer
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property ImporteIndemnizacion() As System.Nullable(Of Double)
 		Get
@@ -280,7 +280,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _ImporteIndemnizacion As System.Nullable(Of Double)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property ImporteReserva() As System.Nullable(Of Double)
 		Get
@@ -294,7 +294,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _ImporteReserva As System.Nullable(Of Double)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idLugarSiniestro() As System.Nullable(Of Integer)
 		Get
@@ -308,7 +308,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _idLugarSiniestro As System.Nullable(Of Integer)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idCompania() As Integer
 		Get
@@ -328,7 +328,7 @@ Public Class vf_siniestros_eiac_extendidos
 	''' Nothing in this class ties SituacionSeltefen, FechaSituacion and idUsuarioSituacion
 	''' together; each may be Nothing independently of the others.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property SituacionSeltefen() As System.Nullable(Of Integer)
 		Get
@@ -342,7 +342,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _SituacionSeltefen As System.Nullable(Of Integer)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property FechaSituacion() As System.Nullable(Of Date)
 		Get
@@ -356,7 +356,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _FechaSituacion As System.Nullable(Of Date)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idUsuarioSituacion() As System.Nullable(Of Integer)
 		Get
@@ -370,7 +370,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _idUsuarioSituacion As System.Nullable(Of Integer)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property FechaEfecto() As System.Nullable(Of Date)
 		Get
@@ -384,7 +384,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _FechaEfecto As System.Nullable(Of Date)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Tomador() As String
 		Get
@@ -400,7 +400,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _Tomador As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Compania() As String
 		Get
@@ -414,7 +414,7 @@ Public Class vf_siniestros_eiac_extendidos
 	End Property
 	Private _Compania As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Direccion() As String
 		Get

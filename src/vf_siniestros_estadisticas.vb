@@ -1,4 +1,4 @@
-Imports System.Data.Objects.DataClasses
+Imports System.Data.Entity.Core.Objects.DataClasses
 
 	
 ''' <summary>
@@ -8,9 +8,9 @@ Imports System.Data.Objects.DataClasses
 ''' </summary>
 <System.Serializable(),  _
  System.Runtime.Serialization.DataContractAttribute(IsReference:=true),  _
- System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="vf_siniestros_estadisticas")>  _
+ System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="vf_siniestros_estadisticas")>  _
 Public Class vf_siniestros_estadisticas
-	Inherits System.Data.Objects.DataClasses.EntityObject
+	Inherits System.Data.Entity.Core.Objects.DataClasses.EntityObject
 	
 	#Region "Factory Method"
 	
@@ -33,7 +33,7 @@ Public Class vf_siniestros_estadisticas
 	
 	#Region "Primitive Properties"
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idSiniestro() As Integer
 		Get
@@ -55,7 +55,7 @@ Public Class vf_siniestros_estadisticas
 	''' idCulpa and Culpa are separate columns. Setting one does not update the other, so they can
 	''' disagree on an object built in code.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idCulpa() As System.Nullable(Of Integer)
 		Get
@@ -69,7 +69,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _idCulpa As System.Nullable(Of Integer)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Culpa() As String
 		Get
@@ -83,7 +83,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _Culpa As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property FechaAccidente() As System.Nullable(Of Date)
 		Get
@@ -97,7 +97,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _FechaAccidente As System.Nullable(Of Date)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idTramitacion() As System.Nullable(Of Integer)
 		Get
@@ -115,7 +115,7 @@ Public Class vf_siniestros_estadisticas
 	''' Nothing means the row has no closing date. This class does not check FechaCierre against
 	''' FechaAccidente or FechaAlta.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property FechaCierre() As System.Nullable(Of Date)
 		Get
@@ -133,7 +133,7 @@ Public Class vf_siniestros_estadisticas
 	''' Boolean key part. Flipping it on an attached object is a key change and throws, and the
 	''' other flag value belongs to a different entity.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property PendienteDeCobro() As Boolean
 		Get
@@ -153,7 +153,7 @@ Public Class vf_siniestros_estadisticas
 	''' Nothing stands for a NULL column and is distinct from 0.0. The value is stored as given,
 	''' with no rounding in this class.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property CantidadPagarSeltefen() As System.Nullable(Of Double)
 		Get
@@ -167,7 +167,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _CantidadPagarSeltefen As System.Nullable(Of Double)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property FechaAlta() As System.Nullable(Of Date)
 		Get
@@ -185,7 +185,7 @@ Public Class vf_siniestros_estadisticas
 	''' Compania, CodigoCia, idRamo, Ramo and FamiliaRamo are independent columns; nothing here
 	''' keeps a code consistent with its name.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Compania() As String
 		Get
@@ -199,7 +199,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _Compania As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property CodigoCia() As String
 		Get
@@ -213,7 +213,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _CodigoCia As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property idRamo() As System.Nullable(Of Integer)
 		Get
@@ -227,7 +227,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _idRamo As System.Nullable(Of Integer)
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Ramo() As String
 		Get
@@ -241,7 +241,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _Ramo As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property FamiliaRamo() As String
 		Get
@@ -255,7 +255,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _FamiliaRamo As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Tomador() As String
 		Get
@@ -273,7 +273,7 @@ Public Class vf_siniestros_estadisticas
 	''' The policyholder contact columns are nullable strings passed with true, so Nothing is
 	''' accepted, and this class applies no format check to them.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property CIFTomador() As String
 		Get
@@ -287,7 +287,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _CIFTomador As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Telefono1Tomador() As String
 		Get
@@ -301,7 +301,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _Telefono1Tomador As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Telefono2Tomador() As String
 		Get
@@ -315,7 +315,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _Telefono2Tomador As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property EmailTomador() As String
 		Get
@@ -333,7 +333,7 @@ Public Class vf_siniestros_estadisticas
 	''' CodigoAgente, Agente, CodigoSubAgente and SubAgente are stored independently and each may be
 	''' Nothing, so a sub-agent can be set without an agent.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property CodigoAgente() As String
 		Get
@@ -347,7 +347,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _CodigoAgente As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Agente() As String
 		Get
@@ -361,7 +361,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _Agente As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property Oficina() As String
 		Get
@@ -375,7 +375,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _Oficina As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property CodigoSubAgente() As String
 		Get
@@ -389,7 +389,7 @@ Public Class vf_siniestros_estadisticas
 	End Property
 	Private _CodigoSubAgente As String
 	
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property SubAgente() As String
 		Get
@@ -407,7 +407,7 @@ Public Class vf_siniestros_estadisticas
 	''' Long, not Integer, and nullable; Nothing is distinct from zero. CInt overflows above
 	''' 2,147,483,647, so keep the value as Long or check the range before converting.
 	''' </summary>
-	<System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+	<System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
 	 System.Runtime.Serialization.DataMemberAttribute()>  _
 	Public Property NumeroGestiones() As System.Nullable(Of Long)
 		Get

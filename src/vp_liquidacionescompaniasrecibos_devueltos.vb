@@ -5,9 +5,9 @@ Imports System
 Imports System.Runtime.CompilerServices
 Imports System.Runtime.Serialization
 
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
-Imports System.Data.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
+Imports System.Data.Entity.Core.EntityClient
 
 ''' <summary>
 ''' Maps this class to the conceptual type named in the attribute. NamespaceName and Name must match
