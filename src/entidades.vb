@@ -377,7 +377,7 @@ Public Class entidades
     Friend Shared Sub GuardandoCambios(ByVal bd As gestionseltefenEntities, Aplicacion As String)
 
         'Actualizamos el CIF con solamente números y letras
-        Dim seModifican2 As IEnumerable(Of Data.Objects.ObjectStateEntry) = Nothing
+        Dim seModifican2 As IEnumerable(Of Data.Entity.Core.Objects.ObjectStateEntry) = Nothing
         ' This is a deferred query, not a list. Each loop below enumerates it again against the
         ' state manager. Only Modified entries are taken, so newly Added parties get neither CIF
         ' cleaning nor an audit snapshot here. The set name is compared in lower case, so the
@@ -387,7 +387,7 @@ Public Class entidades
         ' Errors while cleaning are swallowed, so a bad entry stops the cleaning of the remaining
         ' entries but never blocks the save.
         Try
-            For Each Item As Data.Objects.ObjectStateEntry In seModifican2
+            For Each Item As Data.Entity.Core.Objects.ObjectStateEntry In seModifican2
                 Dim objEntidad As entidades = Item.Entity
                 ' Keeps only ASCII letters and digits, then upper-cases. For example,
                 ' "b-12.345.678" becomes "B12345678". Any other character, including accented
@@ -408,7 +408,7 @@ Public Class entidades
             ' never abort the save itself.
             Dim bdNuevo As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
 
-            For Each Item As Data.Objects.ObjectStateEntry In seModifican2
+            For Each Item As Data.Entity.Core.Objects.ObjectStateEntry In seModifican2
                 Dim objEntidad As entidades = Item.Entity
                 ' Cleaning is repeated here. It is idempotent, so applying it to an
                 ' already-cleaned CIF leaves it unchanged, and entries skipped by an earlier
@@ -441,7 +441,7 @@ Public Class entidades
             Dim Texto As String = ""
 
             If seModifican2 IsNot Nothing Then
-                For Each Item As Data.Objects.ObjectStateEntry In seModifican2
+                For Each Item As Data.Entity.Core.Objects.ObjectStateEntry In seModifican2
                     Dim objEntidad As entidades = Item.Entity
                     Texto &= "entidades idEntidad:" & objEntidad.idEntidad & "; "
                 Next

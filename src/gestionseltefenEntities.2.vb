@@ -1,6 +1,5 @@
 Imports System.ServiceModel
 Imports System.Web.HttpUtility
-Imports System.Data.Entity.Core.Objects
 Imports System.Data.Entity.Core.EntityClient
 Imports System.IO.Compression
 Imports System.Data.Entity.Core.Objects.SqlClient

@@ -280,7 +280,7 @@ Partial Public Class gestionseltefenEntities
         ' The connection is picked by its Descripcion. First throws InvalidOperationException when
         ' no entry has that name, and if two entries share a name the first one in ListaConexiones
         ' wins.
-        Dim Conex As Conexion = (From conexi As Conexion In gestionseltefenEntities.ListaConexiones Where conexi.Descripcion = NombreConexion).First
+        Dim Conex As Conexion = (From conexi As Conexion In gestionseltefenEntities.ListaConexiones Where conexi.Nombre = NombreConexion).First
 
         Dim bd = New tsl5.Datos.BBDD With {.Usuario = Conex.Usuario, .Password = Conex.Contraseña, .DataBase = Conex.Database, .Tipo = tsl5.Enumeraciones.TipoBD.Mysql}
         Dim Nuevo As gestionseltefenEntities

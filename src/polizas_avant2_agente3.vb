@@ -1,0 +1,50 @@
+Imports System.Data.Entity.Core.Objects.DataClasses
+Imports System.Runtime.Serialization
+
+''' <summary>
+''' Entity for one row of polizas_avant2_agente3.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="polizas_avant2_agente3")>
+<Serializable()>
+<DataContractAttribute(IsReference:=True)>
+Partial Public Class polizas_avant2_agente3
+    Inherits EntityObject
+
+#Region "Factory Method"
+
+    ''' <summary>Sets the key and the columns that cannot be null.</summary>
+    Public Shared Function Createpolizas_avant2_agente3(idPoliza As Integer) As polizas_avant2_agente3
+        Dim polizas_avant2_agente3 As polizas_avant2_agente3 = New polizas_avant2_agente3
+        polizas_avant2_agente3.idPoliza = idPoliza
+        Return polizas_avant2_agente3
+    End Function
+
+#End Region
+
+#Region "Primitive Properties"
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
+    <DataMemberAttribute()>
+    Public Property idPoliza() As Integer
+        Get
+            Return _idPoliza
+        End Get
+        Set(value As Integer)
+            If (_idPoliza <> value) Then
+                OnidPolizaChanging(value)
+                ReportPropertyChanging("idPoliza")
+                _idPoliza = StructuralObject.SetValidValue(value, "idPoliza")
+                ReportPropertyChanged("idPoliza")
+                OnidPolizaChanged()
+            End If
+        End Set
+    End Property
+    Private _idPoliza As Integer
+    Partial Private Sub OnidPolizaChanging(value As Integer)
+    End Sub
+    Partial Private Sub OnidPolizaChanged()
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,50 @@
+Imports System.Data.Entity.Core.Objects.DataClasses
+Imports System.Runtime.Serialization
+
+''' <summary>
+''' Row of view v_apuntesagrupados.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="v_apuntesagrupados")>
+<Serializable()>
+<DataContractAttribute(IsReference:=True)>
+Partial Public Class v_apuntesagrupados
+    Inherits EntityObject
+
+#Region "Factory Method"
+
+    ''' <summary>Sets the key and the columns that cannot be null.</summary>
+    Public Shared Function Createv_apuntesagrupados(idApunte As Integer) As v_apuntesagrupados
+        Dim v_apuntesagrupados As v_apuntesagrupados = New v_apuntesagrupados
+        v_apuntesagrupados.idApunte = idApunte
+        Return v_apuntesagrupados
+    End Function
+
+#End Region
+
+#Region "Primitive Properties"
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
+    <DataMemberAttribute()>
+    Public Property idApunte() As Integer
+        Get
+            Return _idApunte
+        End Get
+        Set(value As Integer)
+            If (_idApunte <> value) Then
+                OnidApunteChanging(value)
+                ReportPropertyChanging("idApunte")
+                _idApunte = StructuralObject.SetValidValue(value, "idApunte")
+                ReportPropertyChanged("idApunte")
+                OnidApunteChanged()
+            End If
+        End Set
+    End Property
+    Private _idApunte As Integer
+    Partial Private Sub OnidApunteChanging(value As Integer)
+    End Sub
+    Partial Private Sub OnidApunteChanged()
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,50 @@
+Imports System.Data.Entity.Core.Objects.DataClasses
+Imports System.Runtime.Serialization
+
+''' <summary>
+''' Row of view v_codigosrecibos.
+''' </summary>
+<EdmEntityTypeAttribute(NamespaceName:="gestionseltefenModel", Name:="v_codigosrecibos")>
+<Serializable()>
+<DataContractAttribute(IsReference:=True)>
+Partial Public Class v_codigosrecibos
+    Inherits EntityObject
+
+#Region "Factory Method"
+
+    ''' <summary>Sets the key and the columns that cannot be null.</summary>
+    Public Shared Function Createv_codigosrecibos(idRecibo As Integer) As v_codigosrecibos
+        Dim v_codigosrecibos As v_codigosrecibos = New v_codigosrecibos
+        v_codigosrecibos.idRecibo = idRecibo
+        Return v_codigosrecibos
+    End Function
+
+#End Region
+
+#Region "Primitive Properties"
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=True, IsNullable:=False)>
+    <DataMemberAttribute()>
+    Public Property idRecibo() As Integer
+        Get
+            Return _idRecibo
+        End Get
+        Set(value As Integer)
+            If (_idRecibo <> value) Then
+                OnidReciboChanging(value)
+                ReportPropertyChanging("idRecibo")
+                _idRecibo = StructuralObject.SetValidValue(value, "idRecibo")
+                ReportPropertyChanged("idRecibo")
+                OnidReciboChanged()
+            End If
+        End Set
+    End Property
+    Private _idRecibo As Integer
+    Partial Private Sub OnidReciboChanging(value As Integer)
+    End Sub
+    Partial Private Sub OnidReciboChanged()
+    End Sub
+
+#End Region
+
+End Class
