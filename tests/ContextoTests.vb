@@ -29,4 +29,34 @@ Public Class ContextoTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AbreElContextoPorNombreDeConexionYPorLaConexionPorDefecto()
+        Using bd = gestionseltefenEntities.NuevoContextoCN("PRUEBAS")
+            Assert.Equal(300, bd.CommandTimeout)
+            Assert.False(String.IsNullOrEmpty(bd.ip))
+            Assert.True(bd.enumeraciones.Any(Function(x) x.Codigo = "TIPP.CIA"))
+        End Using
+        Using bd = gestionseltefenEntities.NuevoContextoCN()
+            Assert.True(bd.enumeraciones.Any(Function(x) x.Codigo = "TIPP.BA"))
+        End Using
+        Assert.Throws(Of InvalidOperationException)(Function() gestionseltefenEntities.NuevoContextoCN("NO EXISTE"))
+    End Sub
+
+    <Fact>
+    Public Sub LosIdentificadoresDeEnumeracionSeLeenUnaVezPorProceso()
+        Dim esperado As Integer
+        Using bd As New gestionseltefenEntities()
+            esperado = bd.enumeraciones.First(Function(x) x.Codigo = "CABA.SUST").idEnumeracion
+        End Using
+        Assert.Equal(esperado, gestionseltefenEntities.CabaSust())
+        Using bd As New gestionseltefenEntities()
+            bd.ExecuteStoreCommand("UPDATE enumeraciones SET Codigo = 'CABA.SUST.X' WHERE Codigo = 'CABA.SUST'")
+            Try
+                Assert.Equal(esperado, gestionseltefenEntities.CabaSust())
+            Finally
+                bd.ExecuteStoreCommand("UPDATE enumeraciones SET Codigo = 'CABA.SUST' WHERE Codigo = 'CABA.SUST.X'")
+            End Try
+        End Using
+    End Sub
+
 End Class
