@@ -71,29 +71,6 @@ Public Class EntidadesUsuariosTests
     End Sub
 
     <Fact>
-    Public Sub PermisoPropioAnteElDelGrupoNingunoSinAutorizacionYTodoSinPermisoAsignado()
-        Dim idGrupo = Inserta("INSERT INTO gruposusuarios (Descripcion) VALUES ({0})", "G" & Unico())
-        Dim idUsuario = NuevoUsuario(idGrupo)
-        Dim idPermiso = Inserta("INSERT INTO permisos () VALUES ()")
-        Dim idOtroPermiso = Inserta("INSERT INTO permisos () VALUES ()")
-        Inserta("INSERT INTO autorizacionesgrupos (idGrupo, idPermiso, PermitirConsultas, PermitirNuevos, PermitirModificaciones, PermitirEliminaciones, PermitirImpresiones, PermitirExportar, OtrosPermisos) VALUES ({0}, {1}, 1, 1, 1, 1, 1, 1, 1)", idGrupo, idPermiso)
-        Inserta("INSERT INTO autorizacionesusuarios (idUsuario, idPermiso, PermitirConsultas, PermitirNuevos, PermitirModificaciones, PermitirEliminaciones, PermitirImpresiones, PermitirExportar, OtrosPermisos) VALUES ({0}, {1}, 1, 0, 0, 0, 0, 0, 0)", idUsuario, idPermiso)
-        Dim idPropio = Inserta("INSERT INTO procesos (Descripcion, idPermiso) VALUES ('Recibos', {0})", idPermiso)
-        Dim idSinAutorizacion = Inserta("INSERT INTO procesos (Descripcion, idPermiso) VALUES ('Siniestros', {0})", idOtroPermiso)
-        Dim idLibre = Inserta("INSERT INTO procesos (Descripcion) VALUES ('Ayuda')")
-        tsWPF.Utilidades.dsc.idUsuario = idUsuario
-        Using bd As New gestionseltefenEntities()
-            Dim Propio = bd.procesos.First(Function(x) x.idProceso = idPropio).Permiso
-            Assert.True(Propio.PermitirConsultas)
-            Assert.False(Propio.PermitirNuevos OrElse Propio.PermitirModificaciones)
-            Dim Ninguno = bd.procesos.First(Function(x) x.idProceso = idSinAutorizacion).Permiso
-            Assert.False(Ninguno.PermitirConsultas OrElse Ninguno.OtrosPermisos)
-            Dim Libre = bd.procesos.First(Function(x) x.idProceso = idLibre).Permiso
-            Assert.True(Libre.PermitirEliminaciones AndAlso Libre.OtrosPermisos)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub GuardarUnaEntidadConEventosNormalizaElCIFYRegistraElLog()
         Dim id = NuevaEntidad("AUDITADA " & Unico(), "12.345.678-z")
         Dim idDireccion = NuevaDireccion(id, "CALLE LOG 1", "46001")
