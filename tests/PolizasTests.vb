@@ -1,0 +1,226 @@
+Imports Xunit
+
+Public Class PolizasTests
+
+    ''' <summary>Runs an INSERT with parameters {0}, {1}... and returns the new id.</summary>
+    Private Shared Function Inserta(Sql As String, ParamArray Valores As Object()) As Integer
+        Using bd As New gestionseltefenEntities()
+            Return CInt(bd.ExecuteStoreQuery(Of Long)(Sql & "; SELECT CAST(LAST_INSERT_ID() AS SIGNED)", Valores).First)
+        End Using
+    End Function
+
+    Private Shared Function Unico() As String
+        Return Guid.NewGuid.ToString("N").Substring(0, 10).ToUpper
+    End Function
+
+    Private Shared Function IdEnumeracion(Codigo As String) As Integer
+        Using bd As New gestionseltefenEntities()
+            Return bd.enumeraciones.First(Function(x) x.Codigo = Codigo).idEnumeracion
+        End Using
+    End Function
+
+    Private Shared Function NuevaEnumeracion(Descripcion As String, idGrupo As Integer) As Integer
+        Return Inserta("INSERT INTO enumeraciones (Codigo, Descripcion, idGrupoEnumeracion) VALUES ({0}, {1}, {2})", "E." & Unico(), Descripcion, idGrupo)
+    End Function
+
+    Private Shared Function NuevaEntidad(RazonSocial As String, Optional Telefono1 As String = Nothing) As Integer
+        Return Inserta("INSERT INTO entidades (RazonSocial, CIF, Telefono1, VIP, EsClienteSG, EsTaller, EsContrarioSiniestro, EsClienteSA, EsProveedor) VALUES ({0}, {1}, {2}, 0, 1, 0, 0, 0, 0)", RazonSocial, "C" & Unico(), Telefono1)
+    End Function
+
+    ''' <summary>A policy of a new company and line of business; returns its id.</summary>
+    Private Shared Function NuevaPoliza(Optional idTipoPago As Integer? = Nothing, Optional idRamo As Integer? = Nothing, Optional FechaReciboCompania As Date? = Nothing) As Integer
+        Dim idCompania = Inserta("INSERT INTO companias (Nombre, FormaLiquidacion, LimiteRemesa) VALUES ('ASEGURADORA', 0, 0)")
+        If idRamo Is Nothing Then idRamo = Inserta("INSERT INTO ramos (Codigo, Descripcion) VALUES ('AU', 'AUTOS')")
+        Return Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaAlta, FechaReciboCompania, FechaVencimiento, idCompania, idRamo, idTipoPago) VALUES ({0}, 0, '2024-02-01', {1}, '2030-01-01', {2}, {3}, {4})",
+                       Unico(), FechaReciboCompania, idCompania, idRamo, idTipoPago)
+    End Function
+
+    Private Shared Function NuevaEntidadPoliza(idPoliza As Integer, idEntidad As Integer, Roles As String, Optional Observaciones As String = Nothing, Optional idDireccion As Integer? = Nothing, Optional Telefono1 As String = Nothing) As Integer
+        Return Inserta("INSERT INTO entidadespolizas (idPoliza, idEntidad, EsTomador, EsConductorHabitual, EsConductorOcasional, EsPagador, EsPropietario, Observaciones, idDireccion, Telefono1) VALUES ({0}, {1}, {2}, {3}, {4}, {5}, {6}, {7}, {8}, {9})",
+                       idPoliza, idEntidad, Roles.Contains("T"), Roles.Contains("C"), Roles.Contains("O"), Roles.Contains("P"), Roles.Contains("R"), Observaciones, idDireccion, Telefono1)
+    End Function
+
+#Region "Documentos de la póliza"
+
+    <Fact>
+    Public Sub DocumentosASolicitarDelRamoConElMandatoObligatorioSoloConPagoPorBanco()
+        Dim idRamo = Inserta("INSERT INTO ramos (Codigo, Descripcion) VALUES ('HO', 'HOGAR')")
+        Dim Carnet = "CARNET " & Unico()
+        Inserta("INSERT INTO documentosasolicitar (idRamo, idTipo, SolicitarAAgente, EnviarEmailASeltefen, Obligatorio) VALUES ({0}, {1}, 0, 0, 1)", idRamo, IdEnumeracion("DOCRAM.MDTO"))
+        Inserta("INSERT INTO documentosasolicitar (idRamo, idTipo, SolicitarAAgente, EnviarEmailASeltefen, Obligatorio) VALUES ({0}, {1}, 0, 0, 1)", idRamo, NuevaEnumeracion(Carnet, 9))
+        Dim idBanco = NuevaPoliza(IdEnumeracion("TIPP.BA"), idRamo)
+        Dim idCorreduria = NuevaPoliza(IdEnumeracion("TIPP.CO"), idRamo)
+        Using bd As New gestionseltefenEntities()
+            For Each id In {idBanco, idCorreduria}
+                documentospolizassg.GeneraDocumentosASolicitar(bd, bd.polizassg.First(Function(x) x.idPoliza = id))
+            Next
+            bd.SaveChanges()
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim Documentos = Function(id As Integer) bd.documentospolizassg.Where(Function(x) x.idPoliza = id).OrderBy(Function(x) x.idDocumentoASolicitar).ToList
+            Assert.Equal({"Mandato SEPA", Carnet}, Documentos(idBanco).Select(Function(x) x.Descripcion))
+            Assert.Equal({True, True}, Documentos(idBanco).Select(Function(x) x.Obligatorio))
+            Assert.Equal({False, True}, Documentos(idCorreduria).Select(Function(x) x.Obligatorio))
+            Assert.All(Documentos(idCorreduria), Sub(x) Assert.Equal(Date.Today, x.Fecha.Value.Date))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DocumentosASolicitarElegidosSonDeCualquierRamoYSeRepitenEnCadaLlamada()
+        Dim idOtroRamo = Inserta("INSERT INTO ramos (Codigo, Descripcion) VALUES ('VI', 'VIDA')")
+        Dim Mandato = Inserta("INSERT INTO documentosasolicitar (idRamo, idTipo, SolicitarAAgente, EnviarEmailASeltefen, Obligatorio) VALUES ({0}, {1}, 0, 0, 1)", idOtroRamo, IdEnumeracion("DOCRAM.MDTO"))
+        Dim Otro = Inserta("INSERT INTO documentosasolicitar (idRamo, idTipo, SolicitarAAgente, EnviarEmailASeltefen, Obligatorio) VALUES ({0}, {1}, 0, 0, 0)", idOtroRamo, NuevaEnumeracion("DNI", 9))
+        Dim idPoliza = NuevaPoliza()
+        Using bd As New gestionseltefenEntities()
+            Dim p = bd.polizassg.First(Function(x) x.idPoliza = idPoliza)
+            documentospolizassg.GeneraDocumentosASolicitar(bd, p, New List(Of Integer) From {Mandato})
+            documentospolizassg.GeneraDocumentosASolicitar(bd, p, New List(Of Integer) From {Mandato})
+            documentospolizassg.GeneraDocumentosASolicitar(bd, p)
+            bd.SaveChanges()
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim Documentos = bd.documentospolizassg.Where(Function(x) x.idPoliza = idPoliza).ToList
+            Assert.Equal({Mandato, Mandato}, Documentos.Select(Function(x) x.idDocumentoASolicitar.Value))
+            Assert.DoesNotContain(Documentos, Function(x) x.idDocumentoASolicitar = Otro)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DocumentoComprobadoSellaFechaYUsuarioYDesmarcadoLosBorra()
+        Dim idPoliza = NuevaPoliza()
+        Dim idDocumento = Inserta("INSERT INTO documentospolizassg (idPoliza, Obligatorio, Tipo) VALUES ({0}, 1, 2)", idPoliza)
+        Dim idUsuario = Inserta("INSERT INTO usuarios (email) VALUES ({0})", Unico() & "@localhost")
+        tsl5.Utilidades.dsc.idUsuario = idUsuario
+        Dim Antes = Date.Now.AddSeconds(-1)
+        Using bd As New gestionseltefenEntities()
+            Dim d = bd.documentospolizassg.First(Function(x) x.idDocumento = idDocumento)
+            Assert.False(d.DocumentoComprobado)
+            Assert.Equal("CARTA SUPLEMENTO", d.DescripcionTipo)
+            d.DocumentoComprobado = True
+            bd.SaveChanges()
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim d = bd.documentospolizassg.First(Function(x) x.idDocumento = idDocumento)
+            Assert.True(d.DocumentoComprobado)
+            Assert.InRange(d.FechaComprobacion.Value, Antes, Date.Now)
+            Assert.Equal(idUsuario, d.idUsuarioComprueba)
+            d.DocumentoComprobado = False
+            bd.SaveChanges()
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim d = bd.documentospolizassg.First(Function(x) x.idDocumento = idDocumento)
+            Assert.Null(d.FechaComprobacion)
+            Assert.Null(d.idUsuarioComprueba)
+        End Using
+    End Sub
+
+#End Region
+
+#Region "Tomador y clientes de la póliza"
+
+    <Fact>
+    Public Sub DatosTemporalesDelTomadorDesdeElClienteDesdeSuVinculoYVaciados()
+        Dim u = Unico()
+        Dim Municipio = "M" & u, Provincia = "P" & u
+        Inserta("INSERT INTO provincias (CodigoProvincia, Nombre) VALUES ({0}, 'Valencia')", Provincia)
+        Inserta("INSERT INTO municipios (CodigoMunicipio, CodigoProvincia, Nombre) VALUES ({0}, {1}, 'Gandia')", Municipio, Provincia)
+        Dim idEntidad = NuevaEntidad("TOMADOR " & u, "600111222")
+        Dim idPrincipal = Inserta("INSERT INTO direcciones (idEntidad, Direccion, CodigoPostal, CodigoMunicipio) VALUES ({0}, 'CALLE MAYOR 1', '46700', {1})", idEntidad, Municipio)
+        Dim idOtra = Inserta("INSERT INTO direcciones (idEntidad, Direccion, CodigoPostal) VALUES ({0}, 'PLAYA 2', '46730')", idEntidad)
+        Inserta("UPDATE entidades SET idDireccionPrincipal = {0}, FechaNacimiento = '1980-05-01' WHERE idEntidad = {1}", idPrincipal, idEntidad)
+        Dim idPoliza = NuevaPoliza()
+        Dim idVinculo = NuevaEntidadPoliza(idPoliza, idEntidad, "TPR", idDireccion:=idOtra, Telefono1:="699000111")
+        Using bd As New gestionseltefenEntities()
+            Dim p = bd.polizassg.First(Function(x) x.idPoliza = idPoliza)
+            Dim Avisos As New List(Of String)
+            AddHandler p.PropertyChanged, Sub(s, e) Avisos.Add(e.PropertyName)
+            p.TomadorEsPagadorTmp = True
+            p.RellenaDatosTmpTomador(bd.entidades.First(Function(x) x.idEntidad = idEntidad))
+            Assert.Equal({"TOMADOR " & u, "CALLE MAYOR 1", "46700", Municipio, "Gandia", "Valencia", "600111222"},
+                         {p.RazonSocialTomadorTmp, p.DomicilioTomadorTmp, p.CodigoPostalTomadorTmp, p.CodigoPoblacionTomadorTmp, p.PoblacionTomadorTmp, p.ProvinciaTomadorTmp, p.TelefonoTomador1Tmp})
+            Assert.False(p.TomadorEsPagadorTmp)
+            Assert.Equal(#5/1/1980#, p.FechaNacimientoTomadorTmp.Value)
+            Assert.Equal(17, Avisos.Count)
+            Assert.All(Avisos, Sub(x) Assert.NotNull(GetType(polizassg).GetProperty(x)))
+
+            p.RellenaDatosTmpTomador(bd.entidadespolizas.First(Function(x) x.idEntidadPoliza = idVinculo))
+            Assert.Equal({"PLAYA 2", "46730", "699000111"}, {p.DomicilioTomadorTmp, p.CodigoPostalTomadorTmp, p.TelefonoTomador1Tmp})
+            Assert.Equal({True, True, False, False}, {p.TomadorEsPropietarioTmp, p.TomadorEsPagadorTmp, p.TomadorEsConductorHabitualTmp, p.TomadorEsConductorOcasionalTmp})
+
+            p.VaciaDatosTmpTomador()
+            Assert.Equal({"", "", "", ""}, {p.RazonSocialTomadorTmp, p.DomicilioTomadorTmp, p.ProvinciaTomadorTmp, p.TelefonoTomador1Tmp})
+            Assert.False(p.TomadorEsPropietarioTmp OrElse p.TomadorEsPagadorTmp)
+            Assert.Null(p.FechaNacimientoTomadorTmp)
+            Assert.Equal(51, Avisos.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TomadorSinDireccionOSinClienteConservaLosDatosAnteriores()
+        Dim u = Unico()
+        Dim idEntidad = NuevaEntidad("SIN DIRECCION " & u)
+        Dim idSinMunicipio = NuevaEntidad("SIN MUNICIPIO " & u)
+        Dim idDireccion = Inserta("INSERT INTO direcciones (idEntidad, Direccion, CodigoPostal) VALUES ({0}, 'CAMINO 3', '12001')", idSinMunicipio)
+        Inserta("UPDATE entidades SET idDireccionPrincipal = {0} WHERE idEntidad = {1}", idDireccion, idSinMunicipio)
+        Dim idPoliza = NuevaPoliza()
+        Using bd As New gestionseltefenEntities()
+            Dim p = bd.polizassg.First(Function(x) x.idPoliza = idPoliza)
+            p.DomicilioTomadorTmp = "ANTERIOR"
+            p.PoblacionTomadorTmp = "ANTERIOR"
+            p.RellenaDatosTmpTomador(bd.entidades.First(Function(x) x.idEntidad = idEntidad))
+            Assert.Equal("SIN DIRECCION " & u, p.RazonSocialTomadorTmp)
+            Assert.Equal("ANTERIOR", p.DomicilioTomadorTmp)
+            p.RellenaDatosTmpTomador(bd.entidades.First(Function(x) x.idEntidad = idSinMunicipio))
+            Assert.Equal("CAMINO 3", p.DomicilioTomadorTmp)
+            Assert.Equal("ANTERIOR", p.PoblacionTomadorTmp)
+            p.RellenaDatosTmpTomador(New entidadespolizas With {.Telefono1 = "611000000", .EsPagador = True})
+            Assert.Equal("SIN MUNICIPIO " & u, p.RazonSocialTomadorTmp)
+            Assert.False(p.TomadorEsPagadorTmp)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientesDeLaPolizaPorSuPapel()
+        Dim u = Unico()
+        Dim idPoliza = NuevaPoliza()
+        Dim Propietario = NuevaEntidad("PROPIETARIO " & u), Conductor = NuevaEntidad("CONDUCTOR " & u), Pagador = NuevaEntidad("PAGADOR " & u)
+        Dim Ocasional = NuevaEntidad("OCASIONAL " & u), Asegurado = NuevaEntidad("ASEGURADO " & u)
+        Dim idDireccion = Inserta("INSERT INTO direcciones (idEntidad, Direccion) VALUES ({0}, 'NAVE 7')", Propietario)
+        NuevaEntidadPoliza(idPoliza, Propietario, "R", idDireccion:=idDireccion, Telefono1:="961000001")
+        NuevaEntidadPoliza(idPoliza, Conductor, "C", Telefono1:="961000002")
+        NuevaEntidadPoliza(idPoliza, Pagador, "P", Telefono1:="961000003")
+        NuevaEntidadPoliza(idPoliza, Ocasional, "O")
+        NuevaEntidadPoliza(idPoliza, Asegurado, "", "Asegurado3")
+        Using bd As New gestionseltefenEntities()
+            Dim p = bd.polizassg.First(Function(x) x.idPoliza = idPoliza)
+            Assert.Equal({"PROPIETARIO " & u, "CONDUCTOR " & u, "PAGADOR " & u, "OCASIONAL " & u, "ASEGURADO " & u},
+                         {p.Propietario.RazonSocial, p.Conductor.RazonSocial, p.Pagador.RazonSocial, p.ConductorOcasional.RazonSocial, p.Asegurado3.RazonSocial})
+            Assert.Equal("NAVE 7", p.DireccionPropietario.Direccion)
+            Assert.Equal({"961000001", "961000002", "961000003"}, {p.Telefono1Propietario, p.Telefono1Conductor, p.Telefono1Pagador})
+            Assert.Null(p.Asegurado1)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SinClienteEnUnPapelDaNadaOVacioYConVariosElPrimero()
+        Dim u = Unico()
+        Dim idPoliza = NuevaPoliza()
+        NuevaEntidadPoliza(idPoliza, NuevaEntidad("PRIMERO " & u), "RC", "Asegurado1")
+        NuevaEntidadPoliza(idPoliza, NuevaEntidad("SEGUNDO " & u), "RC", "Asegurado1")
+        Dim idVacia = NuevaPoliza()
+        NuevaEntidadPoliza(idVacia, NuevaEntidad("SOLO TOMADOR " & u), "T", "asegurado2")
+        Using bd As New gestionseltefenEntities()
+            Dim p = bd.polizassg.First(Function(x) x.idPoliza = idPoliza)
+            Assert.Equal({"PRIMERO " & u, "PRIMERO " & u, "PRIMERO " & u}, {p.Propietario.RazonSocial, p.Conductor.RazonSocial, p.Asegurado1.RazonSocial})
+            Assert.Equal({"", "", ""}, {p.Telefono1Propietario, p.Telefono2Conductor, p.EmailPropietario})
+            Assert.Null(p.DireccionConductor)
+            Dim v = bd.polizassg.First(Function(x) x.idPoliza = idVacia)
+            Assert.Equal(New Object() {Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing},
+                         New Object() {v.Propietario, v.DireccionPropietario, v.Conductor, v.Pagador, v.DireccionPagador, v.ConductorOcasional, v.Asegurado2})
+            Assert.Equal({"", "", "", "", ""}, {v.Telefono1Propietario, v.EmailConductor, v.Telefono1Pagador, v.Telefono2Pagador, v.EmailPagador})
+        End Using
+    End Sub
+
+#End Region
+
+End Class
