@@ -223,4 +223,164 @@ Public Class PolizasTests
 
 #End Region
 
+#Region "Listados"
+
+    Private Shared Function NuevoRecibo(idPoliza As Integer, Codigo As String, Efecto As Date, Optional Baja As Date? = Nothing) As Integer
+        Return Inserta("INSERT INTO recibos (idPoliza, idTipo, CodigoRecibo, FechaEfecto, FechaVencimiento, FechaBaja) VALUES ({0}, {1}, {2}, {3}, {4}, {5})",
+                       idPoliza, IdEnumeracion("TRC.CX"), Codigo, Efecto, Efecto.AddYears(1), Baja)
+    End Function
+
+    <Fact>
+    Public Sub ListadoGenericoConElUltimoReciboVivo()
+        Dim u = Unico()
+        Dim idPoliza = NuevaPoliza(IdEnumeracion("TIPP.BA"))
+        Inserta("UPDATE polizassg SET Matricula = '1234ABC', idTipoCobro = {0} WHERE idPoliza = {1}", IdEnumeracion("TIPP.CIA"), idPoliza)
+        NuevaEntidadPoliza(idPoliza, NuevaEntidad("TOMADOR " & u), "T", Telefono1:="963000000")
+        NuevoRecibo(idPoliza, "R1", #1/1/2023#)
+        NuevoRecibo(idPoliza, "R2", #1/1/2024#)
+        NuevoRecibo(idPoliza, "R3", #1/1/2025#, #2/1/2025#)
+        Using bd As New gestionseltefenEntities()
+            Dim l As New ListadoGenerico(bd.polizassg.First(Function(x) x.idPoliza = idPoliza))
+            Assert.Equal(idPoliza, l.NumeroPropuesta)
+            Assert.Equal({"1234ABC", "ASEGURADORA", "AU - AUTOS", "Banco", "Cobro por la compañía", "TOMADOR " & u, "963000000"},
+                         {l.Matrícula, l.Compañía, l.Ramo, l.TipoPago, l.TipoCobro, l.Tomador, l.Teléfono1})
+            Assert.Equal("R2", l.UltimoRecibo)
+            Assert.Equal(#1/1/2024#, l.FechaEfectoUltimoRecibo.Value)
+            Assert.Equal(#1/1/2025#, l.FechaVencimientoUltimoRecibo.Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ListadoGenericoSinTomadorNiReciboVivo()
+        Dim idPoliza = NuevaPoliza()
+        NuevoRecibo(idPoliza, "R1", #1/1/2024#, #3/1/2024#)
+        Using bd As New gestionseltefenEntities()
+            Dim l As New ListadoGenerico(bd.polizassg.First(Function(x) x.idPoliza = idPoliza))
+            Assert.Equal(New Object() {Nothing, Nothing, Nothing, Nothing, Nothing}, New Object() {l.CIFTomador, l.Tomador, l.Email, l.UltimoRecibo, l.FechaEfectoUltimoRecibo})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PropuestasRealizadasPendientesDeEmitirOEmitidas()
+        Dim u = Unico()
+        Dim idPendiente = NuevaPoliza()
+        Dim idEmitida = NuevaPoliza(FechaReciboCompania:=#2/15/2024#)
+        NuevaEntidadPoliza(idEmitida, NuevaEntidad("TOMADOR " & u, "600000001"), "T")
+        Dim idSinAlta = NuevaPoliza()
+        Inserta("UPDATE polizassg SET NumeroSuplemento = 2 WHERE idPoliza = {0}", idEmitida)
+        Inserta("UPDATE polizassg SET FechaAlta = NULL WHERE idPoliza = {0}", idSinAlta)
+        Using bd As New gestionseltefenEntities()
+            Dim Pendiente As New ListadoPropuestasRealizadas(bd.polizassg.First(Function(x) x.idPoliza = idPendiente))
+            Assert.Equal({"PENDIENTE EMITIR CIA.", "* DESCONOCIDO *", "", "ASEGURADORA"}, {Pendiente.Estado, Pendiente.Tomador, Pendiente.Teléfono, Pendiente.Compañia})
+            Assert.Equal(#2/1/2024#, Pendiente.FechaPropuesta)
+            Assert.Null(Pendiente.FechaPoliza)
+            Assert.Throws(Of InvalidOperationException)(Function() New ListadoPropuestasRealizadas(bd.polizassg.First(Function(x) x.idPoliza = idSinAlta)))
+            Dim p = bd.polizassg.First(Function(x) x.idPoliza = idEmitida)
+            Dim Emitida As New ListadoPropuestasRealizadas(p)
+            Assert.Equal({"EMITIDA", "TOMADOR " & u, "600000001", p.NumeroPoliza & " (2)"}, {Emitida.Estado, Emitida.Tomador, Emitida.Teléfono, Emitida.NumeroPolizaSuplemento})
+            Assert.Equal(#2/15/2024#, Emitida.FechaPoliza.Value)
+        End Using
+    End Sub
+
+#End Region
+
+#Region "Pólizas agrarias"
+
+    Private Shared Function NuevoAgente(Codigo As String, Nombre As String) As Integer
+        Return Inserta("INSERT INTO agentes (Codigo, Nombre) VALUES ({0}, {1})", Codigo, Nombre)
+    End Function
+
+    Private Shared Function NuevoSubagente(idAgente As Integer, Codigo As String) As Integer
+        Return Inserta("INSERT INTO subagentes (Codigo, Nombre, idAgente) VALUES ({0}, {0}, {1})", Codigo, idAgente)
+    End Function
+
+    ''' <summary>An agricultural policy of the agent and sub-agent, insured by a party with a principal address.</summary>
+    Private Shared Function NuevaPolizaAgraria(idAgente As Integer, idSubagente As Integer?) As Integer
+        Dim u = Unico()
+        Dim idLinea = Inserta("INSERT INTO planeslineas (planLinea, descripcion) VALUES ('2024-309', 'CEREALES')")
+        Dim idCia = Inserta("INSERT INTO companias (Nombre, FormaLiquidacion, LimiteRemesa) VALUES ('AGROSEGURO', 0, 0)")
+        Dim idTomador = NuevaEntidad("TOMADOR " & u)
+        Dim idAsegurado = NuevaEntidad("ASEGURADO " & u, "976000000")
+        Dim idDireccion = Inserta("INSERT INTO direcciones (idEntidad, Direccion, CodigoPostal) VALUES ({0}, 'FINCA 1', '28001')", idAsegurado)
+        Inserta("UPDATE entidades SET idDireccionPrincipal = {0}, Email = 'asegurado@localhost' WHERE idEntidad = {1}", idDireccion, idAsegurado)
+        Return Inserta("INSERT INTO polizasagrario (poliza, fechaPoliza, idPlanLinea, idAgente, idCia, idTomador, idAsegurado, idDomicilioAsegurado, idSubagente, telefono1Asegurado, emailAsegurado) VALUES ({0}, '2024-04-01', {1}, {2}, {3}, {4}, {5}, {6}, {7}, '699999999', '')",
+                       "A" & u, idLinea, idAgente, idCia, idTomador, idAsegurado, idDireccion, idSubagente)
+    End Function
+
+    <Fact>
+    Public Sub ListadoYDatosDeUnaPolizaAgraria()
+        Dim idAgente = NuevoAgente("12", "NORTE")
+        Dim id = NuevaPolizaAgraria(idAgente, NuevoSubagente(idAgente, "0731"))
+        Using bd As New gestionseltefenEntities()
+            Dim p = bd.polizasagrario.First(Function(x) x.idPolizaAgrario = id)
+            Dim l = p.AListadoGenericoPA()
+            Assert.Equal({p.poliza, "CEREALES", "AGROSEGURO", p.entidades1.CIF, p.Asegurado.RazonSocial, "699999999", "", "asegurado@localhost"},
+                         {l.NumeroPóliza, l.Línea, l.Compañía, l.CIFAsegurado, l.Asegurado, l.Teléfono1, l.Teléfono2, l.Email})
+            Assert.StartsWith("ASEGURADO ", l.Asegurado)
+            Assert.StartsWith("TOMADOR ", p.Tomador.RazonSocial)
+            Assert.Equal({"FINCA 1", "12-NORTE", "NO", "28"}, {p.DireccionAsegurado.Direccion, p.CodNomAgente, p.Fraccio, p.ProvinciaAsegurado})
+            Assert.Equal(p.idSubagente, p.idSubAgente_Especial)
+            Assert.Equal("2024-309, CEREALES", p.planeslineas.PlanesLineasDescripcion)
+            p.fraccionada = True
+            p.planeslineas.descripcion = Nothing
+            p.entidades1.direcciones1.CodigoPostal = "28"
+            Assert.Equal({"SI", "2024-309, ", ""}, {p.Fraccio, p.planeslineas.PlanesLineasDescripcion, p.ProvinciaAsegurado})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SubagenteEspecialDelAgenteDeCodigoPropioEsElDeSuGrupo()
+        Dim idAgente = NuevoAgente("000047002186", "ESPECIAL")
+        NuevoSubagente(NuevoAgente("000047002186", "ESPECIAL 2"), "1200")
+        Dim idGrupo = NuevoSubagente(idAgente, "1200")
+        Dim idConGrupo = NuevaPolizaAgraria(idAgente, NuevoSubagente(idAgente, "1203"))
+        Dim idSinGrupo = NuevaPolizaAgraria(idAgente, NuevoSubagente(idAgente, "3405"))
+        Dim idSinSubagente = NuevaPolizaAgraria(idAgente, Nothing)
+        Using bd As New gestionseltefenEntities()
+            Dim Especial = Function(id As Integer) bd.polizasagrario.First(Function(x) x.idPolizaAgrario = id).idSubAgente_Especial
+            Assert.Equal(idGrupo, Especial(idConGrupo))
+            Assert.Null(Especial(idSinGrupo))
+            Assert.Null(Especial(idSinSubagente))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PorcentajesDeLaModificacionSobreLaPrimaComercialNeta()
+        Dim id = NuevaPolizaAgraria(NuevoAgente("13", "SUR"), Nothing)
+        Dim idModificacion As Integer
+        Using bd As New gestionseltefenEntities()
+            idModificacion = Inserta("INSERT INTO modificacionespolizasagrario (idPolizaAgrario, idTipoModificacion, idLinea, primaComercialNeta, previstasIncentivoAgente, previstasComisionAgente, previstasIncentivoSeltefen, previstasComisionSeltefen, previstasNIFNuevo, previstasTomadorPropio, totalPrevistas) VALUES ({0}, {1}, {2}, 3000, 150, 60, 90, 30, 15, 0, 300)",
+                                     id, NuevaEnumeracion("Regularización", 9), bd.polizasagrario.First(Function(x) x.idPolizaAgrario = id).idPlanLinea)
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim m = bd.modificacionespolizasagrario.First(Function(x) x.idModificacionPolizasAgrario = idModificacion)
+            Assert.Equal({5.0, 2, 3, 1, 0.5, 0, 10}, {m.PorIncAge, m.PorComAge, m.PorIncAse, m.PorComAse, m.PorNifNue, m.PorTomPro, m.PorTotComPre})
+            m.previstasNIFNuevo = Nothing
+            Assert.Throws(Of InvalidOperationException)(Function() m.PorNifNue)
+            m.primaComercialNeta = 0
+            Assert.Equal(Double.PositiveInfinity, m.PorIncAge)
+            Assert.True(Double.IsNaN(m.PorTomPro))
+        End Using
+    End Sub
+
+#End Region
+
+#Region "Pólizas EIAC"
+
+    <Fact>
+    Public Sub PolizaEIACReducidaConSuTomador()
+        Dim p As New PolizaEIAC_Seltefen With {.NumeroPoliza = "EIAC-1", .Ramo = "AUTOS", .Compañia = "ASEGURADORA", .FechaAnulacion = #6/1/2024#,
+                                               .Matricula = "1234ABC", .NumeroFichero = 7, .Mensaje = "Sin IBAN"}
+        Assert.Equal("", New PolizaEIAC_Seltefen_Reducida(p).Tomador)
+        p.Asegurados.Add(New AseguradoEIAC_Seltefen With {.RazonSocial = "CONDUCTOR", .EsConductorHabitual = True})
+        p.Asegurados.Add(New AseguradoEIAC_Seltefen With {.RazonSocial = "TOMADORA", .EsTomador = True})
+        p.Asegurados.Add(New AseguradoEIAC_Seltefen With {.RazonSocial = "OTRA", .EsTomador = True})
+        Dim r As New PolizaEIAC_Seltefen_Reducida(p)
+        Assert.Equal({"EIAC-1", "AUTOS", "ASEGURADORA", "1234ABC", "TOMADORA", "Sin IBAN"}, {r.NumeroPoliza, r.Ramo, r.Compañia, r.Matricula, r.Tomador, r.MensajeError})
+        Assert.Equal(#6/1/2024#, r.FechaAnulacion.Value)
+        Assert.Equal(7, r.NumeroFichero)
+    End Sub
+
+#End Region
+
 End Class
