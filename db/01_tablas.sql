@@ -744,6 +744,7 @@ CREATE TABLE `enumeraciones` (
   `ValorAlfabetico4` LONGTEXT,
   `ValorNumerico4` DOUBLE,
   `idGrupoEnumeracion` INT NOT NULL,
+  `Oculto` TINYINT(1),
   PRIMARY KEY (`idEnumeracion`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `epiban` (
@@ -1382,6 +1383,26 @@ CREATE TABLE `polizassg` (
   `Observaciones` LONGTEXT,
   `idFichero` INT,
   `idFicheroCompania` INT,
+  `FechaEnvioCompania` DATETIME,
+  `FechaEfecto` DATETIME NOT NULL,
+  `idAgente` INT NOT NULL,
+  `idModelo` INT,
+  `idUsuario` INT,
+  `FechaIncorporacionPropuesta` DATETIME,
+  `RechazoSuplemento` TINYINT(1) NOT NULL,
+  `idMultitarificador` INT,
+  `Coberturas` LONGTEXT,
+  `Garantias` LONGTEXT,
+  `FechaMandato` DATETIME,
+  `NumeroDirectorio` INT,
+  `IBAN` LONGTEXT,
+  `DescripcionSuplemento` LONGTEXT,
+  `idSituacion` INT,
+  `idFicheroPresupuesto` INT,
+  `FechaAceptacionPresupuesto` DATETIME,
+  `idOrigenPresupuesto` INT,
+  `ReferenciaSeltefen` LONGTEXT,
+  `FechaDocumentosSuplementoRevisado` DATETIME,
   PRIMARY KEY (`idPoliza`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `procesos` (
@@ -1419,6 +1440,7 @@ CREATE TABLE `ramos` (
   `idRamo` INT NOT NULL AUTO_INCREMENT,
   `Codigo` LONGTEXT,
   `Descripcion` LONGTEXT,
+  `idFamilia` INT,
   PRIMARY KEY (`idRamo`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `ramosdgs` (
@@ -1622,6 +1644,7 @@ CREATE TABLE `usuarios` (
   `email` LONGTEXT,
   `idGrupo` INT,
   `idGrupoBD` INT,
+  `Nombre` LONGTEXT,
   PRIMARY KEY (`idUsuario`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 ALTER TABLE `conexionesbd` ADD CONSTRAINT `fk_Conexionesbd_Grupobd` FOREIGN KEY (`idgrupobd`) REFERENCES `grupobd` (`idGrupoBD`);

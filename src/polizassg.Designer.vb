@@ -412,6 +412,406 @@ Partial Public Class polizassg
     Partial Private Sub OnidFicheroCompaniaChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property FechaEnvioCompania() As Nullable(Of Date)
+        Get
+            Return _FechaEnvioCompania
+        End Get
+        Set(value As Nullable(Of Date))
+            OnFechaEnvioCompaniaChanging(value)
+            ReportPropertyChanging("FechaEnvioCompania")
+            _FechaEnvioCompania = StructuralObject.SetValidValue(value, "FechaEnvioCompania")
+            ReportPropertyChanged("FechaEnvioCompania")
+            OnFechaEnvioCompaniaChanged()
+        End Set
+    End Property
+    Private _FechaEnvioCompania As Nullable(Of Date)
+    Partial Private Sub OnFechaEnvioCompaniaChanging(value As Nullable(Of Date))
+    End Sub
+    Partial Private Sub OnFechaEnvioCompaniaChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <DataMemberAttribute()>
+    Public Property FechaEfecto() As Date
+        Get
+            Return _FechaEfecto
+        End Get
+        Set(value As Date)
+            OnFechaEfectoChanging(value)
+            ReportPropertyChanging("FechaEfecto")
+            _FechaEfecto = StructuralObject.SetValidValue(value, "FechaEfecto")
+            ReportPropertyChanged("FechaEfecto")
+            OnFechaEfectoChanged()
+        End Set
+    End Property
+    Private _FechaEfecto As Date
+    Partial Private Sub OnFechaEfectoChanging(value As Date)
+    End Sub
+    Partial Private Sub OnFechaEfectoChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <DataMemberAttribute()>
+    Public Property idAgente() As Integer
+        Get
+            Return _idAgente
+        End Get
+        Set(value As Integer)
+            OnidAgenteChanging(value)
+            ReportPropertyChanging("idAgente")
+            _idAgente = StructuralObject.SetValidValue(value, "idAgente")
+            ReportPropertyChanged("idAgente")
+            OnidAgenteChanged()
+        End Set
+    End Property
+    Private _idAgente As Integer
+    Partial Private Sub OnidAgenteChanging(value As Integer)
+    End Sub
+    Partial Private Sub OnidAgenteChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property idModelo() As Nullable(Of Integer)
+        Get
+            Return _idModelo
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnidModeloChanging(value)
+            ReportPropertyChanging("idModelo")
+            _idModelo = StructuralObject.SetValidValue(value, "idModelo")
+            ReportPropertyChanged("idModelo")
+            OnidModeloChanged()
+        End Set
+    End Property
+    Private _idModelo As Nullable(Of Integer)
+    Partial Private Sub OnidModeloChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnidModeloChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property idUsuario() As Nullable(Of Integer)
+        Get
+            Return _idUsuario
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnidUsuarioChanging(value)
+            ReportPropertyChanging("idUsuario")
+            _idUsuario = StructuralObject.SetValidValue(value, "idUsuario")
+            ReportPropertyChanged("idUsuario")
+            OnidUsuarioChanged()
+        End Set
+    End Property
+    Private _idUsuario As Nullable(Of Integer)
+    Partial Private Sub OnidUsuarioChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnidUsuarioChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property FechaIncorporacionPropuesta() As Nullable(Of Date)
+        Get
+            Return _FechaIncorporacionPropuesta
+        End Get
+        Set(value As Nullable(Of Date))
+            OnFechaIncorporacionPropuestaChanging(value)
+            ReportPropertyChanging("FechaIncorporacionPropuesta")
+            _FechaIncorporacionPropuesta = StructuralObject.SetValidValue(value, "FechaIncorporacionPropuesta")
+            ReportPropertyChanged("FechaIncorporacionPropuesta")
+            OnFechaIncorporacionPropuestaChanged()
+        End Set
+    End Property
+    Private _FechaIncorporacionPropuesta As Nullable(Of Date)
+    Partial Private Sub OnFechaIncorporacionPropuestaChanging(value As Nullable(Of Date))
+    End Sub
+    Partial Private Sub OnFechaIncorporacionPropuestaChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <DataMemberAttribute()>
+    Public Property RechazoSuplemento() As Boolean
+        Get
+            Return _RechazoSuplemento
+        End Get
+        Set(value As Boolean)
+            OnRechazoSuplementoChanging(value)
+            ReportPropertyChanging("RechazoSuplemento")
+            _RechazoSuplemento = StructuralObject.SetValidValue(value, "RechazoSuplemento")
+            ReportPropertyChanged("RechazoSuplemento")
+            OnRechazoSuplementoChanged()
+        End Set
+    End Property
+    Private _RechazoSuplemento As Boolean
+    Partial Private Sub OnRechazoSuplementoChanging(value As Boolean)
+    End Sub
+    Partial Private Sub OnRechazoSuplementoChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property idMultitarificador() As Nullable(Of Integer)
+        Get
+            Return _idMultitarificador
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnidMultitarificadorChanging(value)
+            ReportPropertyChanging("idMultitarificador")
+            _idMultitarificador = StructuralObject.SetValidValue(value, "idMultitarificador")
+            ReportPropertyChanged("idMultitarificador")
+            OnidMultitarificadorChanged()
+        End Set
+    End Property
+    Private _idMultitarificador As Nullable(Of Integer)
+    Partial Private Sub OnidMultitarificadorChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnidMultitarificadorChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property Coberturas() As String
+        Get
+            Return _Coberturas
+        End Get
+        Set(value As String)
+            OnCoberturasChanging(value)
+            ReportPropertyChanging("Coberturas")
+            _Coberturas = StructuralObject.SetValidValue(value, True, "Coberturas")
+            ReportPropertyChanged("Coberturas")
+            OnCoberturasChanged()
+        End Set
+    End Property
+    Private _Coberturas As String
+    Partial Private Sub OnCoberturasChanging(value As String)
+    End Sub
+    Partial Private Sub OnCoberturasChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property Garantias() As String
+        Get
+            Return _Garantias
+        End Get
+        Set(value As String)
+            OnGarantiasChanging(value)
+            ReportPropertyChanging("Garantias")
+            _Garantias = StructuralObject.SetValidValue(value, True, "Garantias")
+            ReportPropertyChanged("Garantias")
+            OnGarantiasChanged()
+        End Set
+    End Property
+    Private _Garantias As String
+    Partial Private Sub OnGarantiasChanging(value As String)
+    End Sub
+    Partial Private Sub OnGarantiasChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property FechaMandato() As Nullable(Of Date)
+        Get
+            Return _FechaMandato
+        End Get
+        Set(value As Nullable(Of Date))
+            OnFechaMandatoChanging(value)
+            ReportPropertyChanging("FechaMandato")
+            _FechaMandato = StructuralObject.SetValidValue(value, "FechaMandato")
+            ReportPropertyChanged("FechaMandato")
+            OnFechaMandatoChanged()
+        End Set
+    End Property
+    Private _FechaMandato As Nullable(Of Date)
+    Partial Private Sub OnFechaMandatoChanging(value As Nullable(Of Date))
+    End Sub
+    Partial Private Sub OnFechaMandatoChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property NumeroDirectorio() As Nullable(Of Integer)
+        Get
+            Return _NumeroDirectorio
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnNumeroDirectorioChanging(value)
+            ReportPropertyChanging("NumeroDirectorio")
+            _NumeroDirectorio = StructuralObject.SetValidValue(value, "NumeroDirectorio")
+            ReportPropertyChanged("NumeroDirectorio")
+            OnNumeroDirectorioChanged()
+        End Set
+    End Property
+    Private _NumeroDirectorio As Nullable(Of Integer)
+    Partial Private Sub OnNumeroDirectorioChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnNumeroDirectorioChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property IBAN() As String
+        Get
+            Return _IBAN
+        End Get
+        Set(value As String)
+            OnIBANChanging(value)
+            ReportPropertyChanging("IBAN")
+            _IBAN = StructuralObject.SetValidValue(value, True, "IBAN")
+            ReportPropertyChanged("IBAN")
+            OnIBANChanged()
+        End Set
+    End Property
+    Private _IBAN As String
+    Partial Private Sub OnIBANChanging(value As String)
+    End Sub
+    Partial Private Sub OnIBANChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property DescripcionSuplemento() As String
+        Get
+            Return _DescripcionSuplemento
+        End Get
+        Set(value As String)
+            OnDescripcionSuplementoChanging(value)
+            ReportPropertyChanging("DescripcionSuplemento")
+            _DescripcionSuplemento = StructuralObject.SetValidValue(value, True, "DescripcionSuplemento")
+            ReportPropertyChanged("DescripcionSuplemento")
+            OnDescripcionSuplementoChanged()
+        End Set
+    End Property
+    Private _DescripcionSuplemento As String
+    Partial Private Sub OnDescripcionSuplementoChanging(value As String)
+    End Sub
+    Partial Private Sub OnDescripcionSuplementoChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property idSituacion() As Nullable(Of Integer)
+        Get
+            Return _idSituacion
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnidSituacionChanging(value)
+            ReportPropertyChanging("idSituacion")
+            _idSituacion = StructuralObject.SetValidValue(value, "idSituacion")
+            ReportPropertyChanged("idSituacion")
+            OnidSituacionChanged()
+        End Set
+    End Property
+    Private _idSituacion As Nullable(Of Integer)
+    Partial Private Sub OnidSituacionChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnidSituacionChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property idFicheroPresupuesto() As Nullable(Of Integer)
+        Get
+            Return _idFicheroPresupuesto
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnidFicheroPresupuestoChanging(value)
+            ReportPropertyChanging("idFicheroPresupuesto")
+            _idFicheroPresupuesto = StructuralObject.SetValidValue(value, "idFicheroPresupuesto")
+            ReportPropertyChanged("idFicheroPresupuesto")
+            OnidFicheroPresupuestoChanged()
+        End Set
+    End Property
+    Private _idFicheroPresupuesto As Nullable(Of Integer)
+    Partial Private Sub OnidFicheroPresupuestoChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnidFicheroPresupuestoChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property FechaAceptacionPresupuesto() As Nullable(Of Date)
+        Get
+            Return _FechaAceptacionPresupuesto
+        End Get
+        Set(value As Nullable(Of Date))
+            OnFechaAceptacionPresupuestoChanging(value)
+            ReportPropertyChanging("FechaAceptacionPresupuesto")
+            _FechaAceptacionPresupuesto = StructuralObject.SetValidValue(value, "FechaAceptacionPresupuesto")
+            ReportPropertyChanged("FechaAceptacionPresupuesto")
+            OnFechaAceptacionPresupuestoChanged()
+        End Set
+    End Property
+    Private _FechaAceptacionPresupuesto As Nullable(Of Date)
+    Partial Private Sub OnFechaAceptacionPresupuestoChanging(value As Nullable(Of Date))
+    End Sub
+    Partial Private Sub OnFechaAceptacionPresupuestoChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property idOrigenPresupuesto() As Nullable(Of Integer)
+        Get
+            Return _idOrigenPresupuesto
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnidOrigenPresupuestoChanging(value)
+            ReportPropertyChanging("idOrigenPresupuesto")
+            _idOrigenPresupuesto = StructuralObject.SetValidValue(value, "idOrigenPresupuesto")
+            ReportPropertyChanged("idOrigenPresupuesto")
+            OnidOrigenPresupuestoChanged()
+        End Set
+    End Property
+    Private _idOrigenPresupuesto As Nullable(Of Integer)
+    Partial Private Sub OnidOrigenPresupuestoChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnidOrigenPresupuestoChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property ReferenciaSeltefen() As String
+        Get
+            Return _ReferenciaSeltefen
+        End Get
+        Set(value As String)
+            OnReferenciaSeltefenChanging(value)
+            ReportPropertyChanging("ReferenciaSeltefen")
+            _ReferenciaSeltefen = StructuralObject.SetValidValue(value, True, "ReferenciaSeltefen")
+            ReportPropertyChanged("ReferenciaSeltefen")
+            OnReferenciaSeltefenChanged()
+        End Set
+    End Property
+    Private _ReferenciaSeltefen As String
+    Partial Private Sub OnReferenciaSeltefenChanging(value As String)
+    End Sub
+    Partial Private Sub OnReferenciaSeltefenChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property FechaDocumentosSuplementoRevisado() As Nullable(Of Date)
+        Get
+            Return _FechaDocumentosSuplementoRevisado
+        End Get
+        Set(value As Nullable(Of Date))
+            OnFechaDocumentosSuplementoRevisadoChanging(value)
+            ReportPropertyChanging("FechaDocumentosSuplementoRevisado")
+            _FechaDocumentosSuplementoRevisado = StructuralObject.SetValidValue(value, "FechaDocumentosSuplementoRevisado")
+            ReportPropertyChanged("FechaDocumentosSuplementoRevisado")
+            OnFechaDocumentosSuplementoRevisadoChanged()
+        End Set
+    End Property
+    Private _FechaDocumentosSuplementoRevisado As Nullable(Of Date)
+    Partial Private Sub OnFechaDocumentosSuplementoRevisadoChanging(value As Nullable(Of Date))
+    End Sub
+    Partial Private Sub OnFechaDocumentosSuplementoRevisadoChanged()
+    End Sub
+
 #End Region
 
 #Region "Navigation Properties"

@@ -85,6 +85,26 @@ Partial Public Class ramos
     Partial Private Sub OnDescripcionChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property idFamilia() As Nullable(Of Integer)
+        Get
+            Return _idFamilia
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnidFamiliaChanging(value)
+            ReportPropertyChanging("idFamilia")
+            _idFamilia = StructuralObject.SetValidValue(value, "idFamilia")
+            ReportPropertyChanged("idFamilia")
+            OnidFamiliaChanged()
+        End Set
+    End Property
+    Private _idFamilia As Nullable(Of Integer)
+    Partial Private Sub OnidFamiliaChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnidFamiliaChanged()
+    End Sub
+
 #End Region
 
 #Region "Propiedades calculadas"

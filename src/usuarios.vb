@@ -105,6 +105,26 @@ Partial Public Class usuarios
     Partial Private Sub OnidGrupoBDChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property Nombre() As String
+        Get
+            Return _Nombre
+        End Get
+        Set(value As String)
+            OnNombreChanging(value)
+            ReportPropertyChanging("Nombre")
+            _Nombre = StructuralObject.SetValidValue(value, True, "Nombre")
+            ReportPropertyChanged("Nombre")
+            OnNombreChanged()
+        End Set
+    End Property
+    Private _Nombre As String
+    Partial Private Sub OnNombreChanging(value As String)
+    End Sub
+    Partial Private Sub OnNombreChanged()
+    End Sub
+
 #End Region
 
 End Class
