@@ -53,6 +53,7 @@ CREATE TABLE `agentes` (
   `IBAN` LONGTEXT,
   `FechaBaja` DATETIME,
   `idDireccion` INT,
+  `Oficina` LONGTEXT,
   PRIMARY KEY (`idAgente`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `agrupacionrecibossepa` (

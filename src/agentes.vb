@@ -186,6 +186,26 @@ Partial Public Class agentes
     Partial Private Sub OnidDireccionChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property Oficina() As String
+        Get
+            Return _Oficina
+        End Get
+        Set(value As String)
+            OnOficinaChanging(value)
+            ReportPropertyChanging("Oficina")
+            _Oficina = StructuralObject.SetValidValue(value, True, "Oficina")
+            ReportPropertyChanged("Oficina")
+            OnOficinaChanged()
+        End Set
+    End Property
+    Private _Oficina As String
+    Partial Private Sub OnOficinaChanging(value As String)
+    End Sub
+    Partial Private Sub OnOficinaChanged()
+    End Sub
+
 #End Region
 
 End Class
