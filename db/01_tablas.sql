@@ -744,6 +744,7 @@ CREATE TABLE `enumeraciones` (
   `ValorAlfabetico4` LONGTEXT,
   `ValorNumerico4` DOUBLE,
   `idGrupoEnumeracion` INT NOT NULL,
+  `Oculto` TINYINT(1),
   PRIMARY KEY (`idEnumeracion`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `epiban` (
@@ -1382,6 +1383,9 @@ CREATE TABLE `polizassg` (
   `Observaciones` LONGTEXT,
   `idFichero` INT,
   `idFicheroCompania` INT,
+  `Coberturas` LONGTEXT,
+  `DocumentosPendientesSubir` INT,
+  `DocumentosPendientesComprobar` INT,
   PRIMARY KEY (`idPoliza`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `procesos` (
@@ -1419,6 +1423,7 @@ CREATE TABLE `ramos` (
   `idRamo` INT NOT NULL AUTO_INCREMENT,
   `Codigo` LONGTEXT,
   `Descripcion` LONGTEXT,
+  `Familia` LONGTEXT,
   PRIMARY KEY (`idRamo`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `ramosdgs` (
@@ -1503,6 +1508,17 @@ CREATE TABLE `registrosverifactu` (
   `idRegistro` INT NOT NULL AUTO_INCREMENT,
   `idAplicacion` INT NOT NULL,
   `Estado` INT NOT NULL,
+  `idRespuestaVerifactu` INT,
+  `Operacion` INT,
+  `TipoFactura` INT,
+  `FechaGeneracion` DATETIME,
+  `idRegistroAnterior` INT,
+  `Huella` LONGTEXT,
+  `FechaEncadenado` DATETIME,
+  `ErrorVerifactu` LONGTEXT,
+  `Aplicacion` INT,
+  `OtrosDatos` LONGTEXT,
+  `idRegistroCorreccion` INT,
   PRIMARY KEY (`idRegistro`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `regularizacion` (

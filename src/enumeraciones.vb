@@ -190,6 +190,26 @@ Partial Public Class enumeraciones
     Partial Private Sub OnidGrupoEnumeracionChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property Oculto() As Nullable(Of Boolean)
+        Get
+            Return _Oculto
+        End Get
+        Set(value As Nullable(Of Boolean))
+            OnOcultoChanging(value)
+            ReportPropertyChanging("Oculto")
+            _Oculto = StructuralObject.SetValidValue(value, "Oculto")
+            ReportPropertyChanged("Oculto")
+            OnOcultoChanged()
+        End Set
+    End Property
+    Private _Oculto As Nullable(Of Boolean)
+    Partial Private Sub OnOcultoChanging(value As Nullable(Of Boolean))
+    End Sub
+    Partial Private Sub OnOcultoChanged()
+    End Sub
+
 #End Region
 
 #Region "Navigation Properties"

@@ -412,6 +412,66 @@ Partial Public Class polizassg
     Partial Private Sub OnidFicheroCompaniaChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property Coberturas() As String
+        Get
+            Return _Coberturas
+        End Get
+        Set(value As String)
+            OnCoberturasChanging(value)
+            ReportPropertyChanging("Coberturas")
+            _Coberturas = StructuralObject.SetValidValue(value, True, "Coberturas")
+            ReportPropertyChanged("Coberturas")
+            OnCoberturasChanged()
+        End Set
+    End Property
+    Private _Coberturas As String
+    Partial Private Sub OnCoberturasChanging(value As String)
+    End Sub
+    Partial Private Sub OnCoberturasChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property DocumentosPendientesSubir() As Nullable(Of Integer)
+        Get
+            Return _DocumentosPendientesSubir
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnDocumentosPendientesSubirChanging(value)
+            ReportPropertyChanging("DocumentosPendientesSubir")
+            _DocumentosPendientesSubir = StructuralObject.SetValidValue(value, "DocumentosPendientesSubir")
+            ReportPropertyChanged("DocumentosPendientesSubir")
+            OnDocumentosPendientesSubirChanged()
+        End Set
+    End Property
+    Private _DocumentosPendientesSubir As Nullable(Of Integer)
+    Partial Private Sub OnDocumentosPendientesSubirChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnDocumentosPendientesSubirChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property DocumentosPendientesComprobar() As Nullable(Of Integer)
+        Get
+            Return _DocumentosPendientesComprobar
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnDocumentosPendientesComprobarChanging(value)
+            ReportPropertyChanging("DocumentosPendientesComprobar")
+            _DocumentosPendientesComprobar = StructuralObject.SetValidValue(value, "DocumentosPendientesComprobar")
+            ReportPropertyChanged("DocumentosPendientesComprobar")
+            OnDocumentosPendientesComprobarChanged()
+        End Set
+    End Property
+    Private _DocumentosPendientesComprobar As Nullable(Of Integer)
+    Partial Private Sub OnDocumentosPendientesComprobarChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnDocumentosPendientesComprobarChanged()
+    End Sub
+
 #End Region
 
 #Region "Navigation Properties"
