@@ -26,6 +26,9 @@ Namespace tsl5
                 pcs("CertificatePassword") = PasswordCertificado
             End If
             pcs("CharSet") = "utf8mb4"
+            ' Stored procedure arguments go in the order the model declares them, without reading the
+            ' procedure's parameter list from the server.
+            pcs("CheckParameters") = False
             pcs("Pooling") = Pooling
             pcs("Connection Timeout") = Timeout
             Dim ecs As New EntityConnectionStringBuilder
