@@ -812,6 +812,46 @@ Partial Public Class polizassg
     Partial Private Sub OnFechaDocumentosSuplementoRevisadoChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property DocumentosPendientesSubir() As Nullable(Of Integer)
+        Get
+            Return _DocumentosPendientesSubir
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnDocumentosPendientesSubirChanging(value)
+            ReportPropertyChanging("DocumentosPendientesSubir")
+            _DocumentosPendientesSubir = StructuralObject.SetValidValue(value, "DocumentosPendientesSubir")
+            ReportPropertyChanged("DocumentosPendientesSubir")
+            OnDocumentosPendientesSubirChanged()
+        End Set
+    End Property
+    Private _DocumentosPendientesSubir As Nullable(Of Integer)
+    Partial Private Sub OnDocumentosPendientesSubirChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnDocumentosPendientesSubirChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property DocumentosPendientesComprobar() As Nullable(Of Integer)
+        Get
+            Return _DocumentosPendientesComprobar
+        End Get
+        Set(value As Nullable(Of Integer))
+            OnDocumentosPendientesComprobarChanging(value)
+            ReportPropertyChanging("DocumentosPendientesComprobar")
+            _DocumentosPendientesComprobar = StructuralObject.SetValidValue(value, "DocumentosPendientesComprobar")
+            ReportPropertyChanged("DocumentosPendientesComprobar")
+            OnDocumentosPendientesComprobarChanged()
+        End Set
+    End Property
+    Private _DocumentosPendientesComprobar As Nullable(Of Integer)
+    Partial Private Sub OnDocumentosPendientesComprobarChanging(value As Nullable(Of Integer))
+    End Sub
+    Partial Private Sub OnDocumentosPendientesComprobarChanged()
+    End Sub
+
 #End Region
 
 #Region "Navigation Properties"
