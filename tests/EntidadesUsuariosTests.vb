@@ -43,7 +43,7 @@ Public Class EntidadesUsuariosTests
 
     Private Shared Function NuevaPoliza(Optional idRamo As Integer? = Nothing, Optional idSubagente As Integer? = Nothing, Optional FechaAlta As Date? = Nothing) As Integer
         Dim idCompania = Inserta("INSERT INTO companias (Nombre, FormaLiquidacion, LimiteRemesa) VALUES ('COMPAÑIA', 0, 0)")
-        Return Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaAlta, FechaVencimiento, idCompania, idRamo, idSubagente) VALUES ({0}, 0, {1}, '2030-01-01', {2}, {3}, {4})",
+        Return Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaAlta, FechaEfecto, FechaVencimiento, idAgente, RechazoSuplemento, idCompania, idRamo, idSubagente) VALUES ({0}, 0, {1}, '2025-01-01', '2030-01-01', 0, 0, {2}, {3}, {4})",
                        Unico(), FechaAlta, idCompania, If(idRamo, NuevoRamo("R" & Unico())), idSubagente)
     End Function
 

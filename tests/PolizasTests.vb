@@ -31,7 +31,7 @@ Public Class PolizasTests
     Private Shared Function NuevaPoliza(Optional idTipoPago As Integer? = Nothing, Optional idRamo As Integer? = Nothing, Optional FechaReciboCompania As Date? = Nothing) As Integer
         Dim idCompania = Inserta("INSERT INTO companias (Nombre, FormaLiquidacion, LimiteRemesa) VALUES ('ASEGURADORA', 0, 0)")
         If idRamo Is Nothing Then idRamo = Inserta("INSERT INTO ramos (Codigo, Descripcion) VALUES ('AU', 'AUTOS')")
-        Return Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaAlta, FechaReciboCompania, FechaVencimiento, idCompania, idRamo, idTipoPago) VALUES ({0}, 0, '2024-02-01', {1}, '2030-01-01', {2}, {3}, {4})",
+        Return Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaAlta, FechaReciboCompania, FechaEfecto, FechaVencimiento, idAgente, RechazoSuplemento, idCompania, idRamo, idTipoPago) VALUES ({0}, 0, '2024-02-01', {1}, '2024-03-01', '2030-01-01', 0, 0, {2}, {3}, {4})",
                        Unico(), FechaReciboCompania, idCompania, idRamo, idTipoPago)
     End Function
 
