@@ -114,6 +114,49 @@ Public Class PolizasTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DocumentoComprobadoEnLaFilaDeLaVistaConElNombreDelUsuario()
+        Dim idPoliza = NuevaPoliza()
+        Dim idDocumento = Inserta("INSERT INTO documentospolizassg (idPoliza, Obligatorio, Tipo) VALUES ({0}, 1, 99)", idPoliza)
+        tsl5.Utilidades.dsc.idUsuario = 41
+        tsl5.Utilidades.NombreUsuario = "ANA"
+        Using bd As New gestionseltefenEntities()
+            Dim d = bd.vf_documentospolizassgextendidas.Single(Function(x) x.idDocumento = idDocumento)
+            Assert.Equal("99", d.DescripcionTipo)
+            d.DocumentoComprobado = True
+            Assert.True(d.DocumentoComprobado)
+            Assert.Equal(41, d.idUsuarioComprueba)
+            Assert.Equal("ANA", d.UsuarioComprueba)
+            Assert.InRange(d.FechaComprobacion.Value, Date.Now.AddMinutes(-1), Date.Now)
+            d.DocumentoComprobado = False
+            Assert.Equal(New Object() {Nothing, Nothing, ""}, New Object() {d.FechaComprobacion, d.idUsuarioComprueba, d.UsuarioComprueba})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DocumentosPendientesDeSubirYDeComprobarDeUnaPoliza()
+        Dim idPoliza = NuevaPoliza()
+        Dim idOtra = NuevaPoliza()
+        Dim idFichero = Inserta("INSERT INTO ficheros () VALUES ()")
+        For Each d In {New With {.p = idPoliza, .o = 1, .f = CType(Nothing, Integer?), .c = CType(Nothing, Date?)},
+                       New With {.p = idPoliza, .o = 1, .f = CType(Nothing, Integer?), .c = CType(Nothing, Date?)},
+                       New With {.p = idPoliza, .o = 0, .f = CType(Nothing, Integer?), .c = CType(Nothing, Date?)},
+                       New With {.p = idPoliza, .o = 0, .f = CType(idFichero, Integer?), .c = CType(Nothing, Date?)},
+                       New With {.p = idPoliza, .o = 1, .f = CType(idFichero, Integer?), .c = CType(#1/1/2024#, Date?)},
+                       New With {.p = idOtra, .o = 1, .f = CType(Nothing, Integer?), .c = CType(Nothing, Date?)}}
+            Inserta("INSERT INTO documentospolizassg (idPoliza, Obligatorio, idFichero, FechaComprobacion, Tipo) VALUES ({0}, {1}, {2}, {3}, 0)", d.p, d.o, d.f, d.c)
+        Next
+        Using bd As New gestionseltefenEntities()
+            bd.ActualizaDocsPendientes(idPoliza)
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim p = bd.polizassg.First(Function(x) x.idPoliza = idPoliza)
+            Assert.Equal(2, p.DocumentosPendientesSubir)
+            Assert.Equal(1, p.DocumentosPendientesComprobar)
+            Assert.Null(bd.polizassg.First(Function(x) x.idPoliza = idOtra).DocumentosPendientesSubir)
+        End Using
+    End Sub
+
 #End Region
 
 #Region "Tomador y clientes de la póliza"
@@ -280,6 +323,57 @@ Public Class PolizasTests
             Assert.Equal({"EMITIDA", "TOMADOR " & u, "600000001", p.NumeroPoliza & " (2)"}, {Emitida.Estado, Emitida.Tomador, Emitida.Teléfono, Emitida.NumeroPolizaSuplemento})
             Assert.Equal(#2/15/2024#, Emitida.FechaPoliza.Value)
         End Using
+    End Sub
+
+#End Region
+
+#Region "Póliza extendida"
+
+    <Fact>
+    Public Sub DatosDeLaPolizaExtendidaParaListadosYWeb()
+        Dim idPoliza = NuevaPoliza(IdEnumeracion("TIPP.BA"))
+        Dim idTomador = NuevaEntidad("TOMADOR " & Unico())
+        Inserta("UPDATE entidades SET FechaNacimiento = {0} WHERE idEntidad = {1}", Date.Today.AddYears(-40), idTomador)
+        Inserta("UPDATE polizassg SET idSituacion = {0} WHERE idPoliza = {1}", IdEnumeracion("CABA.SUST"), idPoliza)
+        Inserta("INSERT INTO entidadespolizas (idPoliza, idEntidad, EsTomador, EsConductorHabitual, EsConductorOcasional, EsPagador, EsPropietario, Telefono1, Telefono2) VALUES ({0}, {1}, 1, 0, 0, 0, 0, '912345678', '612 345 678')", idPoliza, idTomador)
+        Using bd As New gestionseltefenEntities()
+            Dim v = bd.vf_polizasextendidas.Single(Function(x) x.idPoliza = idPoliza)
+            Assert.Equal({"", "ASEGURADORA/" & v.NumeroPoliza, "612 345 678", "Sustitución - Banco"}, {v.NumeroSuplemento_String, v.CiaNumeroPoliza, v.TelefonoMovilValido, v.Situacion_Web})
+            Assert.Equal(40, v.EdadTomador)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PolizaExtendidaConSuplementoSinTomadorNiSituacionYEdadRedondeada()
+        Dim idSinTomador = NuevaPoliza()
+        Inserta("UPDATE polizassg SET NumeroSuplemento = 3 WHERE idPoliza = {0}", idSinTomador)
+        Dim idPoliza = NuevaPoliza()
+        Dim idTomador = NuevaEntidad("TOMADOR " & Unico(), "+34 699-000-000")
+        Inserta("UPDATE entidades SET FechaNacimiento = {0} WHERE idEntidad = {1}", Date.Today.AddDays(-11177), idTomador)
+        NuevaEntidadPoliza(idPoliza, idTomador, "T")
+        Using bd As New gestionseltefenEntities()
+            Dim s = bd.vf_polizasextendidas.Single(Function(x) x.idPoliza = idSinTomador)
+            Assert.Equal({"3", "", ""}, {s.NumeroSuplemento_String, s.TelefonoMovilValido, s.Situacion_Web})
+            Assert.Null(s.EdadTomador)
+            Dim v = bd.vf_polizasextendidas.Single(Function(x) x.idPoliza = idPoliza)
+            Assert.Equal(31, v.EdadTomador)
+            Assert.Equal("+34 699-000-000", v.TelefonoMovilValido)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OrigenDelPresupuestoDeLaPolizaPorSuTipo()
+        Dim idAvant = NuevaPoliza()
+        Dim idEIAC = NuevaPoliza()
+        Inserta("UPDATE polizassg SET idOrigenPresupuesto = 5 WHERE idPoliza = {0}", idAvant)
+        Inserta("UPDATE polizassg SET idOrigenPresupuesto = 101 WHERE idPoliza = {0}", idEIAC)
+        Using bd As New gestionseltefenEntities()
+            Dim Origen = Function(id As Integer) CType(bd.vf_polizasextendidas.Single(Function(x) x.idPoliza = id).idOrigenPresupuesto.Value, polizassg.TiposPresupuestos)
+            Assert.Equal(polizassg.TiposPresupuestos.AVANT2, Origen(idAvant))
+            Assert.Equal(polizassg.TiposPresupuestos.FICHERO_EIAC, Origen(idEIAC))
+        End Using
+        Assert.Equal(Enumerable.Range(1, 17), [Enum].GetValues(GetType(polizassg.TiposPresupuestos)).Cast(Of Integer).Where(Function(x) x < 100))
+        Assert.Equal(100, CInt(polizassg.TiposPresupuestos.IMPORTACION_CSV_ALLIANZ_202111))
     End Sub
 
 #End Region
