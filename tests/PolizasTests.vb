@@ -13,10 +13,13 @@ Public Class PolizasTests
         Return Guid.NewGuid.ToString("N").Substring(0, 10).ToUpper
     End Function
 
-    Private Shared Function IdEnumeracion(Codigo As String) As Integer
+    ''' <summary>Id of the enumeration of the code; added to the group idGrupo when it is missing and a group is given.</summary>
+    Private Shared Function IdEnumeracion(Codigo As String, Optional idGrupo As Integer = 0) As Integer
         Using bd As New gestionseltefenEntities()
-            Return bd.enumeraciones.First(Function(x) x.Codigo = Codigo).idEnumeracion
+            Dim e = bd.enumeraciones.FirstOrDefault(Function(x) x.Codigo = Codigo)
+            If e IsNot Nothing OrElse idGrupo = 0 Then Return e.idEnumeracion
         End Using
+        Return Inserta("INSERT INTO enumeraciones (Codigo, Descripcion, idGrupoEnumeracion) VALUES ({0}, {0}, {1})", Codigo, idGrupo)
     End Function
 
     Private Shared Function NuevaEnumeracion(Descripcion As String, idGrupo As Integer) As Integer
@@ -473,6 +476,107 @@ Public Class PolizasTests
         Assert.Equal({"EIAC-1", "AUTOS", "ASEGURADORA", "1234ABC", "TOMADORA", "Sin IBAN"}, {r.NumeroPoliza, r.Ramo, r.Compañia, r.Matricula, r.Tomador, r.MensajeError})
         Assert.Equal(#6/1/2024#, r.FechaAnulacion.Value)
         Assert.Equal(7, r.NumeroFichero)
+    End Sub
+
+#End Region
+
+#Region "Cartera perdida"
+
+    ''' <summary>Cells of the used rows of the workbook's first sheet, dates as yyyy-MM-dd.</summary>
+    Private Shared Function Filas(Libro As Byte()) As List(Of String())
+        Using wb As New ClosedXML.Excel.XLWorkbook(New IO.MemoryStream(Libro))
+            Return wb.Worksheet(1).RowsUsed().Select(Function(r) Enumerable.Range(1, 6).Select(Function(c) If(r.Cell(c).DataType = ClosedXML.Excel.XLDataType.DateTime, r.Cell(c).GetDateTime.ToString("yyyy-MM-dd"), r.Cell(c).GetString)).ToArray).ToList
+        End Using
+    End Function
+
+    ''' <summary>A policy of annual duration with a holder named after its number; returns its id.</summary>
+    Private Shared Function PolizaCartera(idCompania As Integer, idRamo As Integer, Numero As String, Optional Suplemento As Integer = 0, Optional Baja As Date? = Nothing, Optional CausaBaja As String = Nothing) As Integer
+        Dim id = Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaEfecto, FechaVencimiento, FechaBaja, idCausaBaja, idAgente, RechazoSuplemento, idCompania, idRamo, idDuracion, Observaciones) VALUES ({0}, {1}, '1990-01-01', '2030-01-01', {2}, {3}, 0, 0, {4}, {5}, {6}, {7})",
+                         Numero, Suplemento, Baja, If(CausaBaja Is Nothing, Nothing, CType(IdEnumeracion(CausaBaja), Integer?)), idCompania, idRamo, IdEnumeracion("DUR.A", 6), "OBS " & Numero)
+        NuevaEntidadPoliza(id, NuevaEntidad("TOMADOR " & Numero), "T")
+        Return id
+    End Function
+
+    ''' <summary>A receipt of the policy (new business unless Tipo says otherwise), settled in a settlement of type Liquidacion when given.</summary>
+    Private Shared Function ReciboCartera(idPoliza As Integer, Efecto As Date, Vencimiento As Date, Total As Double, Optional Liquidacion As String = Nothing, Optional Tipo As String = "TRC.NP", Optional CausaBaja As String = Nothing) As Integer
+        Dim id = Inserta("INSERT INTO recibos (idPoliza, idTipo, idDuracion, FechaEfecto, FechaVencimiento, TotalRecibo, idCausaBaja) VALUES ({0}, {1}, {2}, {3}, {4}, {5}, {6})",
+                         idPoliza, IdEnumeracion(Tipo, 5), IdEnumeracion("DUR.A", 6), Efecto, Vencimiento, Total, If(CausaBaja Is Nothing, Nothing, CType(IdEnumeracion(CausaBaja), Integer?)))
+        If Liquidacion IsNot Nothing Then
+            Dim idLiquidacion = Inserta("INSERT INTO liquidacionescompanias (Fecha, idTipoLiquidacion, Importe) VALUES ({0}, {1}, {2})", Efecto, IdEnumeracion(Liquidacion), Total)
+            Inserta("INSERT INTO liquidacionescompaniasrecibos (idLiquidacionCia, idRecibo, Importe) VALUES ({0}, {1}, {2})", idLiquidacion, id, Total)
+        End If
+        Return id
+    End Function
+
+    Private Shared Function CompaniaYRamo(Nombre As String) As Integer()
+        Return {Inserta("INSERT INTO companias (Nombre, FormaLiquidacion, LimiteRemesa) VALUES ({0}, 0, 0)", Nombre), Inserta("INSERT INTO ramos (Codigo, Descripcion) VALUES ('AU', {0})", "AUTOS " & Nombre)}
+    End Function
+
+    <Fact>
+    Public Sub CarteraPerdidaDeLasPolizasLiquidadasHaceUnAñoSinReciboEnElPeriodo()
+        Dim u = Unico()
+        Dim c = CompaniaYRamo("CIA " & u)
+        ReciboCartera(PolizaCartera(c(0), c(1), "PERDIDA" & u), #2/10/1994#, #2/10/1995#, 300, "TIPLIQ.LIQUIDACION")
+        Dim idRenovada = PolizaCartera(c(0), c(1), "RENOVADA" & u)
+        ReciboCartera(idRenovada, #2/10/1994#, #2/10/1995#, 300, "TIPLIQ.LIQUIDACION")
+        ReciboCartera(idRenovada, #2/10/1995#, #2/10/1996#, 310)
+        ReciboCartera(PolizaCartera(c(0), c(1), "SINLIQUIDAR" & u), #2/10/1994#, #2/10/1995#, 300)
+        Dim f = Filas(CarteraPerdida.GeneraExcelCarteraPerdidaEF(#1/1/1995#, #3/31/1995#))
+        Assert.Equal({"NumeroPoliza", "Compañía", "Ramo", "Tomador", "FechaEfecto", "Observaciones"}, f(0))
+        Assert.Equal({"PERDIDA" & u, "CIA " & u, "AUTOS CIA " & u, "TOMADOR PERDIDA" & u, "1994-02-10", "OBS PERDIDA" & u}, f.Single(Function(x) x(0).EndsWith(u)))
+        Assert.Null(CarteraPerdida.GeneraExcelCarteraPerdidaEF(#1/1/1901#, #3/31/1901#))
+    End Sub
+
+    <Fact>
+    Public Sub CarteraPerdidaSegunElTipoDeLiquidacionReciboYBajaDeLaPoliza()
+        Dim u = Unico()
+        Dim b = CompaniaYRamo("B " & u), a = CompaniaYRamo("A " & u)
+        ReciboCartera(PolizaCartera(b(0), b(1), "PAGADA" & u), #5/10/1994#, #5/10/1995#, 300, "TIPLIQ.PGDO.CIA")
+        ReciboCartera(PolizaCartera(a(0), a(1), "IMPAGADA" & u), #5/10/1994#, #5/10/1995#, 300, "TIPLIQ.DEVUELTO", CausaBaja:="CABA.PGO")
+        ReciboCartera(PolizaCartera(a(0), a(1), "DEVUELTA" & u), #5/10/1994#, #5/10/1995#, 300, "TIPLIQ.DEVUELTO")
+        ReciboCartera(PolizaCartera(a(0), a(1), "EXTORNO" & u), #5/10/1994#, #5/10/1995#, 300, "TIPLIQ.LIQUIDACION", "TRC.EX")
+        PolizaCartera(a(0), a(1), "BAJA" & u)
+        ReciboCartera(PolizaCartera(a(0), a(1), "BAJA" & u, 1, #6/1/1994#, "CABA.SUST"), #5/10/1994#, #5/10/1995#, 300, "TIPLIQ.LIQUIDACION")
+        ReciboCartera(PolizaCartera(a(0), a(1), "FORMAPAGO" & u, 1, #6/1/1994#, "CABA.FP"), #5/10/1994#, #5/10/1995#, 300, "TIPLIQ.LIQUIDACION")
+        Dim idDoble = PolizaCartera(a(0), a(1), "DOBLE" & u)
+        ReciboCartera(idDoble, #5/10/1994#, #5/10/1995#, 300, "TIPLIQ.LIQUIDACION")
+        ReciboCartera(idDoble, #5/20/1994#, #5/20/1995#, 300, "TIPLIQ.LIQUIDACION")
+        Dim idCartera = PolizaCartera(a(0), a(1), "CARTERA" & u)
+        ReciboCartera(idCartera, #5/10/1994#, #5/10/1995#, 300, "TIPLIQ.LIQUIDACION")
+        ReciboCartera(idCartera, #5/10/1995#, #5/10/1996#, 300, Tipo:="TRC.CX")
+        Dim f = Filas(CarteraPerdida.GeneraExcelCarteraPerdidaEF(#5/1/1995#, #5/31/1995#)).Where(Function(x) x(0).EndsWith(u))
+        Assert.Equal({"IMPAGADA", "FORMAPAGO", "DOBLE", "PAGADA"}, f.Select(Function(x) x(0).Replace(u, "")))
+        Assert.Equal("1994-05-10", f.Single(Function(x) x(0) = "DOBLE" & u)(4))
+    End Sub
+
+    <Fact>
+    Public Sub CarteraPerdidaDeLosRecibosVencidosSinReciboEnVigorTrasTreceMeses()
+        Dim u = Unico()
+        Dim c = CompaniaYRamo("CIA " & u)
+        ReciboCartera(PolizaCartera(c(0), c(1), "PERDIDA" & u), #1/15/1995#, #1/15/1996#, 300)
+        Dim idRenovada = PolizaCartera(c(0), c(1), "RENOVADA" & u)
+        ReciboCartera(idRenovada, #1/15/1995#, #1/15/1996#, 300)
+        ReciboCartera(idRenovada, #1/15/1996#, #1/15/1997#, 310)
+        Dim idFraccionada = PolizaCartera(c(0), c(1), "FRACCIONADA" & u)
+        ReciboCartera(idFraccionada, #1/15/1995#, #7/15/1995#, 150)
+        ReciboCartera(idFraccionada, #7/15/1995#, #1/15/1996#, 150)
+        ReciboCartera(idFraccionada, #1/15/1996#, #7/15/1996#, 0)
+        Dim f = Filas(CarteraPerdida.GeneraExcelCarteraPerdida(#1/1/1995#)).Where(Function(x) x(0).EndsWith(u))
+        Assert.Equal({"PERDIDA" & u, "FRACCIONADA" & u}, f.Select(Function(x) x(0)))
+        Assert.Equal({"1995-01-15", "1996-01-15"}, f.Select(Function(x) x(4)))
+        Assert.Null(CarteraPerdida.GeneraExcelCarteraPerdida(Date.Today.AddYears(1)))
+    End Sub
+
+    <Fact>
+    Public Sub CarteraPerdidaDeRecibosVencidosDejaFueraLasBajasYLosRecibosDeCartera()
+        Dim u = Unico()
+        Dim c = CompaniaYRamo("CIA " & u)
+        PolizaCartera(c(0), c(1), "BAJA" & u)
+        ReciboCartera(PolizaCartera(c(0), c(1), "BAJA" & u, 1, #1/1/1996#, "CABA.FP"), #3/15/1995#, #3/15/1996#, 300)
+        ReciboCartera(PolizaCartera(c(0), c(1), "CARTERA" & u), #3/15/1995#, #3/15/1996#, 300, Tipo:="TRC.CX")
+        ReciboCartera(PolizaCartera(c(0), c(1), "VIGENTE" & u), #3/15/1995#, #3/15/2096#, 300)
+        Dim f = Filas(CarteraPerdida.GeneraExcelCarteraPerdida(#3/1/1995#))
+        Assert.DoesNotContain(f, Function(x) x(0).EndsWith(u))
     End Sub
 
 #End Region
