@@ -2,7 +2,7 @@ Imports Xunit
 
 Public Class PolizasTests
 
-    ''' <summary>Runs an INSERT with parameters {0}, {1}... and returns the new id.</summary>
+    ''' <summary>Runs a statement with parameters {0}, {1}... and returns the id of the last row inserted.</summary>
     Private Shared Function Inserta(Sql As String, ParamArray Valores As Object()) As Integer
         Using bd As New gestionseltefenEntities()
             Return CInt(bd.ExecuteStoreQuery(Of Long)(Sql & "; SELECT CAST(LAST_INSERT_ID() AS SIGNED)", Valores).First)
