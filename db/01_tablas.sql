@@ -53,6 +53,7 @@ CREATE TABLE `agentes` (
   `IBAN` LONGTEXT,
   `FechaBaja` DATETIME,
   `idDireccion` INT,
+  `IRPF` DOUBLE,
   PRIMARY KEY (`idAgente`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `agrupacionrecibossepa` (
@@ -1382,6 +1383,8 @@ CREATE TABLE `polizassg` (
   `Observaciones` LONGTEXT,
   `idFichero` INT,
   `idFicheroCompania` INT,
+  `Coberturas` LONGTEXT,
+  `FechaMandato` DATETIME,
   PRIMARY KEY (`idPoliza`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `procesos` (
@@ -1419,6 +1422,7 @@ CREATE TABLE `ramos` (
   `idRamo` INT NOT NULL AUTO_INCREMENT,
   `Codigo` LONGTEXT,
   `Descripcion` LONGTEXT,
+  `Familia` LONGTEXT,
   PRIMARY KEY (`idRamo`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `ramosdgs` (

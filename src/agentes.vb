@@ -186,6 +186,26 @@ Partial Public Class agentes
     Partial Private Sub OnidDireccionChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property IRPF() As Nullable(Of Double)
+        Get
+            Return _IRPF
+        End Get
+        Set(value As Nullable(Of Double))
+            OnIRPFChanging(value)
+            ReportPropertyChanging("IRPF")
+            _IRPF = StructuralObject.SetValidValue(value, "IRPF")
+            ReportPropertyChanged("IRPF")
+            OnIRPFChanged()
+        End Set
+    End Property
+    Private _IRPF As Nullable(Of Double)
+    Partial Private Sub OnIRPFChanging(value As Nullable(Of Double))
+    End Sub
+    Partial Private Sub OnIRPFChanged()
+    End Sub
+
 #End Region
 
 End Class

@@ -412,6 +412,46 @@ Partial Public Class polizassg
     Partial Private Sub OnidFicheroCompaniaChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property Coberturas() As String
+        Get
+            Return _Coberturas
+        End Get
+        Set(value As String)
+            OnCoberturasChanging(value)
+            ReportPropertyChanging("Coberturas")
+            _Coberturas = StructuralObject.SetValidValue(value, True, "Coberturas")
+            ReportPropertyChanged("Coberturas")
+            OnCoberturasChanged()
+        End Set
+    End Property
+    Private _Coberturas As String
+    Partial Private Sub OnCoberturasChanging(value As String)
+    End Sub
+    Partial Private Sub OnCoberturasChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property FechaMandato() As Nullable(Of Date)
+        Get
+            Return _FechaMandato
+        End Get
+        Set(value As Nullable(Of Date))
+            OnFechaMandatoChanging(value)
+            ReportPropertyChanging("FechaMandato")
+            _FechaMandato = StructuralObject.SetValidValue(value, "FechaMandato")
+            ReportPropertyChanged("FechaMandato")
+            OnFechaMandatoChanged()
+        End Set
+    End Property
+    Private _FechaMandato As Nullable(Of Date)
+    Partial Private Sub OnFechaMandatoChanging(value As Nullable(Of Date))
+    End Sub
+    Partial Private Sub OnFechaMandatoChanged()
+    End Sub
+
 #End Region
 
 #Region "Navigation Properties"

@@ -85,6 +85,26 @@ Partial Public Class ramos
     Partial Private Sub OnDescripcionChanged()
     End Sub
 
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
+    Public Property Familia() As String
+        Get
+            Return _Familia
+        End Get
+        Set(value As String)
+            OnFamiliaChanging(value)
+            ReportPropertyChanging("Familia")
+            _Familia = StructuralObject.SetValidValue(value, True, "Familia")
+            ReportPropertyChanged("Familia")
+            OnFamiliaChanged()
+        End Set
+    End Property
+    Private _Familia As String
+    Partial Private Sub OnFamiliaChanging(value As String)
+    End Sub
+    Partial Private Sub OnFamiliaChanged()
+    End Sub
+
 #End Region
 
 #Region "Propiedades calculadas"
