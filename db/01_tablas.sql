@@ -54,6 +54,7 @@ CREATE TABLE `agentes` (
   `FechaBaja` DATETIME,
   `idDireccion` INT,
   `IRPF` DOUBLE,
+  `Oficina` LONGTEXT,
   PRIMARY KEY (`idAgente`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `agrupacionrecibossepa` (
@@ -745,6 +746,7 @@ CREATE TABLE `enumeraciones` (
   `ValorAlfabetico4` LONGTEXT,
   `ValorNumerico4` DOUBLE,
   `idGrupoEnumeracion` INT NOT NULL,
+  `Oculto` TINYINT(1),
   PRIMARY KEY (`idEnumeracion`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `epiban` (
@@ -1383,8 +1385,26 @@ CREATE TABLE `polizassg` (
   `Observaciones` LONGTEXT,
   `idFichero` INT,
   `idFicheroCompania` INT,
+  `FechaEnvioCompania` DATETIME,
+  `FechaEfecto` DATETIME NOT NULL,
+  `idAgente` INT NOT NULL,
+  `idModelo` INT,
+  `idUsuario` INT,
+  `FechaIncorporacionPropuesta` DATETIME,
+  `RechazoSuplemento` TINYINT(1) NOT NULL,
+  `idMultitarificador` INT,
   `Coberturas` LONGTEXT,
+  `Garantias` LONGTEXT,
   `FechaMandato` DATETIME,
+  `NumeroDirectorio` INT,
+  `IBAN` LONGTEXT,
+  `DescripcionSuplemento` LONGTEXT,
+  `idSituacion` INT,
+  `idFicheroPresupuesto` INT,
+  `FechaAceptacionPresupuesto` DATETIME,
+  `idOrigenPresupuesto` INT,
+  `ReferenciaSeltefen` LONGTEXT,
+  `FechaDocumentosSuplementoRevisado` DATETIME,
   PRIMARY KEY (`idPoliza`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `procesos` (
@@ -1422,7 +1442,7 @@ CREATE TABLE `ramos` (
   `idRamo` INT NOT NULL AUTO_INCREMENT,
   `Codigo` LONGTEXT,
   `Descripcion` LONGTEXT,
-  `Familia` LONGTEXT,
+  `idFamilia` INT,
   PRIMARY KEY (`idRamo`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `ramosdgs` (
@@ -1626,6 +1646,7 @@ CREATE TABLE `usuarios` (
   `email` LONGTEXT,
   `idGrupo` INT,
   `idGrupoBD` INT,
+  `Nombre` LONGTEXT,
   PRIMARY KEY (`idUsuario`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 ALTER TABLE `conexionesbd` ADD CONSTRAINT `fk_Conexionesbd_Grupobd` FOREIGN KEY (`idgrupobd`) REFERENCES `grupobd` (`idGrupoBD`);

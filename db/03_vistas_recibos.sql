@@ -2,7 +2,7 @@ SET NAMES utf8mb4;
 
 -- Recibo con su póliza, compañía, ramo, tomador, agente, subagente, descripciones y fechas de liquidación.
 CREATE OR REPLACE VIEW vf_recibosextendidos AS SELECT r.*, p.idCompania, c.Nombre AS Compania, c.Codigo AS CodigoCia, c.PlazoRetornoComision,
- p.idRamo, ra.Descripcion AS Ramo, ra.Familia AS FamiliaRamo,
+ p.idRamo, ra.Descripcion AS Ramo, fa.Descripcion AS FamiliaRamo,
  COALESCE(e.RazonSocial, NULLIF(CONCAT_WS(' ', e.Nombre, e.Apellidos), '')) AS Tomador, e.CIF AS CIFTomador,
  COALESCE(ep.Telefono1, e.Telefono1) AS Telefono1Tomador, COALESCE(ep.Telefono2, e.Telefono2) AS Telefono2Tomador,
  COALESCE(ep.Email, e.Email) AS EmailTomador, d.CodigoPostal AS CodigoPostalTomador, p.FechaMandato,
@@ -19,7 +19,7 @@ CREATE OR REPLACE VIEW vf_recibosextendidos AS SELECT r.*, p.idCompania, c.Nombr
    WHERE lr.idRecibo = r.idRecibo AND t.Codigo = 'TIPLIQ.DESCOBRO') AS FechaDescobroCia,
  cd.Codigo AS CodigoCausaDevolucion, rm.Fecha AS FechaRemesa
 FROM recibos r JOIN polizassg p ON p.idPoliza = r.idPoliza
- LEFT JOIN companias c ON c.idCompania = p.idCompania LEFT JOIN ramos ra ON ra.idRamo = p.idRamo
+ LEFT JOIN companias c ON c.idCompania = p.idCompania LEFT JOIN ramos ra ON ra.idRamo = p.idRamo LEFT JOIN enumeraciones fa ON fa.idEnumeracion = ra.idFamilia
  LEFT JOIN entidadespolizas ep ON ep.idEntidadPoliza = (SELECT MIN(x.idEntidadPoliza) FROM entidadespolizas x WHERE x.idPoliza = p.idPoliza AND x.EsTomador)
  LEFT JOIN entidades e ON e.idEntidad = ep.idEntidad LEFT JOIN direcciones d ON d.idDireccion = COALESCE(ep.idDireccion, e.idDireccionPrincipal)
  LEFT JOIN agentes a ON a.idAgente = r.idAgente LEFT JOIN subagentes sa ON sa.idSubagente = r.idSubagente

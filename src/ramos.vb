@@ -87,22 +87,22 @@ Partial Public Class ramos
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
-    Public Property Familia() As String
+    Public Property idFamilia() As Nullable(Of Integer)
         Get
-            Return _Familia
+            Return _idFamilia
         End Get
-        Set(value As String)
-            OnFamiliaChanging(value)
-            ReportPropertyChanging("Familia")
-            _Familia = StructuralObject.SetValidValue(value, True, "Familia")
-            ReportPropertyChanged("Familia")
-            OnFamiliaChanged()
+        Set(value As Nullable(Of Integer))
+            OnidFamiliaChanging(value)
+            ReportPropertyChanging("idFamilia")
+            _idFamilia = StructuralObject.SetValidValue(value, "idFamilia")
+            ReportPropertyChanged("idFamilia")
+            OnidFamiliaChanged()
         End Set
     End Property
-    Private _Familia As String
-    Partial Private Sub OnFamiliaChanging(value As String)
+    Private _idFamilia As Nullable(Of Integer)
+    Partial Private Sub OnidFamiliaChanging(value As Nullable(Of Integer))
     End Sub
-    Partial Private Sub OnFamiliaChanged()
+    Partial Private Sub OnidFamiliaChanged()
     End Sub
 
 #End Region
