@@ -1405,6 +1405,8 @@ CREATE TABLE `polizassg` (
   `idOrigenPresupuesto` INT,
   `ReferenciaSeltefen` LONGTEXT,
   `FechaDocumentosSuplementoRevisado` DATETIME,
+  `DocumentosPendientesSubir` INT,
+  `DocumentosPendientesComprobar` INT,
   PRIMARY KEY (`idPoliza`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `procesos` (
@@ -1527,6 +1529,17 @@ CREATE TABLE `registrosverifactu` (
   `idRegistro` INT NOT NULL AUTO_INCREMENT,
   `idAplicacion` INT NOT NULL,
   `Estado` INT NOT NULL,
+  `idRespuestaVerifactu` INT,
+  `Operacion` INT,
+  `TipoFactura` INT,
+  `FechaGeneracion` DATETIME,
+  `idRegistroAnterior` INT,
+  `Huella` LONGTEXT,
+  `FechaEncadenado` DATETIME,
+  `ErrorVerifactu` LONGTEXT,
+  `Aplicacion` INT,
+  `OtrosDatos` LONGTEXT,
+  `idRegistroCorreccion` INT,
   PRIMARY KEY (`idRegistro`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `regularizacion` (
