@@ -11,7 +11,7 @@ CREATE OR REPLACE VIEW vf_recibosextendidos AS SELECT r.*, p.idCompania, c.Nombr
  p.NumeroPoliza, p.NumeroSuplemento, p.BienesAsegurados, p.Matricula, p.Coberturas,
  a.Codigo AS CodigoAgente, a.Nombre AS Agente, a.IRPF AS IRPFAgente,
  (SELECT s.Nombre FROM subagentes s WHERE s.idAgente = sa.idAgente AND s.Codigo = CONCAT(LEFT(sa.Codigo, 2), '00') ORDER BY s.idSubagente LIMIT 1) AS SubAgenteSuperior,
- IFNULL(LEFT(sa.Codigo, 2), '') AS Oficina, sa.Nombre AS SubAgente, sa.Codigo AS CodigoSubAgente,
+ IFNULL(NULLIF(a.Oficina, ''), '-') AS Oficina, sa.Nombre AS SubAgente, sa.Codigo AS CodigoSubAgente,
  (SELECT MAX(la.Fecha) FROM liquidacionesagenterecibos lr JOIN liquidacionesagentes la ON la.idLiquidacionAgente = lr.idLiquidacionesAgente WHERE lr.idRecibo = r.idRecibo) AS FechaLiquidacionAgente,
  (SELECT MAX(lc.Fecha) FROM liquidacionescompaniasrecibos lr JOIN liquidacionescompanias lc ON lc.idLiquidacionCia = lr.idLiquidacionCia JOIN enumeraciones t ON t.idEnumeracion = lc.idTipoLiquidacion
    WHERE lr.idRecibo = r.idRecibo AND t.Codigo IN ('TIPLIQ.LIQUIDACION', 'TIPLIQ.PGDO.CIA')) AS FechaLiquidacionCia,

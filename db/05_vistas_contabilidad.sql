@@ -133,7 +133,7 @@ SELECT lar.idliquidacionesagenterecibo, la.idLiquidacionAgente AS NumeroLiquidac
   IFNULL(ep.Telefono2, t.Telefono2) AS Telefono2Tomador, IFNULL(ep.Email, t.Email) AS EmailTomador,
   cb.Descripcion AS CausaBaja, cb.Oculto AS CausaBajaOculta, tr.Descripcion AS TipoRecibo,
   IF(tr.Codigo = 'TRC.CX', 'CARTERA', 'NUEVA PRODUCCIÓN') AS TipoProduccion, p.NumeroPoliza, CONCAT(IFNULL(co.Nombre, ''), '/', IFNULL(p.NumeroPoliza, '')) AS CiaNumeroPoliza,
-  p.NumeroSuplemento, ag.Codigo AS CodigoAgente, r.idAgente, ag.Nombre AS Agente, sup.Nombre AS SubAgenteSuperior, mu.Nombre AS Oficina,
+  p.NumeroSuplemento, ag.Codigo AS CodigoAgente, r.idAgente, ag.Nombre AS Agente, sup.Nombre AS SubAgenteSuperior, IFNULL(NULLIF(ag.Oficina, ''), '-') AS Oficina,
   s.Nombre AS SubAgente, s.Codigo AS CodigoSubAgente, cd.Codigo AS CodigoCausaDevolucion
 FROM liquidacionesagenterecibos lar JOIN liquidacionesagentes la ON la.idLiquidacionAgente = lar.idLiquidacionesAgente
 JOIN recibos r ON r.idRecibo = lar.idRecibo JOIN polizassg p ON p.idPoliza = r.idPoliza
@@ -142,7 +142,7 @@ LEFT JOIN entidadespolizas ep ON ep.idEntidadPoliza = (SELECT MIN(x.idEntidadPol
 LEFT JOIN entidades t ON t.idEntidad = ep.idEntidad
 LEFT JOIN enumeraciones cb ON cb.idEnumeracion = r.idCausaBaja LEFT JOIN enumeraciones tr ON tr.idEnumeracion = r.idTipo
 LEFT JOIN enumeraciones cd ON cd.idEnumeracion = r.idCausaDevolucion LEFT JOIN agentes ag ON ag.idAgente = r.idAgente
-LEFT JOIN subagentes s ON s.idSubagente = r.idSubagente LEFT JOIN municipios mu ON mu.CodigoMunicipio = s.CodigoMunicipio
+LEFT JOIN subagentes s ON s.idSubagente = r.idSubagente
 LEFT JOIN subagentes sup ON sup.idSubagente = (SELECT MIN(y.idSubagente) FROM subagentes y WHERE y.idAgente = s.idAgente AND y.Codigo = CONCAT(LEFT(s.Codigo, 2), '00'));
 
 -- Receipt line of a company settlement with the whole receipt, its policy, holder, company, agents and the settlement's kind.
@@ -160,7 +160,7 @@ SELECT lcr.idLiquidacionesCiaRecibo, r.idRecibo, r.NumeroRecibo, r.idAgente, r.i
   (SELECT MAX(d.Fecha) FROM documentospolizassg d JOIN documentosasolicitar da ON da.idDocumento = d.idDocumentoASolicitar
     JOIN enumeraciones md ON md.idEnumeracion = da.idTipo AND md.Codigo = 'DOCRAM.MDTO' WHERE d.idPoliza = p.idPoliza AND d.idFichero IS NOT NULL) AS FechaMandato,
   cb.Descripcion AS CausaBaja, si.Descripcion AS Situacion, tr.Descripcion AS TipoRecibo, p.NumeroPoliza, p.NumeroSuplemento, p.BienesAsegurados, p.Matricula,
-  p.Coberturas, ag.Codigo AS CodigoAgente, ag.Nombre AS Agente, sup.Nombre AS SubAgenteSuperior, mu.Nombre AS Oficina, s.Nombre AS SubAgente, s.Codigo AS CodigoSubAgente,
+  p.Coberturas, ag.Codigo AS CodigoAgente, ag.Nombre AS Agente, sup.Nombre AS SubAgenteSuperior, IFNULL(NULLIF(ag.Oficina, ''), '-') AS Oficina, s.Nombre AS SubAgente, s.Codigo AS CodigoSubAgente,
   (SELECT MAX(la.Fecha) FROM liquidacionesagenterecibos x JOIN liquidacionesagentes la ON la.idLiquidacionAgente = x.idLiquidacionesAgente WHERE x.idRecibo = r.idRecibo) AS FechaLiquidacionAgente,
   cd.Codigo AS CodigoCausaDevolucion, UPPER(tl.Descripcion) AS DescripcionTipoLiquidacion, tl.Codigo AS CodigoTipoLiquidacion,
   lc.idPagoLiquidacionCia, lc.idLiquidacionCia, lc.NumeroGeneracion
@@ -173,5 +173,5 @@ LEFT JOIN entidades t ON t.idEntidad = ep.idEntidad
 LEFT JOIN enumeraciones cb ON cb.idEnumeracion = r.idCausaBaja LEFT JOIN enumeraciones si ON si.idEnumeracion = r.idSituacion
 LEFT JOIN enumeraciones tr ON tr.idEnumeracion = r.idTipo LEFT JOIN enumeraciones cd ON cd.idEnumeracion = r.idCausaDevolucion
 LEFT JOIN agentes ag ON ag.idAgente = r.idAgente LEFT JOIN subagentes s ON s.idSubagente = r.idSubagente
-LEFT JOIN municipios mu ON mu.CodigoMunicipio = s.CodigoMunicipio
+
 LEFT JOIN subagentes sup ON sup.idSubagente = (SELECT MIN(y.idSubagente) FROM subagentes y WHERE y.idAgente = s.idAgente AND y.Codigo = CONCAT(LEFT(s.Codigo, 2), '00'));

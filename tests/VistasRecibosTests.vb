@@ -12,6 +12,7 @@ Public Class VistasRecibosTests
             Dim a = agentes.Createagentes(0)
             a.Codigo = "A" & u
             a.Nombre = "AGENTE " & u
+            a.Oficina = "VALENCIA"
             Dim s = subagentes.Createsubagentes(0, 0)
             s.Codigo = "1734"
             s.Nombre = "SUBAGENTE " & u
@@ -54,7 +55,7 @@ Public Class VistasRecibosTests
             Assert.Equal("AUTOS " & u, l.Ramo)
             Assert.Equal("P" & u & " (2)", l.NumeroPoliza)
             Assert.Equal("612345678", re.TelefonoMovilValido)
-            Assert.Equal("17", re.Oficina)
+            Assert.Equal("VALENCIA", re.Oficina)
             Assert.Equal(recibos.EstadoRecibo.GESTION_COBRO_CIA, re.Estado)
             Assert.Equal("Cobro por la compañía", re.TipoPago)
         End Using

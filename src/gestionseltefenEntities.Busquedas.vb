@@ -1,0 +1,31 @@
+Imports System.Data.Common
+Imports System.Data.Entity.Infrastructure.Interception
+Imports System.Text.RegularExpressions
+
+Partial Public Class gestionseltefenEntities
+
+    Shared Sub New()
+        DbInterception.Add(New BusquedasTextoInterceptor())
+    End Sub
+
+End Class
+
+''' <summary>
+''' The MySQL provider writes StartsWith, EndsWith and Contains over a query parameter as a LIKE of
+''' the parameter's name (LIKE '%p__linq__0%') instead of its value; the pattern is rewritten to
+''' use the parameter.
+''' </summary>
+Friend Class BusquedasTextoInterceptor
+    Inherits DbCommandInterceptor
+
+    Private Shared ReadOnly Patron As New Regex("LIKE '(%?)(p__linq__\d+)(%?)'")
+
+    Public Overrides Sub ReaderExecuting(Comando As DbCommand, Contexto As DbCommandInterceptionContext(Of DbDataReader))
+        Comando.CommandText = Patron.Replace(Comando.CommandText, "LIKE CONCAT('$1', @$2, '$3')")
+    End Sub
+
+    Public Overrides Sub ScalarExecuting(Comando As DbCommand, Contexto As DbCommandInterceptionContext(Of Object))
+        Comando.CommandText = Patron.Replace(Comando.CommandText, "LIKE CONCAT('$1', @$2, '$3')")
+    End Sub
+
+End Class
