@@ -19,10 +19,15 @@ Public Class SiniestrosTests
         Return e
     End Function
 
-    Private Shared Function NuevaPoliza() As polizassg
+    Private Shared Function NuevaPoliza(Optional Nombre As String = Nothing) As polizassg
         Dim p = polizassg.Createpolizassg(0, 0, Today.AddYears(1), 0, 0)
+        p.FechaEfecto = #1/1/2024#
         p.companias = companias.Createcompanias(0, 0, 0)
+        p.companias.Nombre = "CIA " & Nombre
         p.ramos = ramos.Createramos(0)
+        p.ramos.Descripcion = "RAMO " & Nombre
+        p.entidadespolizas.Add(New entidadespolizas With {.entidades = NuevaEntidad("12345678Z"), .EsTomador = True})
+        p.entidadespolizas.First.entidades.RazonSocial = "TOMADOR " & Nombre
         Return p
     End Function
 
@@ -39,7 +44,7 @@ Public Class SiniestrosTests
         End Using
     End Function
 
-    ' SI-1
+    ' Contrario y taller editados por sus campos temporales
     <Fact>
     Public Sub EditaElContrarioYElTallerDeUnSiniestroPorSusCamposTemporales()
         Dim id = GuardaSiniestro(NuevaEntidad("12345678Z", "CALLE LUNA 1"), NuevaEntidad("B12345678", "POLIGONO 3"))
@@ -148,7 +153,7 @@ Public Class SiniestrosTests
         End Using
     End Sub
 
-    ' SI-2 (US-3)
+    ' Usuarios de las gestiones de siniestro
     <Fact>
     Public Sub SellaUsuarioYFechaEnLasGestionesDeSiniestroAlGuardar()
         Dim anterior = tsl5.Utilidades.dsc.idUsuario
@@ -209,7 +214,7 @@ Public Class SiniestrosTests
         End Try
     End Sub
 
-    ' SI-3
+    ' Códigos EIAC V6 de los siniestros
     <Fact>
     Public Sub GuardaUnSiniestroEIACConSusCodigosTraducidosYLeeSusDescripciones()
         Dim ref = Unico(), id As Integer
@@ -281,7 +286,7 @@ Public Class SiniestrosTests
         Assert.Throws(Of InvalidOperationException)(Function() siniestros_eiac.ObtenerTipoPagoV6(Nothing, tiposPago.Where(Function(x) x.Codigo <> "TIPP.CO").ToList))
     End Sub
 
-    ' SI-4
+    ' Seguimiento de las gestiones y vistas de siniestros
     <Fact>
     Public Sub SigueLasGestionesDeUnSiniestroPendientesDeRevision()
         Dim id = GuardaSiniestro(Nothing, Nothing, #3/5/2024#)
@@ -305,6 +310,55 @@ Public Class SiniestrosTests
             Dim gs = bd.gestionessiniestros.Where(Function(x) x.idSiniestro = id).OrderBy(Function(x) x.idGestionSiniestro).ToList
             Assert.Equal({True, False, False}, gs.Select(Function(g) g.PendienteRevision))
             Assert.Equal("CARTA *C1 * (DESTINATARIO: PERITO)", gs(0).tiposgestionsiniestros.DescripcionDetallada)
+            Dim v = bd.vf_siniestrosextendidos.Single(Function(x) x.idSiniestro = id)
+            Assert.Equal(3L, v.NumeroGestionesNN)
+            Assert.True(v.Abierto)
+            Assert.Equal("2024-03", v.AñoMes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnSiniestroCerradoSinGestionesNiFechaDeAccidente()
+        Dim id = GuardaSiniestro(Nothing, Nothing)
+        Using bd As New gestionseltefenEntities()
+            bd.siniestros.First(Function(x) x.idSiniestro = id).FechaCierre = Today
+            bd.SaveChanges()
+            Dim v = bd.vf_siniestrosextendidos.Single(Function(x) x.idSiniestro = id)
+            Assert.Equal({0L, 0L}, {v.NumeroGestiones, v.NumeroGestionesNN})
+            Assert.False(v.Abierto)
+            Assert.Equal("", v.AñoMes)
+        End Using
+        Assert.Equal(1L, vf_siniestrosextendidos.Createvf_siniestrosextendidos(0, 0, False).NumeroGestionesNN)
+    End Sub
+
+    <Fact>
+    Public Sub LeeLasVistasDeEstadisticasYDeSiniestrosEIACConSuPolizaYCompania()
+        Dim n = Unico(), id As Integer, idEIAC As Integer
+        Using bd As New gestionseltefenEntities()
+            Dim s = siniestros.Createsiniestros(0, 0, False)
+            s.polizassg = NuevaPoliza(n)
+            s.enumeraciones = enumeraciones.Createenumeraciones(0, "CUL." & n, 0)
+            s.enumeraciones.Descripcion = "CULPA DEL CONTRARIO"
+            s.enumeraciones.gruposenumeraciones = gruposenumeraciones.Creategruposenumeraciones(0, "CULPABILIDAD", False)
+            s.gestionessiniestros.Add(gestionessiniestros.Creategestionessiniestros(0, 0))
+            Dim se = siniestros_eiac.Createsiniestros_eiac(0, "P" & n, n, Today, Today, 1, "CHOQUE", 1, 0)
+            se.siniestros = s
+            se.polizassg = s.polizassg
+            se.companias = s.polizassg.companias
+            se.direcciones = direcciones.Createdirecciones(0)
+            se.direcciones.Direccion = "CRUCE " & n
+            bd.siniestros_eiac.AddObject(se)
+            bd.SaveChanges()
+            id = s.idSiniestro
+            idEIAC = se.idSiniestroEIAC
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim e = bd.vf_siniestros_estadisticas.Single(Function(x) x.idSiniestro = id)
+            Assert.Equal({"CULPA DEL CONTRARIO", "CIA " & n, "RAMO " & n, "TOMADOR " & n}, {e.Culpa, e.Compania, e.Ramo, e.Tomador})
+            Assert.Equal(1L, e.NumeroGestiones)
+            Dim se = bd.vf_siniestros_eiac_extendidos.Single(Function(x) x.idSiniestroEIAC = idEIAC)
+            Assert.Equal({"CIA " & n, "TOMADOR " & n, "CRUCE " & n}, {se.Compania, se.Tomador, se.Direccion})
+            Assert.Equal(#1/1/2024#, se.FechaEfecto.Value)
         End Using
     End Sub
 
