@@ -17,6 +17,25 @@ Public Class LiquidacionesTests
         Return a
     End Function
 
+    Private Shared Function Enumeracion(bd As gestionseltefenEntities, Codigo As String) As enumeraciones
+        Return bd.enumeraciones.First(Function(x) x.Codigo = Codigo)
+    End Function
+
+    Private Shared Function NuevoRecibo(bd As gestionseltefenEntities, Compania As companias) As recibos
+        Dim pol = polizassg.Createpolizassg(0, 0, Today, 0, 0)
+        pol.companias = Compania
+        pol.ramos = ramos.Createramos(0)
+        Dim r = recibos.Createrecibos(0, Enumeracion(bd, "TRC.CX").idEnumeracion, Today, Today.AddYears(1), 0)
+        r.polizassg = pol
+        Return r
+    End Function
+
+    Private Shared Function NuevaLiquidacionCia(bd As gestionseltefenEntities, Tipo As String, Importe As Double) As liquidacionescompanias
+        Dim l = liquidacionescompanias.Createliquidacionescompanias(0, Today, 0, Importe)
+        l.enumeraciones = Enumeracion(bd, Tipo)
+        Return l
+    End Function
+
     <Fact>
     Public Sub ObtieneLasComisionesPendientesDeLiquidarConSusDatosDeAgenteYPoliza()
         Dim cod = Unico()
@@ -69,6 +88,60 @@ Public Class LiquidacionesTests
             Dim pendientes = bd.ObtieneComisionesPendientesLiquidacionAgentesAgrario().Select(Function(x) x.idHistoricoComisiones).ToList
             Assert.Contains(idValida, pendientes)
             Assert.Empty(pendientes.Intersect(ids))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TotalesDeLosPagosDeLiquidacionesACompañias()
+        Dim ids As New List(Of Integer)
+        Using bd As New gestionseltefenEntities()
+            Dim nuevos As New List(Of pagosliquidacionescias)
+            Dim cia = companias.Createcompanias(0, 0, 0)
+            cia.Nombre = "ASEGURADORA " & Unico()
+            For Each importes In {New Double() {1250.45, -50.2}, New Double() {10, 0.01}}
+                Dim p = pagosliquidacionescias.Createpagosliquidacionescias(0, Today, 0, importes(0), importes(1))
+                p.companias = cia
+                p.liquidacionescompanias.Add(NuevaLiquidacionCia(bd, "TIPLIQ.LIQUIDACION", 100.125))
+                p.liquidacionescompanias.Add(NuevaLiquidacionCia(bd, "TIPLIQ.DEVUELTO", 20))
+                p.liquidacionescompanias.Add(NuevaLiquidacionCia(bd, "TIPLIQ.DESCOBRO", -30.5))
+                nuevos.Add(p)
+            Next
+            bd.SaveChanges()
+            ids = nuevos.Select(Function(x) x.idPago).ToList
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim pagos = bd.pagosliquidacionescias.Where(Function(x) ids.Contains(x.idPago)).OrderBy(Function(x) x.idPago).ToList
+            Dim pago = pagos(0)
+            Assert.Equal(1200.25, pago.ImportePago)
+            Assert.Equal(120.13, pago.ImporteCobros)
+            Assert.Equal(-30.5, pago.ImporteDesCobros)
+            Assert.Equal(1210.26, New GrupoLiquidacionCias With {.Pagos = pagos}.TotalLiquidacion)
+            Dim avisos As New List(Of String)
+            AddHandler pago.PropertyChanged, Sub(o, e) avisos.Add(e.PropertyName)
+            pago.ActualizaImportePago()
+            Assert.Equal({"ImportePago"}, avisos)
+            Assert.Equal(Data.Entity.EntityState.Unchanged, pago.EntityState)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaCompañiaDeUnaLiquidacionEsLaDeSuPrimerRecibo()
+        Dim idCon, idSin As Integer
+        Dim nombre = "ASEGURADORA " & Unico()
+        Using bd As New gestionseltefenEntities()
+            Dim cia = companias.Createcompanias(0, 0, 0)
+            cia.Nombre = nombre
+            Dim con = NuevaLiquidacionCia(bd, "TIPLIQ.LIQUIDACION", 10)
+            Dim lr = New liquidacionescompaniasrecibos With {.recibos = NuevoRecibo(bd, cia)}
+            con.liquidacionescompaniasrecibos.Add(lr)
+            Dim sin = NuevaLiquidacionCia(bd, "TIPLIQ.LIQUIDACION", 0)
+            bd.SaveChanges()
+            idCon = con.idLiquidacionCia
+            idSin = sin.idLiquidacionCia
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Assert.Equal(nombre, bd.liquidacionescompanias.First(Function(x) x.idLiquidacionCia = idCon).Compañía)
+            Assert.Equal("", bd.liquidacionescompanias.First(Function(x) x.idLiquidacionCia = idSin).Compañía)
         End Using
     End Sub
 
