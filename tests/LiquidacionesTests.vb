@@ -145,4 +145,57 @@ Public Class LiquidacionesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnaLiquidacionDeViajeConAnticipoMayorQueLoJustificadoDaUnImporteADevolver()
+        Dim ids As New List(Of Integer)
+        Using bd As New gestionseltefenEntities()
+            For Each justificado In {80.0, 130.125, 100.0}
+                Dim v = liquidacionesviajes.Createliquidacionesviajes(0, 0, 0, Today, Today, Today, 0, 0, 0, 100, justificado, "VISITA " & Unico())
+                v.usuarios = usuarios.Createusuarios(0)
+                v.enumeraciones = Enumeracion(bd, "TIPP.CO")
+                v.destinos.Add(destinos.Createdestinos(0, 0))
+                bd.SaveChanges()
+                ids.Add(v.idLiquidacionesViajes)
+            Next
+        End Using
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Try
+            Using bd As New gestionseltefenEntities()
+                Dim v = bd.liquidacionesviajes.Where(Function(x) ids.Contains(x.idLiquidacionesViajes)).OrderBy(Function(x) x.idLiquidacionesViajes).ToList
+                Assert.Equal(1, v(0).destinos.Count)
+                Assert.Equal({-20.0, "20,00 €", ""}, {v(0).Diferencia, v(0).ADevolver, v(0).ARecibir})
+                Assert.Equal({30.13, "", "30,13 €"}, {v(1).Diferencia, v(1).ADevolver, v(1).ARecibir})
+                Assert.Equal({0.0, "", ""}, {v(2).Diferencia, v(2).ADevolver, v(2).ARecibir})
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LasTablasDeComisionesSeGuardanYSeConsultanPorSusConjuntos()
+        Dim idCia As Integer
+        Using bd As New gestionseltefenEntities()
+            Dim cia = companias.Createcompanias(0, 0, 0)
+            Dim ramo = ramos.Createramos(0)
+            Dim agente = NuevoAgente(bd, Unico(), "ES91", "a@example.com")
+            bd.comisionesagentes.AddObject(New comisionesagentes With {.agentes = agente, .companias = cia, .ramos = ramo, .Limite = 1000, .ComisionMayorLimiteCartera = 7.5})
+            bd.comisionescompanias.AddObject(New comisionescompanias With {.companias = cia, .ramos = ramo, .PorcentajeComisionEmision = 15})
+            bd.comisionlineacompania.AddObject(New comisionlineacompania With {.companias = cia, .planLinea = "2024/301", .porcentajeComision = 12})
+            bd.incentivos.AddObject(New incentivos With {.agentes = agente, .companias = cia, .cantidadFinalCNB = 5000, .fechaInicioCNB = Today, .porcentaje = 1.5})
+            bd.excepcionesciasramos.AddObject(New excepcionesciasramos With {.companias = cia, .ramos = ramo, .NumeroDiasRemesaPago = 45})
+            bd.SaveChanges()
+            idCia = cia.idCompania
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim ca = bd.comisionesagentes.Single(Function(x) x.idCompania = idCia)
+            Assert.Equal({1000.0, 7.5}, {ca.Limite.Value, ca.ComisionMayorLimiteCartera.Value})
+            Assert.Equal(ca.idRamo, bd.comisionescompanias.Single(Function(x) x.idCompania = idCia).ramos.idRamo)
+            Assert.Equal("2024/301", bd.comisionlineacompania.Single(Function(x) x.idCompania = idCia).planLinea)
+            Assert.Equal(ca.agentes.Codigo, bd.incentivos.Single(Function(x) x.idCompania = idCia).agentes.Codigo)
+            Assert.Equal(45, bd.companias.Single(Function(x) x.idCompania = idCia).excepcionesciasramos.Single.NumeroDiasRemesaPago)
+        End Using
+    End Sub
+
 End Class
