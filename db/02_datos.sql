@@ -35,5 +35,12 @@ INSERT INTO enumeraciones (Codigo, Descripcion, idGrupoEnumeracion, ValorAlfabet
  ('DOCRAM.MDTO', 'Mandato SEPA', 9, NULL),
  ('CONF.CGIEJEMAC', 'Servidor CGI de Ejemac', 10, 'http://127.0.0.1:8090/cgi-bin/ejemac');
 
+-- Invoice issuer configuration (group CONF): each row applies from its Fecha1 on.
+-- ValorNumerico4 > 0 selects the production QR service; ValorAlfabetico4 prefixes the
+-- invoice number sent to the test service.
+INSERT INTO enumeraciones (Codigo, Descripcion, idGrupoEnumeracion, Fecha1, ValorNumerico4, ValorAlfabetico4) VALUES
+ ('CONF.EMISOR', 'Emisor de facturas: servicio de pruebas', 10, '2025-01-01', 0, 'PRUEBAS-'),
+ ('CONF.EMISOR', 'Emisor de facturas: servicio de producción', 10, '2026-01-01', 1, NULL);
+
 INSERT INTO cuentascorreo (Codigo, Remitente, CuentaCorreo, `SSL`, Deshabilitada) VALUES
  ('SEG.GENERALES', 'Seguros Generales', 'seguros@localhost', 0, 0);

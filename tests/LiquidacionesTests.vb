@@ -36,6 +36,15 @@ Public Class LiquidacionesTests
         Return l
     End Function
 
+    Private Shared Function NuevaLiquidacionAgente(bd As gestionseltefenEntities, FechaFactura As Date?, Serie As seriesfacturas, Optional NumeroFactura As String = Nothing) As liquidacionesagentes
+        Dim l = liquidacionesagentes.Createliquidacionesagentes(0, If(FechaFactura, Today), 0, 0, 100, 21.5, 15, 106.5)
+        l.enumeraciones = Enumeracion(bd, "TIPLIQAG.LIQUIDACION")
+        l.FechaFactura = FechaFactura
+        l.seriesfacturas = Serie
+        l.NumeroFactura = NumeroFactura
+        Return l
+    End Function
+
     <Fact>
     Public Sub ObtieneLasComisionesPendientesDeLiquidarConSusDatosDeAgenteYPoliza()
         Dim cod = Unico()
@@ -195,6 +204,101 @@ Public Class LiquidacionesTests
             Assert.Equal("2024/301", bd.comisionlineacompania.Single(Function(x) x.idCompania = idCia).planLinea)
             Assert.Equal(ca.agentes.Codigo, bd.incentivos.Single(Function(x) x.idCompania = idCia).agentes.Codigo)
             Assert.Equal(45, bd.companias.Single(Function(x) x.idCompania = idCia).excepcionesciasramos.Single.NumeroDiasRemesaPago)
+        End Using
+    End Sub
+
+    Private Shared Sub BorraLiquidacionesAgentes(ids As IEnumerable(Of Integer))
+        Using bd As New gestionseltefenEntities()
+            For Each l In bd.liquidacionesagentes.Where(Function(x) ids.Contains(x.idLiquidacionAgente)).ToList
+                bd.DeleteObject(l)
+            Next
+            bd.SaveChanges()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElNumeroDeFacturaDesde2026SigueLaSecuenciaDeSuSerieEnElAñoEnCurso()
+        Dim yy = Today.Year.ToString.Substring(2)
+        Dim ids As Integer() = {}
+        Try
+            Using bd As New gestionseltefenEntities()
+                Dim a = New seriesfacturas With {.Serie = "A" & Unico()}
+                Dim b = New seriesfacturas With {.Serie = "B" & Unico()}
+                Dim c = New seriesfacturas With {.Serie = "C" & Unico()}
+                bd.seriesfacturas.AddObject(c)
+                Dim previas = {NuevaLiquidacionAgente(bd, Today, a, a.Serie & "-" & yy & "00041"),
+                               NuevaLiquidacionAgente(bd, Today.AddYears(-1), a, a.Serie & "-" & yy & "00090"),
+                               NuevaLiquidacionAgente(bd, Today, b, b.Serie & "-" & yy & "00099")}
+                bd.SaveChanges()
+                ids = previas.Select(Function(x) x.idLiquidacionAgente).ToArray
+                Assert.Equal(a.Serie & "-" & yy & "00042", NuevaLiquidacionAgente(bd, Today, a).ObtieneNumeroFactura())
+                Assert.Equal(c.Serie & "-" & yy & "00001", NuevaLiquidacionAgente(bd, Today, c).ObtieneNumeroFactura())
+            End Using
+        Finally
+            BorraLiquidacionesAgentes(ids)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElNumeroDeUnaFacturaAnteriorA2026SigueLaSecuenciaComunDelAñoEnCurso()
+        Dim ids As Integer() = {}
+        Try
+            Using bd As New gestionseltefenEntities()
+                Dim previa = NuevaLiquidacionAgente(bd, Today, Nothing, Today.Year & "-99941")
+                bd.SaveChanges()
+                ids = {previa.idLiquidacionAgente}
+                Dim serie = New seriesfacturas With {.Serie = "A" & Unico()}
+                Assert.Equal(Today.Year & "-99942", NuevaLiquidacionAgente(bd, New Date(2025, 6, 1), serie).ObtieneNumeroFactura())
+            End Using
+        Finally
+            BorraLiquidacionesAgentes(ids)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LaFacturaDeUnaLiquidacionDeAgenteLlevaElEnlaceQRDeProduccionYElEstadoDeSuUltimoRegistro()
+        Dim id As Integer
+        Using bd As New gestionseltefenEntities()
+            Dim l = NuevaLiquidacionAgente(bd, Nothing, Nothing, "A-2600001")
+            l.Fecha = New Date(2026, 3, 10)
+            l.agentes = NuevoAgente(bd, Unico(), "ES91", "a@example.com")
+            l.agentes.CIF = "B12345678"
+            bd.SaveChanges()
+            id = l.idLiquidacionAgente
+            bd.registrosverifactu.AddObject(registrosverifactu.Createregistrosverifactu(0, id, 0))
+            bd.SaveChanges()
+            bd.registrosverifactu.AddObject(registrosverifactu.Createregistrosverifactu(0, id, 2))
+            bd.SaveChanges()
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim l = bd.liquidacionesagentes.Single(Function(x) x.idLiquidacionAgente = id)
+            Assert.Equal(liquidacionesagentes.Prod & "?nif=B12345678&numserie=A-2600001&fecha=10-03-2026&importe=121.5", l.EnlaceQR)
+            Assert.True(l.QRVisible)
+            Assert.Equal(liquidacionesagentes.EstadoVerifactuEnum.ACEPTADO_CON_ERRORES, l.EstadoVerifactu)
+            Assert.Equal("ACEPTADO CON ERRORES", l.DescripcionEstadoVerifactu)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AntesDeLaConfiguracionDeProduccionElEnlaceQREsDePruebasYNoSeMuestra()
+        Dim ids As New List(Of Integer)
+        Using bd As New gestionseltefenEntities()
+            Dim agente = NuevoAgente(bd, Unico(), "ES91", "a@example.com")
+            agente.CIF = "B12345678"
+            For Each fecha In {New Date(2025, 6, 1), New Date(2024, 6, 1)}
+                Dim l = NuevaLiquidacionAgente(bd, Nothing, Nothing, "A-2500007")
+                l.Fecha = fecha
+                l.agentes = agente
+                bd.SaveChanges()
+                ids.Add(l.idLiquidacionAgente)
+            Next
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim l = bd.liquidacionesagentes.Where(Function(x) ids.Contains(x.idLiquidacionAgente)).OrderBy(Function(x) x.Fecha).ToList
+            Assert.Equal(liquidacionesagentes.TestValidate & "?nif=B12345678&numserie=A-2500007&fecha=01-06-2024&importe=121.5", l(0).EnlaceQR)
+            Assert.Equal(liquidacionesagentes.TestValidate & "?nif=B12345678&numserie=PRUEBAS-A-2500007&fecha=01-06-2025&importe=121.5", l(1).EnlaceQR)
+            Assert.False(l(0).QRVisible Or l(1).QRVisible)
+            Assert.Equal("SIN REGISTROS", l(1).DescripcionEstadoVerifactu)
         End Using
     End Sub
 
