@@ -302,4 +302,60 @@ Public Class LiquidacionesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnaFacturaRecibidaPagadaPorCajaCalculaSusCuotasDeIVAYSuImportePendiente()
+        Dim id As Integer
+        Using bd As New gestionseltefenEntities()
+            Dim caja = cajas.Createcajas(0, "CAJA CENTRAL", 0, 0, "C" & Unico(), 0)
+            bd.cajas.AddObject(caja)
+            Dim f = facturasrecibidas.Createfacturasrecibidas(0, "FR-" & Unico(), Today, Today, 0, 112.5, 21.13, 0, 0, 133.63, 50)
+            f.entidades = entidades.Createentidades(0, False, False, False, False, False, True)
+            f.BaseImponible1 = 100
+            f.PorcentajeIVA1 = 21
+            f.BaseImponible2 = 12.5
+            f.PorcentajeIVA2 = 1
+            f.detallesfacturasrecibidas.Add(detallesfacturasrecibidas.Createdetallesfacturasrecibidas(0, 0, 2, 10.0625, 21))
+            Dim m = movimientoscaja.Createmovimientoscaja(0, 0, -50, Today, Today, TipoMovimientoEnum.RECIBO_PROVEEDOR, 0)
+            m.cajas = caja
+            m.facturasrecibidas = f
+            bd.SaveChanges()
+            id = m.idMovimiento
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim m = CType(bd.GetObjectByKey(New Data.Entity.Core.EntityKey("gestionseltefenEntities.movimientoscaja", "idMovimiento", id)), movimientoscaja)
+            Dim f = m.facturasrecibidas
+            Assert.Equal(New Double?() {21, 0.13, Nothing}, {f.CuotaIVA1, f.CuotaIVA2, f.CuotaIVA3})
+            Assert.Equal(83.63, f.ImportePendiente)
+            Assert.Equal(20.13, f.detallesfacturasrecibidas.Single.Importe)
+            Dim avisos As New List(Of String)
+            AddHandler f.PropertyChanged, Sub(o, e) avisos.Add(e.PropertyName)
+            f.RefrescaExtensiones()
+            Assert.Equal({"CuotaIVA1", "CuotaIVA2", "CuotaIVA3", "ImportePendiente"}, avisos)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaFacturaEmitidaSeGuardaYSeLeeConSuSerieClienteYLineas()
+        Dim numero = "F-" & Unico()
+        Using bd As New gestionseltefenEntities()
+            Dim f = New facturas With {.NumeroFactura = numero, .FechaFactura = Today, .BaseImponible1 = 200, .PorcentajeIVA1 = 21, .CuotaIVA1 = 42, .TotalFactura = 242}
+            f.seriesfacturas = New seriesfacturas With {.Serie = "E" & Unico()}
+            f.entidades = entidades.Createentidades(0, False, True, False, False, False, False)
+            f.entidades.RazonSocial = "CLIENTE " & numero
+            Dim d = detallesfacturas.Createdetallesfacturas(0, 0, 0, 2, 100, True, 0)
+            d.productos = productos.Createproductos(0, "ASESORAMIENTO", 100, 0, 0)
+            d.enumeraciones = Enumeracion(bd, "TIPP.CO")
+            f.detallesfacturas.Add(d)
+            bd.facturas.AddObject(f)
+            bd.SaveChanges()
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim f = bd.facturas.Single(Function(x) x.NumeroFactura = numero)
+            Assert.Equal(242.0, f.TotalFactura)
+            Assert.Equal("CLIENTE " & numero, f.entidades.RazonSocial)
+            Assert.StartsWith("E", f.seriesfacturas.Serie)
+            Assert.Equal("ASESORAMIENTO", f.detallesfacturas.Single.productos.Descripcion)
+        End Using
+    End Sub
+
 End Class
