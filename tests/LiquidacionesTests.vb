@@ -358,4 +358,32 @@ Public Class LiquidacionesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LosRecibosExtendidosSeLiquidanAlAgenteConSignoYSeSumanEnUnExtorno()
+        Dim ids As New List(Of Integer)
+        Using bd As New gestionseltefenEntities()
+            Dim cia = companias.Createcompanias(0, 0, 0)
+            Dim subagente = subagentes.Createsubagentes(0, 0)
+            subagente.Codigo = "1701"
+            subagente.agentes = NuevoAgente(bd, Unico(), "ES91", "a@example.com")
+            For Each total In {-40.125, -10.0}
+                Dim r = NuevoRecibo(bd, cia)
+                r.subagentes = subagente
+                r.TotalRecibo = total
+                r.ComisionAgente = 12.345
+                bd.recibos.AddObject(r)
+                bd.SaveChanges()
+                ids.Add(r.idRecibo)
+            Next
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim recibos = bd.vf_recibosextendidos.Where(Function(x) ids.Contains(x.idRecibo)).ToList
+            Assert.Equal(50.13, New PagoExtorno With {.Pagos = recibos}.TotalLiquidacion)
+            Dim r = recibos(0)
+            Assert.Equal({12.35, "LIQUIDACIÓN"}, {r.ImporteALiquidarAgente, r.TipoLiquidacionAgente})
+            r.EsRetornoComision_TMP = True
+            Assert.Equal({-12.35, "RETORNO COMISION"}, {r.ImporteALiquidarAgente, r.TipoLiquidacionAgente})
+        End Using
+    End Sub
+
 End Class
