@@ -745,6 +745,7 @@ CREATE TABLE `enumeraciones` (
   `ValorAlfabetico4` LONGTEXT,
   `ValorNumerico4` DOUBLE,
   `idGrupoEnumeracion` INT NOT NULL,
+  `Oculto` TINYINT(1),
   PRIMARY KEY (`idEnumeracion`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `epiban` (
@@ -1385,6 +1386,8 @@ CREATE TABLE `polizassg` (
   `idFicheroCompania` INT,
   `Coberturas` LONGTEXT,
   `FechaMandato` DATETIME,
+  `DocumentosPendientesSubir` INT,
+  `DocumentosPendientesComprobar` INT,
   PRIMARY KEY (`idPoliza`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `procesos` (
@@ -1507,6 +1510,17 @@ CREATE TABLE `registrosverifactu` (
   `idRegistro` INT NOT NULL AUTO_INCREMENT,
   `idAplicacion` INT NOT NULL,
   `Estado` INT NOT NULL,
+  `idRespuestaVerifactu` INT,
+  `Operacion` INT,
+  `TipoFactura` INT,
+  `FechaGeneracion` DATETIME,
+  `idRegistroAnterior` INT,
+  `Huella` LONGTEXT,
+  `FechaEncadenado` DATETIME,
+  `ErrorVerifactu` LONGTEXT,
+  `Aplicacion` INT,
+  `OtrosDatos` LONGTEXT,
+  `idRegistroCorreccion` INT,
   PRIMARY KEY (`idRegistro`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `regularizacion` (
