@@ -119,8 +119,8 @@ Public Class LiquidacionesTests
             ids = nuevos.Select(Function(x) x.idPago).ToList
         End Using
         Using bd As New gestionseltefenEntities()
-            Dim pagos = bd.pagosliquidacionescias.Where(Function(x) ids.Contains(x.idPago)).OrderBy(Function(x) x.idPago).ToList
-            Dim pago = pagos(0)
+            Dim pagos = bd.pagosliquidacionescias.Where(Function(x) ids.Contains(x.idPago)).ToList
+            Dim pago = pagos.Single(Function(x) x.ImporteLiquidaciones = 1250.45)
             Assert.Equal(1200.25, pago.ImportePago)
             Assert.Equal(120.13, pago.ImporteCobros)
             Assert.Equal(-30.5, pago.ImporteDesCobros)
@@ -276,6 +276,8 @@ Public Class LiquidacionesTests
             Assert.True(l.QRVisible)
             Assert.Equal(liquidacionesagentes.EstadoVerifactuEnum.ACEPTADO_CON_ERRORES, l.EstadoVerifactu)
             Assert.Equal("ACEPTADO CON ERRORES", l.DescripcionEstadoVerifactu)
+            Dim v = bd.vf_liquidacionesagentesverifactu.Single(Function(x) x.idLiquidacionAgente = id)
+            Assert.Equal(liquidacionesagentes.EstadoVerifactuEnum.ACEPTADO_CON_ERRORES, v.EstadoVerifactu)
         End Using
     End Sub
 
@@ -299,6 +301,8 @@ Public Class LiquidacionesTests
             Assert.Equal(liquidacionesagentes.TestValidate & "?nif=B12345678&numserie=PRUEBAS-A-2500007&fecha=01-06-2025&importe=121.5", l(1).EnlaceQR)
             Assert.False(l(0).QRVisible Or l(1).QRVisible)
             Assert.Equal("SIN REGISTROS", l(1).DescripcionEstadoVerifactu)
+            Dim id = ids(0)
+            Assert.Equal("SIN REGISTROS", bd.vf_liquidacionesagentesverifactu.Single(Function(x) x.idLiquidacionAgente = id).DescripcionEstadoVerifactu)
         End Using
     End Sub
 
@@ -383,6 +387,38 @@ Public Class LiquidacionesTests
             Assert.Equal({12.35, "LIQUIDACIÓN"}, {r.ImporteALiquidarAgente, r.TipoLiquidacionAgente})
             r.EsRetornoComision_TMP = True
             Assert.Equal({-12.35, "RETORNO COMISION"}, {r.ImporteALiquidarAgente, r.TipoLiquidacionAgente})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LasVistasDeLiquidacionesACompañiasDanLaCompañiaElTipoYElLiquidoDeCadaRecibo()
+        Dim ids As New List(Of Integer)
+        Dim nombre = "ASEGURADORA " & Unico()
+        Using bd As New gestionseltefenEntities()
+            Dim a = New companias With {.Nombre = nombre}
+            Dim b = New companias With {.Nombre = "OTRA " & nombre}
+            Dim liquidaciones = {NuevaLiquidacionCia(bd, "TIPLIQ.LIQUIDACION", 0), NuevaLiquidacionCia(bd, "TIPLIQ.DESCOBRO", 0), NuevaLiquidacionCia(bd, "TIPLIQ.LIQUIDACION", 0)}
+            For Each cia In {a, a, b}
+                Dim r = NuevoRecibo(bd, cia)
+                r.TotalRecibo = 120.25
+                r.TotalComision = 15.125
+                liquidaciones(If(cia Is b, 2, 1)).liquidacionescompaniasrecibos.Add(New liquidacionescompaniasrecibos With {.recibos = r})
+            Next
+            liquidaciones(2).liquidacionescompaniasrecibos.Add(New liquidacionescompaniasrecibos With {.recibos = NuevoRecibo(bd, a)})
+            bd.SaveChanges()
+            ids = liquidaciones.Select(Function(x) x.idLiquidacionCia).ToList
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim cias = bd.vf_liquidacionesciasextendidas.Where(Function(x) ids.Contains(x.idliquidacioncia)).ToList
+            Assert.Equal({"", nombre, "Varias"}, ids.Select(Function(i) cias.Single(Function(x) x.idliquidacioncia = i).Compañia))
+            Dim idDescobro = ids(1)
+            Dim recibos = bd.vf_liquidacionesrecibosextendidas.Where(Function(x) x.idLiquidacionCia = idDescobro).ToList
+            Assert.Equal(2, recibos.Count)
+            Assert.True(recibos(0).EsDescobro)
+            Assert.Equal(idDescobro & " DESCOBRO", recibos(0).LiquidacionTipo)
+            Assert.Equal(105.13, recibos(0).LiquidoCia)
+            Dim idLiquidacion = ids(2)
+            Assert.False(bd.vf_liquidacionesrecibosextendidas.First(Function(x) x.idLiquidacionCia = idLiquidacion).EsDescobro)
         End Using
     End Sub
 
