@@ -25,7 +25,7 @@ Public Class RecibosTests
         Dim idRamo = Inserta("INSERT INTO ramos (Codigo, Descripcion) VALUES ({0}, {1})", "R" & u, "RAMO " & u)
         Dim idAgente = Inserta("INSERT INTO agentes (Codigo, Nombre) VALUES ({0}, {1})", "A" & u, "AGENTE " & u)
         Dim idSubagente = Inserta("INSERT INTO subagentes (idAgente, Codigo, Nombre) VALUES ({0}, '1734', {1})", idAgente, "SUBAGENTE " & u)
-        Dim idPoliza = Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaVencimiento, idCompania, idRamo, idSubagente, Matricula, BienesAsegurados) VALUES ({0}, 0, '2031-12-31', {1}, {2}, {3}, {4}, 'TURISMO')", "P" & u, idCompania, idRamo, idSubagente, "M" & u)
+        Dim idPoliza = Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaEfecto, FechaVencimiento, idCompania, idRamo, idAgente, idSubagente, RechazoSuplemento, Matricula, BienesAsegurados) VALUES ({0}, 0, '2030-12-31', '2031-12-31', {1}, {2}, {3}, {4}, 0, {5}, 'TURISMO')", "P" & u, idCompania, idRamo, idAgente, idSubagente, "M" & u)
         Dim idDireccion = Inserta("INSERT INTO direcciones (Direccion, CodigoPostal) VALUES ('CALLE', {0})", CodigoPostal)
         Dim idEntidad = Inserta("INSERT INTO entidades (RazonSocial, CIF, CuentaContable, idDireccionPrincipal, VIP, EsClienteSG, EsTaller, EsContrarioSiniestro, EsClienteSA, EsProveedor) VALUES ({0}, {1}, {2}, {3}, 0, 1, 0, 0, 0, 0)", "TOMADOR " & u, "B" & u, CuentaContable, idDireccion)
         Inserta("INSERT INTO entidadespolizas (idPoliza, idEntidad, EsTomador, EsConductorHabitual, EsConductorOcasional, EsPagador, EsPropietario, Telefono1, Email) VALUES ({0}, {1}, 1, 0, 0, 0, 0, '612345678', 'tomador@localhost')", idPoliza, idEntidad)
@@ -79,6 +79,15 @@ Public Class RecibosTests
             Assert.Equal(CType(#3/1/2030#, Date?), fila.FechaLiquidacionAgente)
             Assert.Equal(CType(#2/15/2030#, Date?), fila.FechaLiquidacionCia)
             Assert.Equal(CType(#4/1/2030#, Date?), fila.FechaLiquidacionDevueltoCia)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaCoincidenciaRapidaPorNumeroDeReciboIgnoraBajasYFechas()
+        Dim u = Unico()
+        NuevoRecibo(NuevaPoliza(u), "N" & u, #1/1/2020#, "FechaBaja", #3/2/2020#)
+        Using bd As New gestionseltefenEntities()
+            Assert.Equal(#1/1/2020#, bd.Obtiene_ve_recibosNuevo(False, #1/1/2030#, #1/2/2030#, "N" & u).Single().FechaEfecto)
         End Using
     End Sub
 
