@@ -33,4 +33,23 @@ Public Class RedsysTests
         Assert.ThrowsAny(Of ArgumentNullException)(Function() New RespuestaRedsysPOST(datos))
     End Sub
 
+    <Fact>
+    Public Sub ClasificaLaRespuestaElPagoSeguroYElTipoDeTarjeta()
+        Dim autorizada = New RespuestaRedsysPOST(Notificacion(
+            "{""Ds_Date"":""31%2F12%2F2023"",""Ds_Hour"":""08%3A05"",""Ds_Response"":""0099"",""Ds_SecurePayment"":""1"",""Ds_Card_Type"":""D""}")).Confirmacion
+        Assert.True(autorizada.Ds_Response__ComoBoolean)
+        Assert.True(autorizada.Ds_SecurePayment__ComoBoolean)
+        Assert.Equal(RedsysTipoTarjeta.DEBITO, autorizada.Ds_Card_Type__ComoEnum)
+        Assert.Equal(New Date(2023, 12, 31, 8, 5, 0), autorizada.FechaHora)
+
+        Dim denegada = New RespuestaRedsysPOST(Notificacion("{""Ds_Response"":""0180"",""Ds_SecurePayment"":""0"",""Ds_Card_Type"":""C""}")).Confirmacion
+        Assert.False(denegada.Ds_Response__ComoBoolean)
+        Assert.False(denegada.Ds_SecurePayment__ComoBoolean)
+        Assert.Equal(RedsysTipoTarjeta.CREDITO, denegada.Ds_Card_Type__ComoEnum)
+
+        Dim vacia = New RespuestaRedsysPOST(Notificacion("{}")).Confirmacion
+        Assert.Equal(RedsysTipoTarjeta.NO_PROPORCIONADO, vacia.Ds_Card_Type__ComoEnum)
+        Assert.ThrowsAny(Of ArgumentNullException)(Function() vacia.Ds_Response__ComoBoolean)
+    End Sub
+
 End Class
