@@ -16,7 +16,7 @@ dotnet build bdGestionSeltefen.slnx -nologo -v q
 source db/servidor.sh
 
 set +e
-mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+timeout 1800 mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   tests/bin/Debug/net48/bdGestionSeltefen.Tests.dll -noshadow | tee /tmp/xunit.out
 rc=${PIPESTATUS[0]}
 set -e
