@@ -107,6 +107,7 @@ Public Class DocumentosCorreoTests
             Assert.Equal(New Byte() {9, 8, 7}, dv.ficheros.Fichero)
             Assert.Equal("parte.jpg", bd.documentossiniestros.First(Function(x) x.Descripcion = marca).NombreFichero)
             Assert.Equal(New Byte() {5}, bd.ficherosconfiguracion.First(Function(x) x.Codigo = marca AndAlso x.idUsuario = 3).Configuracion)
+            Assert.Equal("circular.pdf", bd.vf_ficherosreducidos.Single(Function(x) x.idFichero = dv.ficheros.idFichero).NombreFichero)
         End Using
     End Sub
 
