@@ -53,6 +53,7 @@ CREATE TABLE `agentes` (
   `IBAN` LONGTEXT,
   `FechaBaja` DATETIME,
   `idDireccion` INT,
+  `IRPF` DOUBLE,
   `Oficina` LONGTEXT,
   PRIMARY KEY (`idAgente`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
@@ -1444,7 +1445,6 @@ CREATE TABLE `ramos` (
   `Codigo` LONGTEXT,
   `Descripcion` LONGTEXT,
   `idFamilia` INT,
-  `Familia` LONGTEXT,
   PRIMARY KEY (`idRamo`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE `ramosdgs` (

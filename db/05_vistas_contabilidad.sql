@@ -128,21 +128,21 @@ SELECT lar.idliquidacionesagenterecibo, la.idLiquidacionAgente AS NumeroLiquidac
   IF(r.FechaBaja IS NULL, 0, r.ComisionSeltefenPrimaNeta) AS ComisionSeltefenPrimaNetaAnulado, IF(r.FechaBaja IS NULL, 0, r.ComisionPrevista) AS ComisionPrevistaAnulado,
   IF(r.FechaBaja IS NULL, 0, r.SeltefenComisionTotal) AS SeltefenComisionTotalAnulado,
   IF(r.FechaBaja IS NULL, 1, 0) AS EsRecibo, IF(r.FechaBaja IS NULL, 0, 1) AS EsAnulacion,
-  co.Nombre AS Compania, co.Codigo AS CodigoCia, p.idRamo, ra.Descripcion AS Ramo, ra.Familia AS FamiliaRamo,
+  co.Nombre AS Compania, co.Codigo AS CodigoCia, p.idRamo, ra.Descripcion AS Ramo, fa.Descripcion AS FamiliaRamo,
   IFNULL(t.RazonSocial, CONCAT_WS(' ', t.Nombre, t.Apellidos)) AS Tomador, t.CIF AS CIFTomador, IFNULL(ep.Telefono1, t.Telefono1) AS Telefono1Tomador,
   IFNULL(ep.Telefono2, t.Telefono2) AS Telefono2Tomador, IFNULL(ep.Email, t.Email) AS EmailTomador,
   cb.Descripcion AS CausaBaja, cb.Oculto AS CausaBajaOculta, tr.Descripcion AS TipoRecibo,
   IF(tr.Codigo = 'TRC.CX', 'CARTERA', 'NUEVA PRODUCCIÓN') AS TipoProduccion, p.NumeroPoliza, CONCAT(IFNULL(co.Nombre, ''), '/', IFNULL(p.NumeroPoliza, '')) AS CiaNumeroPoliza,
-  p.NumeroSuplemento, ag.Codigo AS CodigoAgente, r.idAgente, ag.Nombre AS Agente, sup.Nombre AS SubAgenteSuperior, mu.Nombre AS Oficina,
+  p.NumeroSuplemento, ag.Codigo AS CodigoAgente, r.idAgente, ag.Nombre AS Agente, sup.Nombre AS SubAgenteSuperior, IFNULL(NULLIF(ag.Oficina, ''), '-') AS Oficina,
   s.Nombre AS SubAgente, s.Codigo AS CodigoSubAgente, cd.Codigo AS CodigoCausaDevolucion
 FROM liquidacionesagenterecibos lar JOIN liquidacionesagentes la ON la.idLiquidacionAgente = lar.idLiquidacionesAgente
 JOIN recibos r ON r.idRecibo = lar.idRecibo JOIN polizassg p ON p.idPoliza = r.idPoliza
-LEFT JOIN companias co ON co.idCompania = p.idCompania LEFT JOIN ramos ra ON ra.idRamo = p.idRamo
+LEFT JOIN companias co ON co.idCompania = p.idCompania LEFT JOIN ramos ra ON ra.idRamo = p.idRamo LEFT JOIN enumeraciones fa ON fa.idEnumeracion = ra.idFamilia
 LEFT JOIN entidadespolizas ep ON ep.idEntidadPoliza = (SELECT MIN(x.idEntidadPoliza) FROM entidadespolizas x WHERE x.idPoliza = p.idPoliza AND x.EsTomador)
 LEFT JOIN entidades t ON t.idEntidad = ep.idEntidad
 LEFT JOIN enumeraciones cb ON cb.idEnumeracion = r.idCausaBaja LEFT JOIN enumeraciones tr ON tr.idEnumeracion = r.idTipo
 LEFT JOIN enumeraciones cd ON cd.idEnumeracion = r.idCausaDevolucion LEFT JOIN agentes ag ON ag.idAgente = r.idAgente
-LEFT JOIN subagentes s ON s.idSubagente = r.idSubagente LEFT JOIN municipios mu ON mu.CodigoMunicipio = s.CodigoMunicipio
+LEFT JOIN subagentes s ON s.idSubagente = r.idSubagente
 LEFT JOIN subagentes sup ON sup.idSubagente = (SELECT MIN(y.idSubagente) FROM subagentes y WHERE y.idAgente = s.idAgente AND y.Codigo = CONCAT(LEFT(s.Codigo, 2), '00'));
 
 -- Receipt line of a company settlement with the whole receipt, its policy, holder, company, agents and the settlement's kind.
@@ -154,24 +154,24 @@ SELECT lcr.idLiquidacionesCiaRecibo, r.idRecibo, r.NumeroRecibo, r.idAgente, r.i
   r.ComisionReciboPrimaNeta, r.PorcentajeReciboPrimaNeta, r.TotalComision, r.PorcentajeComisionAgente, r.ComisionAgente, r.ComisionSeltefenPrimaNeta,
   r.SeltefenRecargoExterno, r.SeltefenComisionConsorcio, r.SeltefenComisionTotal, r.IBAN, r.idPoliza, r.BaseComisionAgente, r.PorcentajeBaseComisionAgente,
   r.PorcentajeComisionPrevista, r.ComisionPrevista, r.idSituacion, r.FechaRecepcionCia, r.CodigoRecibo, r.idAsientoFacturacion, r.idAsientoDevueltoBanco,
-  r.FechaAsientoDevueltoBanco, p.idCompania, co.Nombre AS Compania, co.Codigo AS CodigoCia, ra.Descripcion AS Ramo, ra.Familia AS FamiliaRamo,
+  r.FechaAsientoDevueltoBanco, p.idCompania, co.Nombre AS Compania, co.Codigo AS CodigoCia, ra.Descripcion AS Ramo, fa.Descripcion AS FamiliaRamo,
   IFNULL(t.RazonSocial, CONCAT_WS(' ', t.Nombre, t.Apellidos)) AS Tomador, t.CIF AS CIFTomador, IFNULL(ep.Telefono1, t.Telefono1) AS Telefono1Tomador,
   IFNULL(ep.Telefono2, t.Telefono2) AS Telefono2Tomador, IFNULL(ep.Email, t.Email) AS EmailTomador,
   (SELECT MAX(d.Fecha) FROM documentospolizassg d JOIN documentosasolicitar da ON da.idDocumento = d.idDocumentoASolicitar
     JOIN enumeraciones md ON md.idEnumeracion = da.idTipo AND md.Codigo = 'DOCRAM.MDTO' WHERE d.idPoliza = p.idPoliza AND d.idFichero IS NOT NULL) AS FechaMandato,
   cb.Descripcion AS CausaBaja, si.Descripcion AS Situacion, tr.Descripcion AS TipoRecibo, p.NumeroPoliza, p.NumeroSuplemento, p.BienesAsegurados, p.Matricula,
-  p.Coberturas, ag.Codigo AS CodigoAgente, ag.Nombre AS Agente, sup.Nombre AS SubAgenteSuperior, mu.Nombre AS Oficina, s.Nombre AS SubAgente, s.Codigo AS CodigoSubAgente,
+  p.Coberturas, ag.Codigo AS CodigoAgente, ag.Nombre AS Agente, sup.Nombre AS SubAgenteSuperior, IFNULL(NULLIF(ag.Oficina, ''), '-') AS Oficina, s.Nombre AS SubAgente, s.Codigo AS CodigoSubAgente,
   (SELECT MAX(la.Fecha) FROM liquidacionesagenterecibos x JOIN liquidacionesagentes la ON la.idLiquidacionAgente = x.idLiquidacionesAgente WHERE x.idRecibo = r.idRecibo) AS FechaLiquidacionAgente,
   cd.Codigo AS CodigoCausaDevolucion, UPPER(tl.Descripcion) AS DescripcionTipoLiquidacion, tl.Codigo AS CodigoTipoLiquidacion,
   lc.idPagoLiquidacionCia, lc.idLiquidacionCia, lc.NumeroGeneracion
 FROM liquidacionescompaniasrecibos lcr JOIN liquidacionescompanias lc ON lc.idLiquidacionCia = lcr.idLiquidacionCia
 JOIN recibos r ON r.idRecibo = lcr.idRecibo JOIN polizassg p ON p.idPoliza = r.idPoliza
 LEFT JOIN enumeraciones tl ON tl.idEnumeracion = lc.idTipoLiquidacion
-LEFT JOIN companias co ON co.idCompania = p.idCompania LEFT JOIN ramos ra ON ra.idRamo = p.idRamo
+LEFT JOIN companias co ON co.idCompania = p.idCompania LEFT JOIN ramos ra ON ra.idRamo = p.idRamo LEFT JOIN enumeraciones fa ON fa.idEnumeracion = ra.idFamilia
 LEFT JOIN entidadespolizas ep ON ep.idEntidadPoliza = (SELECT MIN(x.idEntidadPoliza) FROM entidadespolizas x WHERE x.idPoliza = p.idPoliza AND x.EsTomador)
 LEFT JOIN entidades t ON t.idEntidad = ep.idEntidad
 LEFT JOIN enumeraciones cb ON cb.idEnumeracion = r.idCausaBaja LEFT JOIN enumeraciones si ON si.idEnumeracion = r.idSituacion
 LEFT JOIN enumeraciones tr ON tr.idEnumeracion = r.idTipo LEFT JOIN enumeraciones cd ON cd.idEnumeracion = r.idCausaDevolucion
 LEFT JOIN agentes ag ON ag.idAgente = r.idAgente LEFT JOIN subagentes s ON s.idSubagente = r.idSubagente
-LEFT JOIN municipios mu ON mu.CodigoMunicipio = s.CodigoMunicipio
+
 LEFT JOIN subagentes sup ON sup.idSubagente = (SELECT MIN(y.idSubagente) FROM subagentes y WHERE y.idAgente = s.idAgente AND y.Codigo = CONCAT(LEFT(s.Codigo, 2), '00'));

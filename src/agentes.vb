@@ -188,6 +188,26 @@ Partial Public Class agentes
 
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
     <DataMemberAttribute()>
+    Public Property IRPF() As Nullable(Of Double)
+        Get
+            Return _IRPF
+        End Get
+        Set(value As Nullable(Of Double))
+            OnIRPFChanging(value)
+            ReportPropertyChanging("IRPF")
+            _IRPF = StructuralObject.SetValidValue(value, "IRPF")
+            ReportPropertyChanged("IRPF")
+            OnIRPFChanged()
+        End Set
+    End Property
+    Private _IRPF As Nullable(Of Double)
+    Partial Private Sub OnIRPFChanging(value As Nullable(Of Double))
+    End Sub
+    Partial Private Sub OnIRPFChanged()
+    End Sub
+
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)>
+    <DataMemberAttribute()>
     Public Property Oficina() As String
         Get
             Return _Oficina

@@ -43,8 +43,9 @@ Public Class EntidadesUsuariosTests
 
     Private Shared Function NuevaPoliza(Optional idRamo As Integer? = Nothing, Optional idSubagente As Integer? = Nothing, Optional FechaAlta As Date? = Nothing) As Integer
         Dim idCompania = Inserta("INSERT INTO companias (Nombre, FormaLiquidacion, LimiteRemesa) VALUES ('COMPAÑIA', 0, 0)")
-        Return Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaAlta, FechaEfecto, FechaVencimiento, idAgente, RechazoSuplemento, idCompania, idRamo, idSubagente) VALUES ({0}, 0, {1}, '2025-01-01', '2030-01-01', 0, 0, {2}, {3}, {4})",
-                       Unico(), FechaAlta, idCompania, If(idRamo, NuevoRamo("R" & Unico())), idSubagente)
+        Dim idAgente = Inserta("INSERT INTO agentes (Nombre) VALUES ('AGENTE')")
+        Return Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaAlta, FechaEfecto, FechaVencimiento, idCompania, idRamo, idAgente, idSubagente, RechazoSuplemento) VALUES ({0}, 0, {1}, '2029-01-01', '2030-01-01', {2}, {3}, {4}, {5}, 0)",
+                       Unico(), FechaAlta, idCompania, If(idRamo, NuevoRamo("R" & Unico())), idAgente, idSubagente)
     End Function
 
     Private Shared Function IdEnumeracion(Codigo As String) As Integer
