@@ -575,8 +575,20 @@ Public Class PolizasTests
         ReciboCartera(PolizaCartera(c(0), c(1), "BAJA" & u, 1, #1/1/1996#, "CABA.FP"), #3/15/1995#, #3/15/1996#, 300)
         ReciboCartera(PolizaCartera(c(0), c(1), "CARTERA" & u), #3/15/1995#, #3/15/1996#, 300, Tipo:="TRC.CX")
         ReciboCartera(PolizaCartera(c(0), c(1), "VIGENTE" & u), #3/15/1995#, #3/15/2096#, 300)
+        ReciboCartera(PolizaCartera(c(0), c(1), "PERDIDA" & u), #3/15/1995#, #3/15/1996#, 300)
         Dim f = Filas(CarteraPerdida.GeneraExcelCarteraPerdida(#3/1/1995#))
-        Assert.DoesNotContain(f, Function(x) x(0).EndsWith(u))
+        Assert.Equal({"PERDIDA" & u}, f.Where(Function(x) x(0).EndsWith(u)).Select(Function(x) x(0)))
+    End Sub
+
+    <Fact>
+    Public Sub CarteraPerdidaSeInterrumpeSiUnReciboFaltaEnLaVistaDeRecibos()
+        Dim u = Unico()
+        Dim c = CompaniaYRamo("CIA " & u)
+        Dim idRecibo = ReciboCartera(PolizaCartera(c(0), c(1), "SINDURACION" & u), #2/10/1980#, #2/10/1981#, 300, "TIPLIQ.LIQUIDACION")
+        Inserta("UPDATE recibos SET idDuracion = NULL WHERE idRecibo = {0}", idRecibo)
+        Dim ex = Assert.Throws(Of Exception)(Function() CarteraPerdida.GeneraExcelCarteraPerdidaEF(#1/1/1981#, #3/31/1981#))
+        Assert.IsType(Of InvalidOperationException)(ex.InnerException)
+        Assert.Equal(ex.InnerException.Message, ex.Message)
     End Sub
 
 #End Region
