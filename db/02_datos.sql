@@ -37,3 +37,7 @@ INSERT INTO enumeraciones (Codigo, Descripcion, idGrupoEnumeracion, ValorAlfabet
 
 INSERT INTO cuentascorreo (Codigo, Remitente, CuentaCorreo, `SSL`, Deshabilitada) VALUES
  ('SEG.GENERALES', 'Seguros Generales', 'seguros@localhost', 0, 0);
+
+-- The company of the years that ejercicioscontables.AbreEjercicio opens (it leaves idEmpresa at 0).
+SET SESSION sql_mode = CONCAT(@@sql_mode, ',NO_AUTO_VALUE_ON_ZERO');
+INSERT INTO empresascontables (idEmpresaContable, RazonSocial) VALUES (0, 'EMPRESA');
