@@ -68,7 +68,7 @@ Public Class cuentas
             Dim bd As gestionseltefenEntities = ObtieneContexto()
             ' StartsWith matches the group itself and all its descendants. For example, "43"
             ' matches "430", "4300" and "43000001".
-            Dim ApuntesApertura = (From l In bd.apuntes Where l.cuentas.NumeroCuenta.StartsWith(Me.NumeroCuenta) And l.asientos.Tipo = cAsientos.TipoAsientoEnum.Apertura).ToList
+            Dim ApuntesApertura = (From l In bd.apuntes Where l.asientos.idEjercicio = Me.idEjercicio And l.cuentas.NumeroCuenta.StartsWith(Me.NumeroCuenta) And l.asientos.Tipo = cAsientos.TipoAsientoEnum.Apertura).ToList
 
             If ApuntesApertura.Count = 0 Then
                 SaldoInicialTmp = 0
