@@ -2,17 +2,6 @@ Imports Xunit
 
 Public Class EntidadesUsuariosTests
 
-    ''' <summary>Runs an INSERT with parameters {0}, {1}... and returns the new id.</summary>
-    Private Shared Function Inserta(Sql As String, ParamArray Valores As Object()) As Integer
-        Using bd As New gestionseltefenEntities()
-            Return CInt(bd.ExecuteStoreQuery(Of Long)(Sql & "; SELECT CAST(LAST_INSERT_ID() AS SIGNED)", Valores).First)
-        End Using
-    End Function
-
-    Private Shared Function Unico() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 10).ToUpper
-    End Function
-
     ''' <summary>A municipality in a province of its own, and a postal code of it. Returns the municipality code.</summary>
     Private Shared Function NuevoMunicipio(Nombre As String, Provincia As String, Optional CodigoPostal As String = Nothing) As String
         Dim Codigo = "M" & Unico()

@@ -2,17 +2,6 @@ Imports Xunit
 
 Public Class PolizasTests
 
-    ''' <summary>Runs a statement with parameters {0}, {1}... and returns the id of the last row inserted.</summary>
-    Private Shared Function Inserta(Sql As String, ParamArray Valores As Object()) As Integer
-        Using bd As New gestionseltefenEntities()
-            Return CInt(bd.ExecuteStoreQuery(Of Long)(Sql & "; SELECT CAST(LAST_INSERT_ID() AS SIGNED)", Valores).First)
-        End Using
-    End Function
-
-    Private Shared Function Unico() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 10).ToUpper
-    End Function
-
     ''' <summary>Id of the enumeration of the code; added to the group idGrupo when it is missing and a group is given.</summary>
     Private Shared Function IdEnumeracion(Codigo As String, Optional idGrupo As Integer = 0) As Integer
         Using bd As New gestionseltefenEntities()

@@ -2,16 +2,6 @@ Imports Xunit
 
 Public Class RecibosTests
 
-    Private Shared Function Inserta(Sql As String, ParamArray Valores As Object()) As Integer
-        Using bd As New gestionseltefenEntities()
-            Return CInt(bd.ExecuteStoreQuery(Of Long)(Sql & "; SELECT CAST(LAST_INSERT_ID() AS SIGNED)", Valores).First)
-        End Using
-    End Function
-
-    Private Shared Function Unico() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 10).ToUpper
-    End Function
-
     Private Shared Function IdDe(Codigo As String) As Integer
         Using bd As New gestionseltefenEntities()
             Return bd.enumeraciones.First(Function(x) x.Codigo = Codigo).idEnumeracion
