@@ -35,6 +35,36 @@ Public Class VistasContabilidadTests
     End Sub
 
     <Fact>
+    Public Sub LosPresupuestosSeFijanOSeSumanYElGrupoSumaSusCuentas()
+        Dim idEje As Integer
+        Using bd As New gestionseltefenEntities()
+            Dim eje = ejercicioscontables.Createejercicioscontables(0, #1/1/1951#, #12/31/1951#, #1/1/1951#, 0, "EJERCICIO PRESUPUESTOS")
+            eje.empresascontables = empresascontables.Createempresascontables(0, "EMPRESA PRUEBA PRESUPUESTOS")
+            bd.AddToejercicioscontables(eje)
+            bd.SaveChanges()
+            idEje = eje.idEjercicio
+            For Each n In {"6", "62", "628", "6280"}
+                cuentas.CreaCuenta(bd, idEje, n, "GRUPO " & n)
+            Next
+            Dim idLuz = cuentas.CreaCuenta(bd, idEje, "62800001", "LUZ").idCuenta
+            Dim idAgua = cuentas.CreaCuenta(bd, idEje, "62800002", "AGUA").idCuenta
+            bd.ActualizaPresupuestoCuenta(idLuz, 10, 10, 200, 10, 10, 10, 10, 10, 10, 10, 10, 10, 1)
+            bd.ActualizaPresupuestoCuenta(idLuz, Nothing, Nothing, 300, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, 1)
+            bd.ActualizaPresupuestoCI(idLuz, Nothing, Nothing, 50, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, -1)
+            bd.ActualizaPresupuestoCuenta(idAgua, 0, 0, 100, 0, 0, 0, 0, 0, 0, 0, 0, 0, 1)
+            bd.ActualizaCuenta(idAgua, #3/5/1951#, 40.0, Nothing, 1)
+        End Using
+        Using bd As New gestionseltefenEntities()
+            Dim luz = bd.cuentas.First(Function(x) x.idEjercicio = idEje AndAlso x.NumeroCuenta = "62800001")
+            Assert.Equal(10.0, luz.PresupuestoEnero)
+            Assert.Equal(250.0, luz.PresupuestoMarzo)
+            Dim grupo = bd.cuentas.First(Function(x) x.idEjercicio = idEje AndAlso x.NumeroCuenta = "6280").ValoresExtendidos
+            Assert.Equal(350.0, grupo.PresupuestoMarzo)
+            Assert.Equal(40.0, grupo.DebeMarzo)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ActualizaDocsPendientesCuentaLosDocumentosSinFicheroYSinComprobar()
         Dim idPol As Integer
         Using bd As New gestionseltefenEntities()
