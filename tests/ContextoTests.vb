@@ -50,11 +50,11 @@ Public Class ContextoTests
         End Using
         Assert.Equal(esperado, gestionseltefenEntities.CabaSust())
         Using bd As New gestionseltefenEntities()
-            bd.ExecuteStoreCommand("UPDATE enumeraciones SET Codigo = 'CABA.SUST.X' WHERE Codigo = 'CABA.SUST'")
+            bd.ExecuteStoreCommand("UPDATE enumeraciones SET Codigo = {0} WHERE Codigo = {1}", "CABA.SUST.X", "CABA.SUST")
             Try
                 Assert.Equal(esperado, gestionseltefenEntities.CabaSust())
             Finally
-                bd.ExecuteStoreCommand("UPDATE enumeraciones SET Codigo = 'CABA.SUST' WHERE Codigo = 'CABA.SUST.X'")
+                bd.ExecuteStoreCommand("UPDATE enumeraciones SET Codigo = {0} WHERE Codigo = {1}", "CABA.SUST", "CABA.SUST.X")
             End Try
         End Using
     End Sub

@@ -178,7 +178,7 @@ Public Class EntidadesUsuariosTests
         Assert.Equal("Valencia", municipios.ObtieneProvincia(Codigo))
         Assert.Equal("Xàtiva", municipios.ObtienePoblacion(Codigo))
         Using bd As New gestionseltefenEntities()
-            bd.ExecuteStoreCommand("UPDATE municipios SET Nombre = 'Játiva' WHERE CodigoMunicipio = {0}", Codigo)
+            bd.ExecuteStoreCommand("UPDATE municipios SET Nombre = {0} WHERE CodigoMunicipio = {1}", "Játiva", Codigo)
         End Using
         Assert.Equal("Xàtiva", municipios.ObtienePoblacion(Codigo))
         Assert.Equal("", municipios.ObtienePoblacion("NOEXISTE" & Unico()))
