@@ -61,6 +61,9 @@ Public Class VistasContabilidadTests
             Dim grupo = bd.cuentas.First(Function(x) x.idEjercicio = idEje AndAlso x.NumeroCuenta = "6280").ValoresExtendidos
             Assert.Equal(350.0, grupo.PresupuestoMarzo)
             Assert.Equal(40.0, grupo.DebeMarzo)
+            Assert.Equal(-310.0, grupo.DesvioPresupuestoMarzo)
+            Assert.Equal("6 GRUPO 6", grupo.Grupo1)
+            Assert.Equal("6280 GRUPO 6280", grupo.Grupo4)
         End Using
     End Sub
 
