@@ -8,6 +8,13 @@ Module BaseDatosPruebas
         End Using
     End Function
 
+    ''' <summary>The id of the enumeration with the given code.</summary>
+    Function IdEnumeracion(Codigo As String) As Integer
+        Using bd As New gestionseltefenEntities()
+            Return bd.enumeraciones.First(Function(x) x.Codigo = Codigo).idEnumeracion
+        End Using
+    End Function
+
     ''' <summary>A value that no other test uses.</summary>
     Function Unico() As String
         Return Guid.NewGuid.ToString("N").Substring(0, 10).ToUpper

@@ -37,12 +37,6 @@ Public Class EntidadesUsuariosTests
                        Unico(), FechaAlta, idCompania, If(idRamo, NuevoRamo("R" & Unico())), idAgente, idSubagente)
     End Function
 
-    Private Shared Function IdEnumeracion(Codigo As String) As Integer
-        Using bd As New gestionseltefenEntities()
-            Return bd.enumeraciones.First(Function(x) x.Codigo = Codigo).idEnumeracion
-        End Using
-    End Function
-
 #Region "Usuarios y auditoría"
 
     <Fact>

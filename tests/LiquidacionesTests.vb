@@ -2,10 +2,6 @@ Imports Xunit
 
 Public Class LiquidacionesTests
 
-    Private Shared Function Unico() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 10)
-    End Function
-
     Private Shared Function NuevoAgente(bd As gestionseltefenEntities, Codigo As String, IBAN As String, Email As String, Optional FechaBaja As Date? = Nothing) As agentes
         Dim a = agentes.Createagentes(0)
         a.Codigo = Codigo

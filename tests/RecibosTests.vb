@@ -2,12 +2,6 @@ Imports Xunit
 
 Public Class RecibosTests
 
-    Private Shared Function IdDe(Codigo As String) As Integer
-        Using bd As New gestionseltefenEntities()
-            Return bd.enumeraciones.First(Function(x) x.Codigo = Codigo).idEnumeracion
-        End Using
-    End Function
-
     ' Póliza "P<u>" de "CIA <u>" y "RAMO <u>", matrícula "M<u>", del subagente "SUBAGENTE <u>" (1734) de "AGENTE <u>",
     ' con el tomador "TOMADOR <u>" (CIF "B<u>", con la cuenta contable y el código postal dados).
     Private Shared Function NuevaPoliza(u As String, Optional CuentaContable As String = Nothing, Optional CodigoPostal As String = Nothing) As Integer
@@ -28,7 +22,7 @@ Public Class RecibosTests
         Dim Marcas = String.Concat(Enumerable.Range(5, Valores.Length).Select(Function(i) ", {" & i & "}"))
         Return Inserta("INSERT INTO recibos (idPoliza, NumeroRecibo, idTipo, FechaEfecto, FechaVencimiento, TotalRecibo, TotalComision, idAgente, idSubagente" & If(Columnas = "", "", ", " & Columnas) &
                        ") SELECT {0}, {1}, {2}, {3}, {4}, 121.5, 20.25, s.idAgente, s.idSubagente" & Marcas & " FROM polizassg p JOIN subagentes s ON s.idSubagente = p.idSubagente WHERE p.idPoliza = {0}",
-                       New Object() {idPoliza, Numero, IdDe("TRC.CX"), FechaEfecto, FechaEfecto.AddYears(1)}.Concat(Valores).ToArray())
+                       New Object() {idPoliza, Numero, IdEnumeracion("TRC.CX"), FechaEfecto, FechaEfecto.AddYears(1)}.Concat(Valores).ToArray())
     End Function
 
     Private Shared Function NuevoAsiento(Fecha As Date) As Integer
@@ -40,10 +34,10 @@ Public Class RecibosTests
     ' Liquidación de agente (TIPLIQAG.*) o de compañía del tipo dado que incluye el recibo.
     Private Shared Sub Liquida(idRecibo As Integer, Tipo As String, Fecha As Date, Optional idAsiento As Integer? = Nothing, Optional idPago As Integer? = Nothing)
         If Tipo.StartsWith("TIPLIQAG.") Then
-            Dim idLiquidacion = Inserta("INSERT INTO liquidacionesagentes (Fecha, idTipoLiquidacion, BrutoComisiones, BaseImponible, IVA, IRPF, Importe, idAsiento) VALUES ({0}, {1}, 0, 0, 0, 0, 0, {2})", Fecha, IdDe(Tipo), idAsiento)
+            Dim idLiquidacion = Inserta("INSERT INTO liquidacionesagentes (Fecha, idTipoLiquidacion, BrutoComisiones, BaseImponible, IVA, IRPF, Importe, idAsiento) VALUES ({0}, {1}, 0, 0, 0, 0, 0, {2})", Fecha, IdEnumeracion(Tipo), idAsiento)
             Inserta("INSERT INTO liquidacionesagenterecibos (idLiquidacionesAgente, idRecibo) VALUES ({0}, {1})", idLiquidacion, idRecibo)
         Else
-            Dim idLiquidacion = Inserta("INSERT INTO liquidacionescompanias (Fecha, idTipoLiquidacion, Importe, idAsiento, idPagoLiquidacionCia) VALUES ({0}, {1}, 0, {2}, {3})", Fecha, IdDe(Tipo), idAsiento, idPago)
+            Dim idLiquidacion = Inserta("INSERT INTO liquidacionescompanias (Fecha, idTipoLiquidacion, Importe, idAsiento, idPagoLiquidacionCia) VALUES ({0}, {1}, 0, {2}, {3})", Fecha, IdEnumeracion(Tipo), idAsiento, idPago)
             Inserta("INSERT INTO liquidacionescompaniasrecibos (idLiquidacionCia, idRecibo) VALUES ({0}, {1})", idLiquidacion, idRecibo)
         End If
     End Sub
@@ -121,7 +115,7 @@ Public Class RecibosTests
     <Fact>
     Public Sub ReciboLiquidadoYDadoDeBajaPorDescobroEstaPendienteDeDescobro()
         Dim u = Unico()
-        Dim id = NuevoRecibo(NuevaPoliza(u), "R" & u, #2/1/2030#, "FechaBaja, idCausaBaja", #3/1/2030#, IdDe("CABA.DES"))
+        Dim id = NuevoRecibo(NuevaPoliza(u), "R" & u, #2/1/2030#, "FechaBaja, idCausaBaja", #3/1/2030#, IdEnumeracion("CABA.DES"))
         Liquida(id, "TIPLIQ.LIQUIDACION", #2/15/2030#)
         Using bd As New gestionseltefenEntities()
             Assert.Equal("TOMADOR " & u, bd.ObtieneRecibosPendientesDescobro().Single(Function(x) x.idRecibo = id).Tomador)
@@ -132,12 +126,12 @@ Public Class RecibosTests
     Public Sub NoEstanPendientesLosYaDescobradosLosDeOtraCausaNiLosNoLiquidados()
         Dim u = Unico()
         Dim idPoliza = NuevaPoliza(u)
-        Dim Descobrado = NuevoRecibo(idPoliza, "R1" & u, #2/1/2030#, "FechaBaja, idCausaBaja", #3/1/2030#, IdDe("CABA.DES"))
+        Dim Descobrado = NuevoRecibo(idPoliza, "R1" & u, #2/1/2030#, "FechaBaja, idCausaBaja", #3/1/2030#, IdEnumeracion("CABA.DES"))
         Liquida(Descobrado, "TIPLIQ.LIQUIDACION", #2/15/2030#)
         Liquida(Descobrado, "TIPLIQ.DESCOBRO", #3/15/2030#)
-        Dim Impago = NuevoRecibo(idPoliza, "R2" & u, #2/1/2030#, "FechaBaja, idCausaBaja", #3/1/2030#, IdDe("CABA.PGO"))
+        Dim Impago = NuevoRecibo(idPoliza, "R2" & u, #2/1/2030#, "FechaBaja, idCausaBaja", #3/1/2030#, IdEnumeracion("CABA.PGO"))
         Liquida(Impago, "TIPLIQ.LIQUIDACION", #2/15/2030#)
-        Dim SinLiquidar = NuevoRecibo(idPoliza, "R3" & u, #2/1/2030#, "FechaBaja, idCausaBaja", #3/1/2030#, IdDe("CABA.DES"))
+        Dim SinLiquidar = NuevoRecibo(idPoliza, "R3" & u, #2/1/2030#, "FechaBaja, idCausaBaja", #3/1/2030#, IdEnumeracion("CABA.DES"))
         Liquida(SinLiquidar, "TIPLIQ.DEVUELTO", #2/15/2030#)
         Using bd As New gestionseltefenEntities()
             Assert.DoesNotContain(bd.ObtieneRecibosPendientesDescobro(), Function(x) x.idPoliza = idPoliza)
@@ -153,14 +147,14 @@ Public Class RecibosTests
         Dim u = Unico()
         Dim idPoliza = NuevaPoliza(u)
         Dim idRemesa = Inserta("INSERT INTO remesas (Fecha) VALUES ('2030-02-10')")
-        Dim Pendiente = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdDe("TIPP.BA"))
-        Dim Remesado = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago, idRemesa", IdDe("TIPP.BA"), idRemesa)
-        Dim Cia = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago, idRemesa", IdDe("TIPP.FAE"), idRemesa)
-        Dim Liquidado = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdDe("TIPP.CIA"))
+        Dim Pendiente = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdEnumeracion("TIPP.BA"))
+        Dim Remesado = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago, idRemesa", IdEnumeracion("TIPP.BA"), idRemesa)
+        Dim Cia = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago, idRemesa", IdEnumeracion("TIPP.FAE"), idRemesa)
+        Dim Liquidado = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdEnumeracion("TIPP.CIA"))
         Liquida(Liquidado, "TIPLIQAG.LIQUIDACION", #3/1/2030#)
-        Dim Baja = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago, FechaBaja, idCausaBaja", IdDe("TIPP.CIA"), #3/1/2030#, IdDe("CABA.PGO"))
-        Dim BajaSuplemento = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idRemesa, FechaBaja, idCausaBaja", idRemesa, #3/1/2030#, IdDe("CABA.SUPL"))
-        Dim Devuelto = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idRemesa, FechaBaja, idCausaBaja, FechaDevolucionBanco", idRemesa, #3/1/2030#, IdDe("CABA.PGO"), #2/20/2030#)
+        Dim Baja = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago, FechaBaja, idCausaBaja", IdEnumeracion("TIPP.CIA"), #3/1/2030#, IdEnumeracion("CABA.PGO"))
+        Dim BajaSuplemento = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idRemesa, FechaBaja, idCausaBaja", idRemesa, #3/1/2030#, IdEnumeracion("CABA.SUPL"))
+        Dim Devuelto = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idRemesa, FechaBaja, idCausaBaja, FechaDevolucionBanco", idRemesa, #3/1/2030#, IdEnumeracion("CABA.PGO"), #2/20/2030#)
         Using bd As New gestionseltefenEntities()
             Assert.Equal(recibos.EstadoRecibo.PENDIENTE, Extendido(bd, Pendiente).Estado)
             Assert.Equal(recibos.EstadoRecibo.REMESADO, Extendido(bd, Remesado).Estado)
@@ -177,11 +171,11 @@ Public Class RecibosTests
     Public Sub ElTipoDePagoMuestraElIBANDeLosBancariosYMarcaLosSinTipoODesconocidos()
         Dim u = Unico()
         Dim idPoliza = NuevaPoliza(u)
-        Dim ConIBAN = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago, IBAN", IdDe("TIPP.BA"), "ES9121000418450200051332")
-        Dim SinIBAN = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdDe("TIPP.BA"))
-        Dim Correduria = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdDe("TIPP.CO"))
+        Dim ConIBAN = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago, IBAN", IdEnumeracion("TIPP.BA"), "ES9121000418450200051332")
+        Dim SinIBAN = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdEnumeracion("TIPP.BA"))
+        Dim Correduria = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdEnumeracion("TIPP.CO"))
         Dim SinTipo = NuevoRecibo(idPoliza, "R", #2/1/2030#, "")
-        Dim Desconocido = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdDe("CABA.PGO"))
+        Dim Desconocido = NuevoRecibo(idPoliza, "R", #2/1/2030#, "idTipoPago", IdEnumeracion("CABA.PGO"))
         Using bd As New gestionseltefenEntities()
             Assert.Equal({"ES9121000418450200051332", "BANCARIO SIN IBAN ASIGNADO", "Correduría", "* NO ASIGNADO *", "* DESCONOCIDO *"},
                          {ConIBAN, SinIBAN, Correduria, SinTipo, Desconocido}.Select(Function(x) Extendido(bd, x).IBANoTipoPago))
@@ -205,8 +199,8 @@ Public Class RecibosTests
     Public Sub LaCuentaContableDelTomadorSoloEsErroneaEnPagoElectronicoSinOchoCaracteres()
         Dim Corta = NuevaPoliza(Unico(), "4300001")
         Dim Buena = NuevaPoliza(Unico(), "43000001")
-        Dim ids = {NuevoRecibo(Corta, "R", #2/1/2030#, "idTipoPago", IdDe("TIPP.PE")), NuevoRecibo(Buena, "R", #2/1/2030#, "idTipoPago", IdDe("TIPP.PE")),
-                   NuevoRecibo(Corta, "R", #2/1/2030#, "idTipoPago", IdDe("TIPP.BA")), NuevoRecibo(Corta, "R", #2/1/2030#, "")}
+        Dim ids = {NuevoRecibo(Corta, "R", #2/1/2030#, "idTipoPago", IdEnumeracion("TIPP.PE")), NuevoRecibo(Buena, "R", #2/1/2030#, "idTipoPago", IdEnumeracion("TIPP.PE")),
+                   NuevoRecibo(Corta, "R", #2/1/2030#, "idTipoPago", IdEnumeracion("TIPP.BA")), NuevoRecibo(Corta, "R", #2/1/2030#, "")}
         Using bd As New gestionseltefenEntities()
             Assert.Equal({True, False, False, False}, ids.Select(Function(x) Extendido(bd, x).CuentaContableTomadorErronea))
         End Using
@@ -221,7 +215,7 @@ Public Class RecibosTests
         Dim idOficina = Inserta("INSERT INTO subagentes (idAgente, Codigo) VALUES ({0}, '1700')", idAgente)
         Dim idSubagente = Inserta("INSERT INTO subagentes (idAgente, Codigo) VALUES ({0}, '1734')", idAgente)
         Dim idOtro = Inserta("INSERT INTO subagentes (idAgente, Codigo) VALUES ({0}, '2534')", idAgente)
-        Dim id = NuevoRecibo(idPoliza, "R", Today.AddDays(-61), "idTipoPago, PrimaNeta, BonificacionORecargo", IdDe("TIPP.BA"), 200.0, -20.0)
+        Dim id = NuevoRecibo(idPoliza, "R", Today.AddDays(-61), "idTipoPago, PrimaNeta, BonificacionORecargo", IdEnumeracion("TIPP.BA"), 200.0, -20.0)
         Dim idOtroRecibo = NuevoRecibo(idPoliza, "R", Today.AddDays(-60), "")
         Inserta("UPDATE recibos SET idAgente = {0}, idSubagente = IF(idRecibo = {1}, {2}, {3}) WHERE idRecibo IN ({1}, {4})", idAgente, id, idSubagente, idOtro, idOtroRecibo)
         Using bd As New gestionseltefenEntities()
@@ -365,7 +359,7 @@ Public Class RecibosTests
         Dim u = Unico()
         Dim idRemesa = Inserta("INSERT INTO remesas (Fecha) VALUES ('2030-02-10')")
         Dim id = NuevoRecibo(NuevaPoliza(u), "R" & u, #2/1/2030#, "idTipoPago, IBAN, idRemesa, FechaExpedicion, FechaDevolucionBanco, idCausaBaja, FechaBaja",
-                             IdDe("TIPP.BA"), "ES9121000418450200051332", idRemesa, #1/20/2030#, #2/20/2030#, IdDe("CABA.PGO"), #3/23/2030#)
+                             IdEnumeracion("TIPP.BA"), "ES9121000418450200051332", idRemesa, #1/20/2030#, #2/20/2030#, IdEnumeracion("CABA.PGO"), #3/23/2030#)
         Using bd As New gestionseltefenEntities()
             Dim r = bd.recibos.Single(Function(x) x.idRecibo = id)
             Dim d = r.AListadoDevueltos()
@@ -438,7 +432,7 @@ Public Class RecibosTests
             Assert.Null(c.FechaEnvio)
             Assert.StartsWith("Información de incorporación/anulación/actualización de recibos", c.Asunto)
             Dim f = bd.ficheros.Single(Function(x) x.idFichero = c.idFicheroAdjunto)
-            Assert.Equal(IdDe("TIPFIC.ADJCOR"), f.idTipo)
+            Assert.Equal(IdEnumeracion("TIPFIC.ADJCOR"), f.idTipo)
             Assert.Equal("Recibos_" & Now.ToString("yyyy-MM-dd") & ".xlsx", f.NombreFichero)
             Using Libro As New ClosedXML.Excel.XLWorkbook(New IO.MemoryStream(f.Fichero))
                 Assert.Equal({"Recibos_Incorporados", "Recibos_No_Procesados"}, Libro.Worksheets.Select(Function(x) x.Name))
@@ -479,8 +473,8 @@ Public Class RecibosTests
     Public Sub AmortizacionDeRecibosConLosDatosDelReciboYMesesDeSusDetalles()
         Dim u = Unico()
         Dim id = NuevoRecibo(NuevaPoliza(u), "R" & u, #2/1/2030#, "CodigoRecibo", "K" & u)
-        Dim idAmortizacion = Inserta("INSERT INTO amortizacionrecibos (idRecibo, FechaInicioAmortizacion, FechaFinAmortizacion, PorcentajeAnual, idEmpresa, idMotivoBaja, FechaBaja) VALUES ({0}, '2030-02-01', '2031-01-31', 100, {1}, {2}, '2030-06-01')", id, IdDe("DUR.U"), IdDe("CABA.PGO"))
-        Dim SinRecibo = Inserta("INSERT INTO amortizacionrecibos (FechaInicioAmortizacion, FechaFinAmortizacion, idEmpresa) VALUES ('2030-02-01', '2031-01-31', {0})", IdDe("DUR.U"))
+        Dim idAmortizacion = Inserta("INSERT INTO amortizacionrecibos (idRecibo, FechaInicioAmortizacion, FechaFinAmortizacion, PorcentajeAnual, idEmpresa, idMotivoBaja, FechaBaja) VALUES ({0}, '2030-02-01', '2031-01-31', 100, {1}, {2}, '2030-06-01')", id, IdEnumeracion("DUR.U"), IdEnumeracion("CABA.PGO"))
+        Dim SinRecibo = Inserta("INSERT INTO amortizacionrecibos (FechaInicioAmortizacion, FechaFinAmortizacion, idEmpresa) VALUES ('2030-02-01', '2031-01-31', {0})", IdEnumeracion("DUR.U"))
         Inserta("INSERT INTO detallesamortizacionrecibos (idAmortizacion, Mes, ValorAmortizado, ValorAcumulado, ValorResidual) VALUES ({0}, 203005, 10, 40, 81.5)", idAmortizacion)
         Using bd As New gestionseltefenEntities()
             Dim a = bd.Obtiene_ve_amortizacionrecibos().Single(Function(x) x.idRecibo = id)

@@ -3,10 +3,6 @@ Imports ProcesosEIAC_V6
 
 Public Class SiniestrosTests
 
-    Private Shared Function Unico() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 12).ToUpper
-    End Function
-
     Private Shared Function NuevaEntidad(CIF As String, Optional Direccion As String = Nothing, Optional CodigoPostal As String = Nothing) As entidades
         Dim e = entidades.Createentidades(0, False, False, False, True, False, False)
         e.CIF = CIF
