@@ -21,10 +21,14 @@ Friend Class BusquedasTextoInterceptor
     Private Shared ReadOnly Patron As New Regex("LIKE '(%?)(p__linq__\d+)(%?)'")
 
     Public Overrides Sub ReaderExecuting(Comando As DbCommand, Contexto As DbCommandInterceptionContext(Of DbDataReader))
-        Comando.CommandText = Patron.Replace(Comando.CommandText, "LIKE CONCAT('$1', @$2, '$3')")
+        Reescribe(Comando)
     End Sub
 
     Public Overrides Sub ScalarExecuting(Comando As DbCommand, Contexto As DbCommandInterceptionContext(Of Object))
+        Reescribe(Comando)
+    End Sub
+
+    Private Shared Sub Reescribe(Comando As DbCommand)
         Comando.CommandText = Patron.Replace(Comando.CommandText, "LIKE CONCAT('$1', @$2, '$3')")
     End Sub
 

@@ -74,11 +74,11 @@ Partial Public Class gestionseltefenEntities
     ''' Web description of a situation and payment type: the two enumeration descriptions.
     ''' </summary>
     Public Shared Function ObtieneSituacionWeb(idSituacion As Integer?, idTipoPago As Integer?) As String
-        If _ListaSituacionesWeb Is Nothing OrElse _ListaPagoWeb Is Nothing Then
+        If _ListaSituacionesWeb Is Nothing Then
             Using db = NuevoContexto(Remoto:=False, FuerzaSeleccion:=True)
-                _ListaSituacionesWeb = db.enumeraciones.ToList
-                _ListaPagoWeb = db.enumeraciones.Where(Function(x) x.gruposenumeraciones.Grupo = "TIPP").ToList
+                _ListaSituacionesWeb = db.enumeraciones.Include("gruposenumeraciones").ToList
             End Using
+            _ListaPagoWeb = _ListaSituacionesWeb.Where(Function(x) x.gruposenumeraciones.Grupo = "TIPP").ToList
         End If
         Dim Situacion = _ListaSituacionesWeb.FirstOrDefault(Function(x) x.idEnumeracion = idSituacion.GetValueOrDefault)
         Dim Pago = _ListaPagoWeb.FirstOrDefault(Function(x) x.idEnumeracion = idTipoPago.GetValueOrDefault)
