@@ -1,8 +1,8 @@
 -- Files without their content.
 CREATE OR REPLACE VIEW vf_ficherosreducidos AS SELECT f.idFichero, f.Descripcion, f.Fecha, f.idTipo, f.Observaciones, f.NombreFichero, f.idAplicacion FROM ficheros f;
 
--- Mandatory policy documents with no file attached yet.
-CREATE OR REPLACE VIEW v_documentos_pendientes_subir AS SELECT d.idDocumento, d.idPoliza FROM documentospolizassg d WHERE d.Obligatorio AND d.idFichero IS NULL;
+-- Mandatory policy documents not checked and with no file attached yet.
+CREATE OR REPLACE VIEW v_documentos_pendientes_subir AS SELECT d.idDocumento, d.idPoliza FROM documentospolizassg d WHERE d.Obligatorio AND d.FechaComprobacion IS NULL AND d.idFichero IS NULL;
 
 -- Policy documents with a file that nobody has checked yet.
 CREATE OR REPLACE VIEW v_documentos_pendientes_comprobacion AS SELECT d.idDocumento, d.idPoliza FROM documentospolizassg d WHERE d.idFichero IS NOT NULL AND d.FechaComprobacion IS NULL;

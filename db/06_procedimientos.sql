@@ -58,11 +58,11 @@ CREATE PROCEDURE ActualizaAsiento_NoUtilizar(IN idAs INT, IN FechaAsiento DATETI
 BEGIN
   UPDATE asientos a SET a.Fecha = IFNULL(FechaAsiento, a.Fecha), a.idEjercicio = IFNULL(idEjercicio, a.idEjercicio) WHERE a.idAsiento = idAs;
 END //
--- Recounts a policy's (every policy's when idPol is NULL) mandatory documents without file and documents with file not yet checked.
+-- Recounts a policy's (every policy's when idPol is NULL) mandatory documents neither checked nor with a file, and documents with file not yet checked.
 CREATE PROCEDURE ActualizaDocsPendientes(IN idPol INT)
 BEGIN
   UPDATE polizassg p
-  SET p.DocumentosPendientesSubir = (SELECT COUNT(*) FROM documentospolizassg d WHERE d.idPoliza = p.idPoliza AND d.Obligatorio AND d.idFichero IS NULL),
+  SET p.DocumentosPendientesSubir = (SELECT COUNT(*) FROM documentospolizassg d WHERE d.idPoliza = p.idPoliza AND d.Obligatorio AND d.FechaComprobacion IS NULL AND d.idFichero IS NULL),
     p.DocumentosPendientesComprobar = (SELECT COUNT(*) FROM documentospolizassg d WHERE d.idPoliza = p.idPoliza AND d.idFichero IS NOT NULL AND d.FechaComprobacion IS NULL)
   WHERE idPol IS NULL OR p.idPoliza = idPol;
 END //

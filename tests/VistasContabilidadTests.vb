@@ -69,19 +69,21 @@ Public Class VistasContabilidadTests
 
     <Fact>
     Public Sub ActualizaDocsPendientesCuentaLosDocumentosSinFicheroYSinComprobar()
-        Dim idPol As Integer
+        Dim idPol As Integer, ids As Integer()
         Using bd As New gestionseltefenEntities()
             Dim pol = polizassg.Createpolizassg(0, 0, #12/31/2030#, 0, 0)
             pol.companias = companias.Createcompanias(0, 0, 0)
             pol.ramos = ramos.Createramos(0)
-            Dim docs = Enumerable.Range(0, 4).Select(Function(i) documentospolizassg.Createdocumentospolizassg(0, 0, i > 0, 0)).ToList()
+            Dim docs = Enumerable.Range(0, 5).Select(Function(i) documentospolizassg.Createdocumentospolizassg(0, 0, i > 0, 0)).ToList()
             docs(2).ficheros = ficheros.Createficheros(0)
             docs(3).ficheros = ficheros.Createficheros(0)
             docs(3).FechaComprobacion = Now
+            docs(4).FechaComprobacion = Now
             docs.ForEach(Sub(d) pol.documentospolizassg.Add(d))
             bd.AddTopolizassg(pol)
             bd.SaveChanges()
             idPol = pol.idPoliza
+            ids = docs.Select(Function(d) d.idDocumento).ToArray()
 
             Assert.Equal(1, bd.ActualizaDocsPendientes(idPol))
         End Using
@@ -89,6 +91,8 @@ Public Class VistasContabilidadTests
             Dim pol = bd.polizassg.First(Function(x) x.idPoliza = idPol)
             Assert.Equal(1, pol.DocumentosPendientesSubir)
             Assert.Equal(1, pol.DocumentosPendientesComprobar)
+            Assert.Equal({ids(1)}, bd.v_documentos_pendientes_subir.Where(Function(x) ids.Contains(x.idDocumento)).Select(Function(x) x.idDocumento))
+            Assert.Equal({ids(1), ids(2)}, bd.v_documentospendientes.Where(Function(x) ids.Contains(x.idDocumento)).Select(Function(x) x.idDocumento).OrderBy(Function(x) x))
         End Using
     End Sub
 
