@@ -172,9 +172,16 @@ Partial Public Class gestionseltefenEntities
     End Property
 
     ''' <summary>
-    ''' One shared instance per process, created when the class is first used.
+    ''' One shared instance per process: the session of tsl5.Utilidades.dsc, which the entities read.
     ''' </summary>
-    Public Shared dsc As New tsl5.Datos.DatosSesionCliente
+    Public Shared Property dsc As tsl5.Datos.DatosSesionCliente
+        Get
+            Return tsl5.Utilidades.dsc
+        End Get
+        Set(value As tsl5.Datos.DatosSesionCliente)
+            tsl5.Utilidades.dsc = value
+        End Set
+    End Property
 
 #Region "Datos en tablas que puedan variar o utilizarse mucho"
 

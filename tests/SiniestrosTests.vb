@@ -161,7 +161,7 @@ Public Class SiniestrosTests
             bd.SaveChanges()
         End Using
         Try
-            tsl5.Utilidades.dsc.idUsuario = u1.idUsuario
+            gestionseltefenEntities.dsc.idUsuario = u1.idUsuario
             Using bd = gestionseltefenEntities.NuevoContextoCE()
                 Dim ahora = bd.ExecuteStoreQuery(Of Date)("SELECT NOW()").First
                 Dim g = gestionessiniestros.Creategestionessiniestros(0, idSiniestro)
