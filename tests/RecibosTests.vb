@@ -108,6 +108,17 @@ Public Class RecibosTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LasPalabrasDeLaBusquedaVanComoParametrosYCoincidenLiteralmente()
+        Dim u = Unico()
+        NuevoRecibo(NuevaPoliza(u), "R" & u, #2/1/2030#, "CodigoRecibo", "K" & u & "_%\")
+        Using bd As New gestionseltefenEntities()
+            Assert.Empty(bd.Obtiene_ve_recibosNuevo(True, Nothing, Nothing, "a\'b"))
+            Assert.Empty(bd.Obtiene_ve_recibosNuevo(True, Nothing, Nothing, "P" & u.Substring(0, 9) & "_"))
+            Assert.Equal("K" & u & "_%\", bd.Obtiene_ve_recibosNuevo(True, Nothing, Nothing, u & "_%\").Single().CodigoRecibo)
+        End Using
+    End Sub
+
 #End Region
 
 #Region "Pendientes de descobro"
