@@ -286,18 +286,17 @@ Public Class DocumentosCorreoTests
         Using bd As New gestionseltefenEntities()
             direccion = bd.enumeraciones.First(Function(x) x.Codigo = "CONF.CGIEJEMAC").ValorAlfabetico1
         End Using
-        Dim servidor As New EjemacCGI.EjemacStandIn(direccion, New Dictionary(Of String, String) From {
-            {"CONSULTA=POLIZA=123&RAMO=AUTO?", "<POLIZA>123" & ChrW(1) & "</POLIZA>"},
-            {"VERSION", "<VERSION>6</VERSION>"},
-            {"CONSULTA=POLIZA=999", "<ERROR>#NO ENCONTRADO#" & ChrW(1) & "</ERROR>"}})
+        Dim programa = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EjemacCGI.exe")
+        Dim servidor = Process.Start(New ProcessStartInfo(programa, "address=" & direccion) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim dominio = AppDomain.CreateDomain("Ejemac", Nothing, AppDomain.CurrentDomain.SetupInformation)
-        servidor.Start()
         Try
+            Assert.StartsWith("Listening on", servidor.StandardOutput.ReadLine())
             Dim llamadas = CType(dominio.CreateInstanceAndUnwrap(GetType(LlamadasEjemac).Assembly.FullName, GetType(LlamadasEjemac).FullName), LlamadasEjemac)
-            Assert.Equal({"<POLIZA>123</POLIZA>", "<VERSION>6</VERSION>", "<ERROR>#NO ENCONTRADO#" & ChrW(1) & "</ERROR>"},
-                         llamadas.Ejecuta({({"CONSULTA", "POLIZA=123&RAMO=AUTO¡"}), ({"VERSION", ""}), ({"CONSULTA", "POLIZA=999"})}))
+            Assert.Equal({"<CONSULTA><POLIZA>123</POLIZA><RAMO>AUTO?</RAMO></CONSULTA>", "<CONSULTA><POLIZA>456</POLIZA></CONSULTA>", "#NO ENCONTRADO#"},
+                         llamadas.Ejecuta({({"CONSULTA", "POLIZA=123&RAMO=AUTO¡"}), ({"CONSULTA", "POLIZA=456" & ChrW(1)}), ({"BORRA", "POLIZA=123"})}))
         Finally
-            servidor.Stop()
+            servidor.Kill()
+            servidor.WaitForExit()
             AppDomain.Unload(dominio)
         End Try
     End Sub

@@ -1,45 +1,39 @@
-' Stand-in for the Ejemac CGI server, for tests: a plain HTTP endpoint on loopback that answers
-' "GET address?MACRO=parameters" (parameters URL-encoded) or "GET address?MACRO" with the text
-' given for that request, and "#NO ENCONTRADO#" for any other.
+' Stand-in for the Ejemac CGI server: a plain HTTP program on loopback that answers
+' "GET address?MACRO=parameters" (parameters URL-encoded) or "GET address?MACRO" with an XML
+' document built from the request, and "#NO ENCONTRADO#" for a macro that it does not run.
 
 ''' <summary>
 ''' Listens on the given address. The query is read as a CGI program reads it: pairs separated
-''' by '&amp;', the first one being the macro and its decoded parameters. The reply is the text
-''' given for "MACRO=parameters" (or "MACRO" alone), sent as UTF-8.
+''' by '&amp;', the first one being the macro and its decoded parameters. For a macro of the list,
+''' the reply is an element named as the macro holding an element per name=value of the
+''' parameters, their characters sent as received, in UTF-8.
 ''' </summary>
 Public Class EjemacStandIn
     Private ReadOnly listener As New System.Net.HttpListener
-    Private ReadOnly respuestas As IDictionary(Of String, String)
+    Private ReadOnly macros As String()
 
-    Public Sub New(address As String, respuestas As IDictionary(Of String, String))
+    ''' <param name="macros">Names of the macros it runs, separated by ';'.</param>
+    Public Sub New(address As String, macros As String)
         listener.Prefixes.Add(address.TrimEnd("/"c) & "/")
-        Me.respuestas = respuestas
+        Me.macros = macros.Split(";"c)
     End Sub
 
-    Public Sub Start()
+    Public Sub Serve()
         listener.Start()
-        Dim t As New Threading.Thread(AddressOf Serve) With {.IsBackground = True}
-        t.Start()
-    End Sub
-
-    Public Sub [Stop]()
-        listener.Close()
-    End Sub
-
-    Private Sub Serve()
-        While listener.IsListening
-            Dim context As System.Net.HttpListenerContext
-            Try
-                context = listener.GetContext()
-            Catch ex As Exception When TypeOf ex Is System.Net.HttpListenerException OrElse TypeOf ex Is ObjectDisposedException
-                Return
-            End Try
+        While True
+            Dim context = listener.GetContext()
             Dim raw = context.Request.RawUrl
             Dim par = If(raw.Contains("?"), raw.Substring(raw.IndexOf("?"c) + 1), "").Split("&"c)(0)
             Dim i = par.IndexOf("="c)
-            Dim peticion = If(i < 0, par, par.Substring(0, i + 1) & System.Net.WebUtility.UrlDecode(par.Substring(i + 1)))
-            Dim respuesta As String = Nothing
-            If Not respuestas.TryGetValue(peticion, respuesta) Then respuesta = "#NO ENCONTRADO#"
+            Dim macro = If(i < 0, par, par.Substring(0, i))
+            Dim parametros = If(i < 0, "", System.Net.WebUtility.UrlDecode(par.Substring(i + 1)))
+            Dim respuesta = "#NO ENCONTRADO#"
+            If macros.Contains(macro) Then
+                respuesta = "<" & macro & ">" & String.Concat(
+                    From p In parametros.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
+                    Let f = p.Split({"="c}, 2)
+                    Select "<" & f(0) & ">" & Security.SecurityElement.Escape(f.Skip(1).FirstOrDefault()) & "</" & f(0) & ">") & "</" & macro & ">"
+            End If
             Dim bytes = Text.Encoding.UTF8.GetBytes(respuesta)
             context.Response.ContentType = "text/xml; charset=utf-8"
             context.Response.ContentLength64 = bytes.Length
@@ -49,3 +43,14 @@ Public Class EjemacStandIn
         End While
     End Sub
 End Class
+
+Module Program
+    ''' <summary>Settings come from App.config, each overridable as name=value on the command line.</summary>
+    Sub Main(args As String())
+        Dim setting = Function(name As String) If(args.Where(Function(a) a.StartsWith(name & "=")).Select(Function(a) a.Substring(name.Length + 1)).LastOrDefault(),
+                                                 System.Configuration.ConfigurationManager.AppSettings(name))
+        Dim servidor As New EjemacStandIn(setting("address"), setting("macros"))
+        Console.WriteLine("Listening on " & setting("address"))
+        servidor.Serve()
+    End Sub
+End Module
