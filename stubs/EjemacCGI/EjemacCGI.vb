@@ -3,10 +3,10 @@
 ' document built from the request, and "#NO ENCONTRADO#" for a macro that it does not run.
 
 ''' <summary>
-''' Listens on the given address. The query is read as a CGI program reads it: pairs separated
-''' by '&amp;', the first one being the macro and its decoded parameters. For a macro of the list,
-''' the reply is an element named as the macro holding an element per name=value of the
-''' parameters, their characters sent as received, in UTF-8.
+''' Listens on the given address from its creation on. The query is read as a CGI program reads
+''' it: pairs separated by '&amp;', the first one being the macro and its decoded parameters. For
+''' a macro of the list, the reply is an element named as the macro holding an element per
+''' name=value of the parameters, their characters sent as received, in UTF-8.
 ''' </summary>
 Public Class EjemacStandIn
     Private ReadOnly listener As New System.Net.HttpListener
@@ -16,10 +16,10 @@ Public Class EjemacStandIn
     Public Sub New(address As String, macros As String)
         listener.Prefixes.Add(address.TrimEnd("/"c) & "/")
         Me.macros = macros.Split(";"c)
+        listener.Start()
     End Sub
 
     Public Sub Serve()
-        listener.Start()
         While True
             Dim context = listener.GetContext()
             Dim raw = context.Request.RawUrl
