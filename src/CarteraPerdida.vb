@@ -35,7 +35,7 @@ Public Class CarteraPerdida
 
         Try
 
-            Dim cn As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
+            Using cn As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
 
             'TIPLIQ.LIQUIDACION
             'TIPLIQ.PGDO.CIA
@@ -176,6 +176,8 @@ Public Class CarteraPerdida
                 Return Nothing
             End If
 
+            End Using
+
         Catch ex As Exception
 
             ' The original exception is kept as InnerException, and its message is copied to the
@@ -196,7 +198,7 @@ Public Class CarteraPerdida
 
         Try
 
-            Dim cn As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
+            Using cn As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
 
             'TIPLIQ.LIQUIDACION
             'TIPLIQ.PGDO.CIA
@@ -313,6 +315,8 @@ Public Class CarteraPerdida
             Else
                 Return Nothing
             End If
+
+            End Using
 
         Catch ex As Exception
 
