@@ -91,7 +91,7 @@ Public Class ListadoAsegurados
         Ramo = Recibo.polizassg.ramos.Descripcion
         FechaEfecto = Recibo.FechaEfecto
         Teléfono1 = Recibo.polizassg.Telefono1Tomador
-        Teléfono2 = Recibo.polizassg.Telefono1Tomador
+        Teléfono2 = Recibo.polizassg.Telefono2Tomador
         Email = Recibo.polizassg.EmailTomador
         BienesAsegurados = Recibo.polizassg.BienesAsegurados
         Matricula = Recibo.polizassg.Matricula

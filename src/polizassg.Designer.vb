@@ -1037,6 +1037,12 @@ Partial Public Class polizassg
         End Get
     End Property
 
+    Public ReadOnly Property Telefono2Tomador As String
+        Get
+            Return If(EntidadPolizaTomador?.Telefono2, "")
+        End Get
+    End Property
+
     Public ReadOnly Property EmailTomador As String
         Get
             Return If(EntidadPolizaTomador?.Email, "")

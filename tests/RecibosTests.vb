@@ -12,7 +12,7 @@ Public Class RecibosTests
         Dim idPoliza = Inserta("INSERT INTO polizassg (NumeroPoliza, NumeroSuplemento, FechaEfecto, FechaVencimiento, idCompania, idRamo, idAgente, idSubagente, RechazoSuplemento, Matricula, BienesAsegurados) VALUES ({0}, 0, '2030-12-31', '2031-12-31', {1}, {2}, {3}, {4}, 0, {5}, 'TURISMO')", "P" & u, idCompania, idRamo, idAgente, idSubagente, "M" & u)
         Dim idDireccion = Inserta("INSERT INTO direcciones (Direccion, CodigoPostal) VALUES ('CALLE', {0})", CodigoPostal)
         Dim idEntidad = Inserta("INSERT INTO entidades (RazonSocial, CIF, CuentaContable, idDireccionPrincipal, VIP, EsClienteSG, EsTaller, EsContrarioSiniestro, EsClienteSA, EsProveedor) VALUES ({0}, {1}, {2}, {3}, 0, 1, 0, 0, 0, 0)", "TOMADOR " & u, "B" & u, CuentaContable, idDireccion)
-        Inserta("INSERT INTO entidadespolizas (idPoliza, idEntidad, EsTomador, EsConductorHabitual, EsConductorOcasional, EsPagador, EsPropietario, Telefono1, Email) VALUES ({0}, {1}, 1, 0, 0, 0, 0, '612345678', 'tomador@localhost')", idPoliza, idEntidad)
+        Inserta("INSERT INTO entidadespolizas (idPoliza, idEntidad, EsTomador, EsConductorHabitual, EsConductorOcasional, EsPagador, EsPropietario, Telefono1, Telefono2, Email) VALUES ({0}, {1}, 1, 0, 0, 0, 0, '612345678', '961234567', 'tomador@localhost')", idPoliza, idEntidad)
         Return idPoliza
     End Function
 
@@ -387,6 +387,7 @@ Public Class RecibosTests
             Dim a = r.AListadoAsegurados()
             Assert.Equal({"B" & u, "AGENTE " & u, "SUBAGENTE " & u, "RAMO " & u, "tomador@localhost", "TURISMO", "M" & u}, {a.CIFTomador, a.Agente, a.SubAgente, a.Ramo, a.Email, a.BienesAsegurados, a.Matricula})
             Assert.Equal(r.idPoliza, a.NumeroPropuesta)
+            Assert.Equal({"612345678", "961234567"}, {a.Teléfono1, a.Teléfono2})
         End Using
     End Sub
 
