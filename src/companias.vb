@@ -190,6 +190,7 @@ Public Class companias
         End Get
         Set(ByVal value As String)
             _PoblacionTmp = value
+            _PoblacionTmpEsNulo = False
             OnPropertyChanged("PoblacionTmp")
         End Set
     End Property
@@ -204,6 +205,7 @@ Public Class companias
         End Get
         Set(ByVal value As String)
             _ProvinciaTmp = value
+            _ProvinciaTmpEsNulo = False
             OnPropertyChanged("ProvinciaTmp")
         End Set
     End Property
