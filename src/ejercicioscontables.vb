@@ -23,7 +23,7 @@ Public Class ejercicioscontables
         '   Busca el ejercicio de la fecha indicada
         '
         Dim Ejercicio As ejercicioscontables
-        Dim bd As gestionseltefenEntities = gestionseltefenEntities.NuevoContexto(False, False, True, Nothing, True, Nothing)
+        Using bd As gestionseltefenEntities = gestionseltefenEntities.NuevoContexto(False, False, True, Nothing, True, Nothing)
         ' Both bounds are inclusive. If FechaFin is stored at midnight, a date with a time later
         ' on that last day is not covered.
         Ejercicio = (From x In bd.ejercicioscontables Where x.FechaInicio <= Fecha And x.FechaFin >= Fecha And x.FechaCierre.HasValue = False).FirstOrDefault
@@ -54,6 +54,7 @@ Public Class ejercicioscontables
         Else
             Return Ejercicio.idEjercicio
         End If
+        End Using
     End Function
     Public ReadOnly Property DescripcionExtendida As String
         Get
