@@ -228,7 +228,7 @@ Public Class entidades
                     If Me.DireccionPrincipal.CodigoPostal.NothingAVacio <> "" Then
                         'Buscamos el codigo de la localidad por el C.P. que ya tenemos
 
-                        Dim myContext As gestionseltefenEntities = gestionseltefenEntities.NuevoContexto(False, False, True, Nothing, True, Nothing)
+                        Using myContext As gestionseltefenEntities = gestionseltefenEntities.NuevoContexto(False, False, True, Nothing, True, Nothing)
 
                         ' The first matching postcode row wins. When several towns share one
                         ' postcode, which one is returned depends on the database order.
@@ -249,6 +249,7 @@ Public Class entidades
                         Me._CodigoPoblacionTmpEsNulo = False
 
                         Return Me._CodigoPoblacionTmp
+                        End Using
                     Else
                         Return ""
                     End If
@@ -308,6 +309,7 @@ Public Class entidades
         Set(value As String)
 
             Me._PoblacionTmp = value
+            Me._PoblacionTmpEsNulo = False
 
             Me.OnPropertyChanged("PoblacionTmp")
 
@@ -334,6 +336,7 @@ Public Class entidades
         Set(value As String)
 
             Me._ProvinciaTmp = value
+            Me._ProvinciaTmpEsNulo = False
 
             Me.OnPropertyChanged("ProvinciaTmp")
 
@@ -406,7 +409,7 @@ Public Class entidades
             ' stored, without the edits about to be saved. The log therefore records the state
             ' before this save. A failure anywhere in this block is caught below, so logging can
             ' never abort the save itself.
-            Dim bdNuevo As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
+            Using bdNuevo As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
 
             For Each Item As Data.Entity.Core.Objects.ObjectStateEntry In seModifican2
                 Dim objEntidad As entidades = Item.Entity
@@ -433,6 +436,7 @@ Public Class entidades
                 bdGestionSeltefen.logs.GeneraLog(bdNuevo, "DIRECCIONESENTIDADES", objEntidadActual.idEntidad, idLogEntidad, "REGISTRO_COMPLETO", tsl5.Utilidades.Serializar(objDirecciones), isSuperUsuario, Aplicacion)
 
             Next
+            End Using
 
         Catch ex As Exception
 
