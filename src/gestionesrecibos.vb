@@ -15,10 +15,10 @@ Partial Public Class gestionesrecibos
             Dim resultado As String
             If Me.correos IsNot Nothing Then
                 If Me.correos.FechaAnulacion.HasValue Then
-                    resultado = "Correo a " + Me.correos.Destinatario + " Anulado el " + Me.correos.FechaAnulacion.Value.ToString("dd/MM/yyyy hh:mm")
+                    resultado = "Correo a " + Me.correos.Destinatario + " Anulado el " + Me.correos.FechaAnulacion.Value.ToString("dd/MM/yyyy HH:mm")
                 Else
                     If Me.correos.FechaEnvio.HasValue Then
-                        resultado = "Correo a " + Me.correos.Destinatario + " Enviado el " + Me.correos.FechaEnvio.Value.ToString("dd/MM/yyyy hh:mm")
+                        resultado = "Correo a " + Me.correos.Destinatario + " Enviado el " + Me.correos.FechaEnvio.Value.ToString("dd/MM/yyyy HH:mm")
                     Else
                         resultado = "Correo a " + Me.correos.Destinatario + " pendiente de envio"
                     End If
@@ -39,10 +39,10 @@ Partial Public Class gestionesrecibos
             Dim resultado As String
             If Me.mensajes IsNot Nothing Then
                 If Me.mensajes.FechaAnulacion.HasValue Then
-                    resultado = "Mensaje a " + Me.mensajes.Destinatario + " Anulado el " + Me.mensajes.FechaAnulacion.Value.ToString("dd/MM/yyyy hh:mm")
+                    resultado = "Mensaje a " + Me.mensajes.Destinatario + " Anulado el " + Me.mensajes.FechaAnulacion.Value.ToString("dd/MM/yyyy HH:mm")
                 Else
                     If Me.mensajes.FechaEnvio.HasValue Then
-                        resultado = "Mensaje a " + Me.mensajes.Destinatario + " Enviado el " + Me.mensajes.FechaEnvio.Value.ToString("dd/MM/yyyy hh:mm")
+                        resultado = "Mensaje a " + Me.mensajes.Destinatario + " Enviado el " + Me.mensajes.FechaEnvio.Value.ToString("dd/MM/yyyy HH:mm")
                     Else
                         resultado = "Mensaje a " + Me.mensajes.Destinatario + " pendiente de envio"
                     End If
