@@ -16,7 +16,7 @@ Partial Public Class gestionseltefenEntities
         ' An empty or Nothing name creates nothing and returns "".
         If Municipio.NothingAVacio = "" Then Return ""
         Dim acl As String
-        Dim Ct As gestionseltefenEntities = NuevoContexto(False, False, True, Nothing, True, Nothing)
+        Using Ct As gestionseltefenEntities = NuevoContexto(False, False, True, Nothing, True, Nothing)
         Dim mo As New municipios()
 
         ' The first two characters of the postal code are taken as the province code; a shorter
@@ -68,11 +68,12 @@ Partial Public Class gestionseltefenEntities
         End If
 
         Return mo.CodigoMunicipio
+        End Using
     End Function
 
     Private Shared Sub CrearNuevoCodigoPostal(ByVal CodigoPostal As String,
                                               ByVal CodigoMunicipio As String)
-        Dim Ct As gestionseltefenEntities = NuevoContexto(False, False, True, Nothing, True, Nothing)
+        Using Ct As gestionseltefenEntities = NuevoContexto(False, False, True, Nothing, True, Nothing)
 
         ' The pair is added only when absent, so repeated calls leave a single row.
         If Not (From x As codigospostales In Ct.codigospostales
@@ -86,6 +87,7 @@ Partial Public Class gestionseltefenEntities
             Ct.codigospostales.AddObject(cp)
             Ct.SaveChanges()
         End If
+        End Using
     End Sub
 
     ' COMPARA DOS CADENAS DE CARACTERES Y DEVUELVE UN PORCENTAJE DE SEMEJANZA BASADO EN LAS PALABRAS
