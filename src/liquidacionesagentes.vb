@@ -156,15 +156,15 @@ Public Class liquidacionesagentes
 
     ''' <summary>
     ''' Builds the next invoice number but does not store it. FechaFactura must have a value, since
-    ''' .Value on an empty Nullable throws. The year that is searched and printed is always today's
-    ''' year, while the format is chosen by the year of FechaFactura.
+    ''' .Value on an empty Nullable throws. The year that is searched and printed, and the one that
+    ''' chooses the format, is the year of FechaFactura.
     ''' </summary>
     Function ObtieneNumeroFactura()
         Dim Anno As Integer
         Dim Secuencia As Integer = 1
         Dim db As gestionseltefenEntities = Me.ObtieneContexto
 
-        Anno = Today.Year
+        Anno = Me.FechaFactura.Value.Year
         ' Invoices dated before 2026 share one count across all series, written "yyyy-nnnnn".
         ' Later ones are counted per series and written "Serie-yynnnnn".
         If Me.FechaFactura.Value.Year < 2026 Then
@@ -182,7 +182,7 @@ Public Class liquidacionesagentes
             ' 1.
             If ult IsNot Nothing Then Secuencia = CInt(ult.NumeroFactura.Split("-")(1)) + 1
 
-            Return Today.Year.ToString & "-" & Secuencia.ToString.PadLeft(5, "0")
+            Return Anno.ToString & "-" & Secuencia.ToString.PadLeft(5, "0")
         Else
             ' Same search, limited to this invoice's series, so each series keeps its own count
             ' within the year.
@@ -202,7 +202,7 @@ Public Class liquidacionesagentes
 
             ' Two-digit year, then a five-digit sequence. For series "A", year 2026 and sequence
             ' 43 this gives "A-2600043".
-            Return UnaSerie.Serie & "-" & Today.Year.ToString.Substring(2) & Secuencia.ToString.PadLeft(5, "0")
+            Return UnaSerie.Serie & "-" & Anno.ToString.Substring(2) & Secuencia.ToString.PadLeft(5, "0")
         End If
 
     End Function

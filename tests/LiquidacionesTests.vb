@@ -236,15 +236,16 @@ Public Class LiquidacionesTests
     End Sub
 
     <Fact>
-    Public Sub ElNumeroDeUnaFacturaAnteriorA2026SigueLaSecuenciaComunDelAñoEnCurso()
+    Public Sub ElNumeroDeUnaFacturaAnteriorA2026SigueLaSecuenciaComunDelAñoDeSuFecha()
         Dim ids As Integer() = {}
         Try
             Using bd As New gestionseltefenEntities()
-                Dim previa = NuevaLiquidacionAgente(bd, Today, Nothing, Today.Year & "-99941")
-                bd.SaveChanges()
-                ids = {previa.idLiquidacionAgente}
                 Dim serie = New seriesfacturas With {.Serie = "A" & Unico()}
-                Assert.Equal(Today.Year & "-99942", NuevaLiquidacionAgente(bd, New Date(2025, 6, 1), serie).ObtieneNumeroFactura())
+                Dim previas = {NuevaLiquidacionAgente(bd, New Date(2025, 3, 1), Nothing, "2025-99941"),
+                               NuevaLiquidacionAgente(bd, Today, serie, serie.Serie & "-" & Today.Year.ToString.Substring(2) & "99950")}
+                bd.SaveChanges()
+                ids = previas.Select(Function(x) x.idLiquidacionAgente).ToArray
+                Assert.Equal("2025-99942", NuevaLiquidacionAgente(bd, New Date(2025, 6, 1), serie).ObtieneNumeroFactura())
             End Using
         Finally
             BorraLiquidacionesAgentes(ids)
