@@ -29,8 +29,9 @@ Partial Public Class municipios
 
         ' The whole table is loaded once, with provinces, so later lookups need no query.
         If ListaPoblaciones Is Nothing Then
-            Dim db As New gestionseltefenEntities
-            ListaPoblaciones = db.municipios.Include(NameOf(provincias)).ToList
+            Using db As New gestionseltefenEntities
+                ListaPoblaciones = db.municipios.Include(NameOf(provincias)).ToList
+            End Using
         End If
         If ListaPoblaciones.Any(Function(x) x.CodigoMunicipio = CodigoPoblacion) Then
 
@@ -38,8 +39,10 @@ Partial Public Class municipios
         Else
             ' A code missing from the cache is queried again and appended if found, so rows added
             ' after the first load still resolve.
-            Dim db As New gestionseltefenEntities
-            Dim mun As municipios = db.municipios.Include(NameOf(provincias)).FirstOrDefault(Function(x) x.CodigoMunicipio = CodigoPoblacion)
+            Dim mun As municipios
+            Using db As New gestionseltefenEntities
+                mun = db.municipios.Include(NameOf(provincias)).FirstOrDefault(Function(x) x.CodigoMunicipio = CodigoPoblacion)
+            End Using
             If mun IsNot Nothing Then
                 ListaPoblaciones.Add(mun)
                 Return mun.Nombre
@@ -58,14 +61,17 @@ Partial Public Class municipios
     Public Shared Function ObtieneProvincia(CodigoPoblacion As String) As String
 
         If ListaPoblaciones Is Nothing Then
-            Dim db As New gestionseltefenEntities
-            ListaPoblaciones = db.municipios.Include(NameOf(provincias)).ToList
+            Using db As New gestionseltefenEntities
+                ListaPoblaciones = db.municipios.Include(NameOf(provincias)).ToList
+            End Using
         End If
         If ListaPoblaciones.Any(Function(x) x.CodigoMunicipio = CodigoPoblacion) Then
             Return ListaPoblaciones.First(Function(x) x.CodigoMunicipio = CodigoPoblacion).provincias.Nombre
         Else
-            Dim db As New gestionseltefenEntities
-            Dim mun As municipios = db.municipios.Include(NameOf(provincias)).FirstOrDefault(Function(x) x.CodigoMunicipio = CodigoPoblacion)
+            Dim mun As municipios
+            Using db As New gestionseltefenEntities
+                mun = db.municipios.Include(NameOf(provincias)).FirstOrDefault(Function(x) x.CodigoMunicipio = CodigoPoblacion)
+            End Using
             If mun IsNot Nothing Then
                 ListaPoblaciones.Add(mun)
                 Return mun.provincias.Nombre
