@@ -45,9 +45,10 @@ Public Class polizasagrario
     End Property
     Public ReadOnly Property CodNomAgente As String
         Get
-            ' Needs agentes to hold an entity. The & operator treats a Nothing Codigo or Nombre as
-            ' empty text. Codigo "12" with Nombre "Norte" gives "12-Norte", and a missing name
-            ' gives "12-".
+            ' An agentes reference with no entity gives empty text. The & operator treats a Nothing
+            ' Codigo or Nombre as empty text. Codigo "12" with Nombre "Norte" gives "12-Norte", and
+            ' a missing name gives "12-".
+            If agentes Is Nothing Then Return ""
             Return agentes.Codigo & "-" & agentes.Nombre
         End Get
     End Property

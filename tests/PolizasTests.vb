@@ -405,6 +405,7 @@ Public Class PolizasTests
             Assert.StartsWith("ASEGURADO ", l.Asegurado)
             Assert.StartsWith("TOMADOR ", p.Tomador.RazonSocial)
             Assert.Equal({"FINCA 1", "12-NORTE", "NO", "28"}, {p.DireccionAsegurado.Direccion, p.CodNomAgente, p.Fraccio, p.ProvinciaAsegurado})
+            Assert.Equal("", New polizasagrario().CodNomAgente)
             Assert.Equal(p.idSubagente, p.idSubAgente_Especial)
             Assert.Equal("2024-309, CEREALES", p.planeslineas.PlanesLineasDescripcion)
             p.fraccionada = True
