@@ -80,6 +80,7 @@ Partial Public Class polizassg
     ''' value rather than a default date.
     ''' </summary>
     Public Sub VaciaDatosTmpTomador()
+        Me.CifTomadorTmp = ""
         Me.RazonSocialTomadorTmp = ""
         Me.CodigoPostalTomadorTmp = ""
         Me.DomicilioTomadorTmp = ""

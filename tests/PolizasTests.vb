@@ -183,7 +183,7 @@ Public Class PolizasTests
             Assert.Equal({True, True, False, False}, {p.TomadorEsPropietarioTmp, p.TomadorEsPagadorTmp, p.TomadorEsConductorHabitualTmp, p.TomadorEsConductorOcasionalTmp})
 
             p.VaciaDatosTmpTomador()
-            Assert.Equal({"", "", "", ""}, {p.RazonSocialTomadorTmp, p.DomicilioTomadorTmp, p.ProvinciaTomadorTmp, p.TelefonoTomador1Tmp})
+            Assert.Equal({"", "", "", "", ""}, {p.CifTomadorTmp, p.RazonSocialTomadorTmp, p.DomicilioTomadorTmp, p.ProvinciaTomadorTmp, p.TelefonoTomador1Tmp})
             Assert.False(p.TomadorEsPropietarioTmp OrElse p.TomadorEsPagadorTmp)
             Assert.Null(p.FechaNacimientoTomadorTmp)
             Assert.Equal(51, Avisos.Count)
