@@ -17,7 +17,7 @@ Partial Public Class recibos
     ''' </summary>
     Public Shared Sub GeneraEmailRecibosIncorporados(recsc As List(Of ReciboAIncorporar), recsa As List(Of ReciboAIncorporar), recsnp As List(Of ReciboAIncorporar), recsact As List(Of ReciboAIncorporar), RecsPagsEnCia As List(Of ReciboAIncorporar))
         Try
-            Dim em As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
+            Using em As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
             ' First throws if no account has this code. That exception is rewrapped by the Catch
             ' below, and nothing is queued.
             Dim cuentaEnvio As cuentascorreo = em.cuentascorreo.First(Function(x) x.Codigo = "SEG.GENERALES")
@@ -129,6 +129,7 @@ Partial Public Class recibos
             ' The attachment name uses yyyy-MM-dd, unlike the dd-MM-yyyy pattern in the subject
             ' and titles. The subject text is reused as the body prefix.
             correos.GeneraRegistroCorreoConAdjunto(em, asuntoCorreo, "Adjunto le remitimos " & asuntoCorreo, cuentaEnvio, xlsxMemStream.ToArray, "Recibos_" & Now.ToString("yyyy-MM-dd") & ".xlsx", asuntoCorreo, correoDest, "", "", False, "", Nothing, "")
+            End Using
         Catch ex As Exception
             ' The original exception is kept as InnerException, so its type and stack trace remain
             ' available to the caller.
