@@ -180,12 +180,14 @@ Public Class siniestros
                 If entidades Is Nothing OrElse entidades.DireccionPrincipal Is Nothing OrElse entidades.DireccionPrincipal.municipios Is Nothing Then
                     If entidades IsNot Nothing AndAlso entidades.DireccionPrincipal IsNot Nothing AndAlso entidades.DireccionPrincipal.municipios Is Nothing Then
                         If entidades.DireccionPrincipal.CodigoPostal.NothingAVacio <> "" Then
-                            Dim vBDR As New gestionseltefenEntities
-                            Dim vCP = (From x In vBDR.codigospostales Where x.CodigoPostal = entidades.DireccionPrincipal.CodigoPostal).First
-                            entidades.DireccionPrincipal.CodigoMunicipio = vCP.CodigoMunicipio
-                            _CodigoPoblacionContrarioTmp = vCP.CodigoMunicipio
-                            _CodigoPoblacionContrarioTmpEsNulo = False
-                            Return _CodigoPoblacionContrarioTmp
+                            Using vBDR As New gestionseltefenEntities
+                                Dim vCP = (From x In vBDR.codigospostales Where x.CodigoPostal = entidades.DireccionPrincipal.CodigoPostal).FirstOrDefault
+                                If vCP Is Nothing Then Return ""
+                                entidades.DireccionPrincipal.CodigoMunicipio = vCP.CodigoMunicipio
+                                _CodigoPoblacionContrarioTmp = vCP.CodigoMunicipio
+                                _CodigoPoblacionContrarioTmpEsNulo = False
+                                Return _CodigoPoblacionContrarioTmp
+                            End Using
                         Else
                             Return ""
                         End If
@@ -467,12 +469,14 @@ Public Class siniestros
                 If entidades1 Is Nothing OrElse entidades1.DireccionPrincipal Is Nothing OrElse entidades1.DireccionPrincipal.municipios Is Nothing Then
                     If entidades1 IsNot Nothing AndAlso entidades1.DireccionPrincipal IsNot Nothing AndAlso entidades1.DireccionPrincipal.municipios Is Nothing Then
                         If entidades1.DireccionPrincipal.CodigoPostal.NothingAVacio <> "" Then
-                            Dim vBDR As New gestionseltefenEntities
-                            Dim vCP = (From x In vBDR.codigospostales Where x.CodigoPostal = entidades1.DireccionPrincipal.CodigoPostal).First
-                            entidades1.DireccionPrincipal.CodigoMunicipio = vCP.CodigoMunicipio
-                            _CodigoPoblacionTallerTmp = vCP.CodigoMunicipio
-                            _CodigoPoblacionTallerTmpEsNulo = False
-                            Return _CodigoPoblacionTallerTmp
+                            Using vBDR As New gestionseltefenEntities
+                                Dim vCP = (From x In vBDR.codigospostales Where x.CodigoPostal = entidades1.DireccionPrincipal.CodigoPostal).FirstOrDefault
+                                If vCP Is Nothing Then Return ""
+                                entidades1.DireccionPrincipal.CodigoMunicipio = vCP.CodigoMunicipio
+                                _CodigoPoblacionTallerTmp = vCP.CodigoMunicipio
+                                _CodigoPoblacionTallerTmpEsNulo = False
+                                Return _CodigoPoblacionTallerTmp
+                            End Using
                         Else
                             Return ""
                         End If

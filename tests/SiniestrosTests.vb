@@ -103,7 +103,8 @@ Public Class SiniestrosTests
         Assert.Equal("911", s.TelefonoContrario1Tmp)
 
         s.entidades = NuevaEntidad("12345678Z", "CALLE A")
-        s.entidades1 = NuevaEntidad("B12345678", "CALLE B")
+        s.entidades1 = NuevaEntidad("B12345678", "CALLE B", Unico())
+        Assert.Equal("", s.CodigoPoblacionTallerTmp)
         s.entidades.Telefono1 = "600"
         s.entidades1.Telefono1 = "700"
         Assert.Equal("911", s.TelefonoContrario1Tmp)
