@@ -125,13 +125,12 @@ Public Class vf_polizasextendidas
     Public ReadOnly Property EdadTomador As Integer?
         Get
             If FechaNacimientoTomador IsNot Nothing Then
-                ' The elapsed days are divided by the mean Gregorian year (365.2425 days) and CInt
-                ' rounds the result to the nearest whole number rather than truncating it. The age
-                ' therefore moves up about half a year before the birthday. For example, 11,177
-                ' days is 30.60 years, which returns 31. CInt rounds an exact .5 to the even
-                ' number. Because the start point is local Now, the value depends on when it is
-                ' read, and a birth date in the future gives a negative age.
-                Return CInt((Now.Subtract(FechaNacimientoTomador.Value)).TotalDays / 365.2425)
+                ' The elapsed days are divided by the mean Gregorian year (365.2425 days) and the
+                ' result is rounded down to a whole number of completed years. For example, 11,177
+                ' days is 30.60 years, which returns 30. Because the start point is local Now, the
+                ' value depends on when it is read, and a birth date in the future gives a
+                ' negative age.
+                Return CInt(Math.Floor((Now.Subtract(FechaNacimientoTomador.Value)).TotalDays / 365.2425))
             End If
             Return Nothing
         End Get

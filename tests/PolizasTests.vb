@@ -336,7 +336,7 @@ Public Class PolizasTests
     End Sub
 
     <Fact>
-    Public Sub PolizaExtendidaConSuplementoSinTomadorNiSituacionYEdadRedondeada()
+    Public Sub PolizaExtendidaConSuplementoSinTomadorNiSituacionYEdadEnAñosCumplidos()
         Dim idSinTomador = NuevaPoliza()
         Inserta("UPDATE polizassg SET NumeroSuplemento = 3 WHERE idPoliza = {0}", idSinTomador)
         Dim idPoliza = NuevaPoliza()
@@ -348,7 +348,7 @@ Public Class PolizasTests
             Assert.Equal({"3", "", ""}, {s.NumeroSuplemento_String, s.TelefonoMovilValido, s.Situacion_Web})
             Assert.Null(s.EdadTomador)
             Dim v = bd.vf_polizasextendidas.Single(Function(x) x.idPoliza = idPoliza)
-            Assert.Equal(31, v.EdadTomador)
+            Assert.Equal(30, v.EdadTomador)
             Assert.Equal("+34 699-000-000", v.TelefonoMovilValido)
         End Using
     End Sub
