@@ -184,10 +184,11 @@ Public Class vf_recibosextendidos
         Get
             If idTipoPago.HasValue Then
                 If TiposPago Is Nothing Then
-                    Dim dbb As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
+                    Using dbb As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
                     ' Only enumerations of group TIPP are cached; ToList materialises them so the
                     ' list stays usable after the query.
                     TiposPago = (From x In dbb.enumeraciones Where x.gruposenumeraciones.Grupo = "TIPP").ToList
+                    End Using
                 End If
                 ' idTipoPago has a value at this point, so the lambda is a plain integer match.
                 Dim tpago As enumeraciones = TiposPago.FirstOrDefault(Function(x) x.idEnumeracion = idTipoPago)
@@ -224,9 +225,10 @@ Public Class vf_recibosextendidos
             ' even for the bank type.
             If idTipoPago.HasValue Then
                 If TiposPago Is Nothing Then
-                    Dim dbb As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
+                    Using dbb As gestionseltefenEntities = gestionseltefenEntities.NuevoContextoCN(False, False, Nothing, True, Nothing)
                     ' Both properties fill the same shared list; whichever runs first loads it.
                     TiposPago = (From x In dbb.enumeraciones Where x.gruposenumeraciones.Grupo = "TIPP").ToList
+                    End Using
                 End If
                 Dim tpago As enumeraciones = TiposPago.FirstOrDefault(Function(x) x.idEnumeracion = idTipoPago)
                 If tpago Is Nothing Then
@@ -284,10 +286,9 @@ Public Class vf_recibosextendidos
 
     Public ReadOnly Property NumeroPolizaSuplementoLargo As String
         Get
-            ' NumeroSuplemento is nullable. When it is Nothing the comparison gives Nothing, the
-            ' Else branch runs and ToString yields "", so the result is "123 ()" instead of the
-            ' bare policy number. With 0 it is "123"; with 2 it is "123 (2)".
-            If NumeroSuplemento = 0 Then
+            ' NumeroSuplemento is nullable. When it is Nothing it is treated as 0, so the result
+            ' is the bare policy number. With 0 it is "123"; with 2 it is "123 (2)".
+            If NumeroSuplemento.GetValueOrDefault = 0 Then
                 Return NumeroPoliza
             Else
                 Return NumeroPoliza & " (" & NumeroSuplemento.ToString & ")"
@@ -298,8 +299,8 @@ Public Class vf_recibosextendidos
     Public ReadOnly Property NumeroPolizaSuplemento As String
         Get
             ' Same rule with "#" as separator: 0 gives "123", 2 gives "123#2", Nothing gives
-            ' "123#".
-            If NumeroSuplemento = 0 Then
+            ' "123".
+            If NumeroSuplemento.GetValueOrDefault = 0 Then
                 Return NumeroPoliza
             Else
                 Return NumeroPoliza & "#" & NumeroSuplemento.ToString
