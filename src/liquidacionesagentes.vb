@@ -167,7 +167,7 @@ Public Class liquidacionesagentes
         Anno = Me.FechaFactura.Value.Year
         ' Invoices dated before 2026 share one count across all series, written "yyyy-nnnnn".
         ' Later ones are counted per series and written "Serie-yynnnnn".
-        If Me.FechaFactura.Value.Year < 2026 Then
+        If Anno < 2026 Then
             ' Takes the highest number of the year by text order. Text order matches numeric order
             ' only while every number has the same prefix and a five-digit sequence. A sixth digit
             ' sorts the number out of place.
